@@ -46,14 +46,14 @@ Partial Module CardGame
         ScreenForm.Width = MainForm.Width
         ScreenForm.Height = MainForm.Height
         For _counterI = 0 To 2
-            MainForm.go2(_counterI).Left = MainForm.go2(_counterI).Left * _scaleX
-            MainForm.go2(_counterI).Top = MainForm.go2(_counterI).Top * _scaleY
-            MainForm.go2(_counterI).Width = MainForm.go2(_counterI).Width * _scaleX
-            MainForm.go2(_counterI).Height = MainForm.go2(_counterI).Height * _scaleY
-            MainForm.go2(_counterI).Font = fontPPP
+            MainForm.GoButtons2(_counterI).Left = MainForm.GoButtons2(_counterI).Left * _scaleX
+            MainForm.GoButtons2(_counterI).Top = MainForm.GoButtons2(_counterI).Top * _scaleY
+            MainForm.GoButtons2(_counterI).Width = MainForm.GoButtons2(_counterI).Width * _scaleX
+            MainForm.GoButtons2(_counterI).Height = MainForm.GoButtons2(_counterI).Height * _scaleY
+            MainForm.GoButtons2(_counterI).Font = fontPPP
         Next
         ' This must come after the loop for the same reason.
-        MainForm.go2(2).Font = fontM1
+        MainForm.GoButtons2(2).Font = fontM1
         For _counterI = 0 To 4
             MainForm.cuore(_counterI).Left = MainForm.cuore(_counterI).Left * _scaleX
             MainForm.cuore(_counterI).Top = MainForm.cuore(_counterI).Top * _scaleY
@@ -64,7 +64,7 @@ Partial Module CardGame
         Next
         ' fiumi(999) takes bn(1)'s Top rather than having its own scaled. Only its size is scaled
         ' below.
-        MainForm.fiumi(999).Top = MainForm.bn(1).Top
+        MainForm.fiumi(999).Top = MainForm.ActionButtons(1).Top
         For _counterI = 999 To (1000 + 5)
             MainForm.fiumi(_counterI).Width = MainForm.fiumi(_counterI).Width * _scaleX
             MainForm.fiumi(_counterI).Height = MainForm.fiumi(_counterI).Height * _scaleY
@@ -100,11 +100,11 @@ Partial Module CardGame
         MainForm.wisdom.Width = MainForm.wisdom.Width * _scaleX
         MainForm.wisdom.Height = MainForm.wisdom.Height * _scaleY
         MainForm.wisdom.Font = font8
-        MainForm.riga.Left = MainForm.riga.Left * _scaleX
-        MainForm.riga.Top = MainForm.riga.Top * _scaleY
-        MainForm.riga.Width = MainForm.riga.Width * _scaleX
+        MainForm.RowLabel.Left = MainForm.RowLabel.Left * _scaleX
+        MainForm.RowLabel.Top = MainForm.RowLabel.Top * _scaleY
+        MainForm.RowLabel.Width = MainForm.RowLabel.Width * _scaleX
         ' The line stays 1 pixel high at any scale.
-        MainForm.riga.Height = 1
+        MainForm.RowLabel.Height = 1
         MainForm.basso.Top = MainForm.basso.Top * _scaleY
         MainForm.basso.Width = MainForm.basso.Width * _scaleX
         MainForm.basso.Height = MainForm.basso.Height * _scaleY
@@ -114,17 +114,17 @@ Partial Module CardGame
         MainForm.bass1.Height = MainForm.bass1.Height * _scaleY
         MainForm.bass1.Font = font8
         For _counterI = 1 To 4
-            MainForm.co(_counterI).Left = MainForm.co(_counterI).Left * _scaleX
-            MainForm.co(_counterI).Top = MainForm.co(_counterI).Top * _scaleY
-            MainForm.co(_counterI).Width = MainForm.co(_counterI).Width * _scaleX
-            MainForm.co(_counterI).Height = MainForm.co(_counterI).Height * _scaleY
-            MainForm.co(_counterI).Font = fontPPP
+            MainForm.CodeTextBoxes(_counterI).Left = MainForm.CodeTextBoxes(_counterI).Left * _scaleX
+            MainForm.CodeTextBoxes(_counterI).Top = MainForm.CodeTextBoxes(_counterI).Top * _scaleY
+            MainForm.CodeTextBoxes(_counterI).Width = MainForm.CodeTextBoxes(_counterI).Width * _scaleX
+            MainForm.CodeTextBoxes(_counterI).Height = MainForm.CodeTextBoxes(_counterI).Height * _scaleY
+            MainForm.CodeTextBoxes(_counterI).Font = fontPPP
         Next
         For _counterI = 9 To 12
-            MainForm.co(_counterI).Left = MainForm.co(_counterI).Left * _scaleX
-            MainForm.co(_counterI).Top = MainForm.co(_counterI).Top * _scaleY
-            MainForm.co(_counterI).Width = MainForm.co(_counterI).Width * _scaleX
-            MainForm.co(_counterI).Height = MainForm.co(_counterI).Height * _scaleY
+            MainForm.CodeTextBoxes(_counterI).Left = MainForm.CodeTextBoxes(_counterI).Left * _scaleX
+            MainForm.CodeTextBoxes(_counterI).Top = MainForm.CodeTextBoxes(_counterI).Top * _scaleY
+            MainForm.CodeTextBoxes(_counterI).Width = MainForm.CodeTextBoxes(_counterI).Width * _scaleX
+            MainForm.CodeTextBoxes(_counterI).Height = MainForm.CodeTextBoxes(_counterI).Height * _scaleY
         Next
         MainForm.column1.Left = MainForm.column1.Left * _scaleX
         MainForm.column1.Top = MainForm.column1.Top * _scaleY
@@ -134,19 +134,19 @@ Partial Module CardGame
         For _counterI = 1 To 12
             ' sole(5) is left unscaled here.
             If _counterI <> 5 Then
-                MainForm.sole(_counterI).Width = MainForm.sole(_counterI).Width * _scaleX
-                MainForm.sole(_counterI).Height = MainForm.sole(_counterI).Height * _scaleY
-                MainForm.sole(_counterI).Top = MainForm.sole(_counterI).Top * _scaleY
+                MainForm.SunPictures(_counterI).Width = MainForm.SunPictures(_counterI).Width * _scaleX
+                MainForm.SunPictures(_counterI).Height = MainForm.SunPictures(_counterI).Height * _scaleY
+                MainForm.SunPictures(_counterI).Top = MainForm.SunPictures(_counterI).Top * _scaleY
             End If
         Next
         ' This overrides the sizes just computed for sole 6..12, leaving only their scaled Top.
         ' Left -9999 keeps them off screen.
         For _counterI = 6 To 12
 
-            MainForm.sole(_counterI).Image = MainForm.biscia(1).Image
-            MainForm.sole(_counterI).Left = -9999
-            MainForm.sole(_counterI).Width = 15 * _scaleX
-            MainForm.sole(_counterI).Height = 15 * _scaleY
+            MainForm.SunPictures(_counterI).Image = MainForm.biscia(1).Image
+            MainForm.SunPictures(_counterI).Left = -9999
+            MainForm.SunPictures(_counterI).Width = 15 * _scaleX
+            MainForm.SunPictures(_counterI).Height = 15 * _scaleY
         Next
         For _counterI = 1 To 4
             MainForm.biscia(_counterI).Width = MainForm.biscia(_counterI).Width * _scaleX
@@ -157,11 +157,11 @@ Partial Module CardGame
             MainForm.cuor2(_counterI).Height = MainForm.cuor2(_counterI).Height * _scaleY
         Next
         For _counterI = 1 To 8
-            ScreenForm.va(_counterI).Left = ScreenForm.va(_counterI).Left * _scaleX
-            ScreenForm.va(_counterI).Top = ScreenForm.va(_counterI).Top * _scaleY
-            ScreenForm.va(_counterI).Width = ScreenForm.va(_counterI).Width * (_scaleX + Duration)
-            ScreenForm.va(_counterI).Height = ScreenForm.va(_counterI).Height * _scaleY
-            ScreenForm.va(_counterI).Font = fontPPP
+            ScreenForm.RideButtons(_counterI).Left = ScreenForm.RideButtons(_counterI).Left * _scaleX
+            ScreenForm.RideButtons(_counterI).Top = ScreenForm.RideButtons(_counterI).Top * _scaleY
+            ScreenForm.RideButtons(_counterI).Width = ScreenForm.RideButtons(_counterI).Width * (_scaleX + Duration)
+            ScreenForm.RideButtons(_counterI).Height = ScreenForm.RideButtons(_counterI).Height * _scaleY
+            ScreenForm.RideButtons(_counterI).Font = fontPPP
 
         Next
         For _counterI = 0 To 7
@@ -169,11 +169,11 @@ Partial Module CardGame
             ' va2(1), va2(3), va2(5) and va2(7) are scaled. The even entries keep their
             ' design-time geometry and font.
             If IsEvenValue(_counterI) Then _counterI = _counterI + 1
-            ScreenForm.va2(_counterI).Left = ScreenForm.va2(_counterI).Left * _scaleX
-            ScreenForm.va2(_counterI).Top = ScreenForm.va2(_counterI).Top * _scaleY
-            ScreenForm.va2(_counterI).Width = ScreenForm.va2(_counterI).Width * _scaleX
-            ScreenForm.va2(_counterI).Height = ScreenForm.va2(_counterI).Height * _scaleY
-            ScreenForm.va2(_counterI).Font = fontPPP
+            ScreenForm.DirectionButtons(_counterI).Left = ScreenForm.DirectionButtons(_counterI).Left * _scaleX
+            ScreenForm.DirectionButtons(_counterI).Top = ScreenForm.DirectionButtons(_counterI).Top * _scaleY
+            ScreenForm.DirectionButtons(_counterI).Width = ScreenForm.DirectionButtons(_counterI).Width * _scaleX
+            ScreenForm.DirectionButtons(_counterI).Height = ScreenForm.DirectionButtons(_counterI).Height * _scaleY
+            ScreenForm.DirectionButtons(_counterI).Font = fontPPP
         Next
         ScreenForm.parole.Width = ScreenForm.parole.Width * _scaleX
         ScreenForm.parole.Height = ScreenForm.parole.Height * _scaleY
@@ -188,13 +188,13 @@ Partial Module CardGame
             ScreenForm.vetro(_counterI).Height = ScreenForm.vetro(_counterI).Height * _scaleY
         Next
         For _counterI = 0 To 1
-            ScreenForm.comp(_counterI).Width = ScreenForm.comp(_counterI).Width * _scaleX
-            ScreenForm.comp(_counterI).Height = ScreenForm.comp(_counterI).Height * _scaleY
+            ScreenForm.CompPictures(_counterI).Width = ScreenForm.CompPictures(_counterI).Width * _scaleX
+            ScreenForm.CompPictures(_counterI).Height = ScreenForm.CompPictures(_counterI).Height * _scaleY
         Next
 
         For _counterI = 0 To 1
-            ScreenForm.anim(_counterI).Width = ScreenForm.anim(_counterI).Width * _scaleX
-            ScreenForm.anim(_counterI).Height = ScreenForm.anim(_counterI).Height * _scaleY
+            ScreenForm.AnimLabels(_counterI).Width = ScreenForm.AnimLabels(_counterI).Width * _scaleX
+            ScreenForm.AnimLabels(_counterI).Height = ScreenForm.AnimLabels(_counterI).Height * _scaleY
         Next
         For _counterI = 1000 To 1003
             bf.botto(_counterI).Left = bf.botto(_counterI).Left * _scaleX
@@ -245,20 +245,20 @@ Partial Module CardGame
         bf.piedi(103).Left = bf.piedi(103).Left * _scaleX
         bf.piedi(103).Top = bf.piedi(103).Top * _scaleY
         For _counterI = 0 To GetValueText(17)
-            MainForm.bn(_counterI).Font = fontPPP
+            MainForm.ActionButtons(_counterI).Font = fontPPP
         Next
         For _counterI = 0 To GetValueText(vedi)
-            MainForm.fn(_counterI).Font = fontPPP
+            MainForm.StatusLabels(_counterI).Font = fontPPP
         Next
 
         For _counterI = 0 To 1
-            ScreenForm.va(7 + _counterI).Text = GetEventText(13 + _counterI)
-            ScreenForm.va(3 + _counterI).Text = GetEventText(13 + _counterI)
+            ScreenForm.RideButtons(7 + _counterI).Text = GetEventText(13 + _counterI)
+            ScreenForm.RideButtons(3 + _counterI).Text = GetEventText(13 + _counterI)
         Next
         ScreenForm.Tag = 33333
 
         PlayerTurn = 0
-        MainForm.bn(0).Left = 10.31 * _scaleX
+        MainForm.ActionButtons(0).Left = 10.31 * _scaleX
         MainForm.Show()
 
         punti(2) = "0 0"
@@ -266,7 +266,7 @@ Partial Module CardGame
         punti(3) = "0 " & GetEventText(4)
         punti(4) = "3"
 
-        MainForm.fn(5).Text = GetEventText(0)
+        MainForm.StatusLabels(5).Text = GetEventText(0)
 
         For _counterI = 0 To 4
             MainForm.cuore(_counterI).Image = MainForm.cuor2(0).Image
@@ -274,8 +274,8 @@ Partial Module CardGame
             MainForm.cuore(_counterI).Height = MainForm.cuor2(0).Height
         Next
         For _counterI = 5 To 8
-            MainForm.cuore(_counterI).Image = MainForm.sole(_counterI - 4).Image
-            MainForm.cuore(_counterI + 15).Image = MainForm.sole(_counterI - 4).Image
+            MainForm.cuore(_counterI).Image = MainForm.SunPictures(_counterI - 4).Image
+            MainForm.cuore(_counterI + 15).Image = MainForm.SunPictures(_counterI - 4).Image
         Next
         For _counterI = 9 To 12
             MainForm.cuore(_counterI).Image = MainForm.biscia(_counterI - 8).Image
@@ -286,7 +286,7 @@ Partial Module CardGame
             MainForm.cuore(_counterI).Image = MainForm.fiumi(_counterI + 986).Image
         Next
         For _counterI = 24 To 27
-            MainForm.cuore(_counterI).Image = MainForm.sole(_counterI - 23).Image
+            MainForm.cuore(_counterI).Image = MainForm.SunPictures(_counterI - 23).Image
 
         Next
         ' cuore(5) is outside the earlier 0..4 position loop, so it is placed here.
@@ -323,7 +323,7 @@ Partial Module CardGame
             ' A stored height under 6.88 after scaling is treated as no usable picture. The box
             ' gets comp(0)'s image at a fixed 68.8 x 137.6 base size, which is 1:2.
             If MainForm.quadri(_counterI).Height < 6.88 Then
-                MainForm.quadri(_counterI).Image = ScreenForm.comp(0).Image
+                MainForm.quadri(_counterI).Image = ScreenForm.CompPictures(0).Image
                 MainForm.quadri(_counterI).Width = 68.8 * _scaleX
                 MainForm.quadri(_counterI).Height = 137.6 * _scaleY
             End If

@@ -1,23 +1,20 @@
 Partial Module CardGame
-    Public Const tCOMINC = 20
-
-    Public mangia As Int32, mangia2 As Int32, mangCUOR As Int32
     Sub pigro2()
-        My.Forms.ScreenForm.anim(1).Left = (My.Forms.ScreenForm.anim(1).Left - RandomInt(400) * _scaleX)
-        My.Forms.ScreenForm.anim(1).Top = (My.Forms.ScreenForm.anim(1).Top + 5.0F * _scaleY)
+        My.Forms.ScreenForm.AnimLabels(1).Left = (My.Forms.ScreenForm.AnimLabels(1).Left - RandomInt(400) * _scaleX)
+        My.Forms.ScreenForm.AnimLabels(1).Top = (My.Forms.ScreenForm.AnimLabels(1).Top + 5.0F * _scaleY)
 
-        If My.Forms.ScreenForm.anim(1).Left < -400.0! * _scaleX Then
-            My.Forms.ScreenForm.anim(1).Left = 750.5 * _scaleX
-            My.Forms.ScreenForm.anim(1).Top = 55 * _scaleY
+        If My.Forms.ScreenForm.AnimLabels(1).Left < -400.0! * _scaleX Then
+            My.Forms.ScreenForm.AnimLabels(1).Left = 750.5 * _scaleX
+            My.Forms.ScreenForm.AnimLabels(1).Top = 55 * _scaleY
         End If
 
-        My.Forms.ScreenForm.anim(0).Left = (My.Forms.ScreenForm.anim(0).Left + 20.7 * _scaleX)
-        My.Forms.ScreenForm.anim(0).Top = (My.Forms.ScreenForm.anim(0).Top + RandomInt(80) * _scaleY)
+        My.Forms.ScreenForm.AnimLabels(0).Left = (My.Forms.ScreenForm.AnimLabels(0).Left + 20.7 * _scaleX)
+        My.Forms.ScreenForm.AnimLabels(0).Top = (My.Forms.ScreenForm.AnimLabels(0).Top + RandomInt(80) * _scaleY)
 
         ' The reset Top is not multiplied by _scaleY.
-        If My.Forms.ScreenForm.anim(0).Left > 2500.5 * _scaleX Then
-            My.Forms.ScreenForm.anim(0).Left = -82.8 * _scaleX
-            My.Forms.ScreenForm.anim(0).Top = RandomInt(3) * 80
+        If My.Forms.ScreenForm.AnimLabels(0).Left > 2500.5 * _scaleX Then
+            My.Forms.ScreenForm.AnimLabels(0).Left = -82.8 * _scaleX
+            My.Forms.ScreenForm.AnimLabels(0).Top = RandomInt(3) * 80
         End If
         mostri1()
     End Sub
@@ -39,18 +36,18 @@ Partial Module CardGame
 
             Case 1
                 mostri1()
-                My.Forms.GameForm2.hunter.Text = "-_-"
+                My.Forms.bf.hunter.Text = "-_-"
                 If Rnd() < 0.3 Then
                     pigro2()
                 End If
             Case Int(0.17 * xa)
                 mostri1()
-                My.Forms.GameForm2.hunter.Text = "- ." & "-"
+                My.Forms.bf.hunter.Text = "- ." & "-"
             Case Int(0.25 * xa)
                 mostri1()
             Case Int(0.33 * xa)
                 mostri1()
-                My.Forms.GameForm2.hunter.Text = "ó_ó"
+                My.Forms.bf.hunter.Text = "ó_ó"
             Case Int(0.42 * xa)
                 mostri1()
 
@@ -60,7 +57,7 @@ Partial Module CardGame
                     My.Forms.MainForm.SunPictures(1).Left = -20
                     My.Forms.MainForm.SunPictures(1).Top = -5
                 End If
-                My.Forms.GameForm2.hunter.Text = "ò_ò"
+                My.Forms.bf.hunter.Text = "ò_ò"
             Case Int(0.67 * xa)
                 mostri1()
             Case Int(0.76 * xa)
@@ -187,11 +184,11 @@ Partial Module CardGame
             If My.Forms.MainForm.giallo(1).Visible = True Then
                 giallo3(0)
             End If
-            If My.Forms.GameForm2.piedi(103).Visible = True Then
+            If My.Forms.bf.piedi(103).Visible = True Then
                 piedi102(0)
             End If
-            If My.Forms.GameForm2.hunter.Visible = True Then
-                My.Forms.GameForm2.hunter.Visible = False
+            If My.Forms.bf.hunter.Visible = True Then
+                My.Forms.bf.hunter.Visible = False
             End If
         Else
             ' On odd values, the yellow parts come back only when the value is not a multiple of
@@ -204,11 +201,11 @@ Partial Module CardGame
                     giallo3(-1)
                 End If
             End If
-            If My.Forms.GameForm2.piedi(103).Visible = False Then
+            If My.Forms.bf.piedi(103).Visible = False Then
                 piedi102(-1)
             End If
-            If My.Forms.GameForm2.hunter.Visible = False Then
-                My.Forms.GameForm2.hunter.Visible = True
+            If My.Forms.bf.hunter.Visible = False Then
+                My.Forms.bf.hunter.Visible = True
             End If
         End If
     End Sub
@@ -246,10 +243,10 @@ Partial Module CardGame
         ' Visible takes an Int32 here, so 0 means False and any other value True. Callers pass 0
         ' or -1 so that Not gives the opposite state: Not -1 is 0 and Not 0 is -1. Passing 1 would
         ' leave both pictures visible, because Not 1 is -2.
-        My.Forms.GameForm2.piedi(103).Visible = p10
+        My.Forms.bf.piedi(103).Visible = p10
         ' While botto(1000) is hidden, piedi(102) stays hidden whatever was passed in.
-        If My.Forms.GameForm2.botto(1000).Visible = False Then p10 = -1
-        My.Forms.GameForm2.piedi(102).Visible = Not p10
+        If My.Forms.bf.botto(1000).Visible = False Then p10 = -1
+        My.Forms.bf.piedi(102).Visible = Not p10
     End Sub
     Sub giallo3(vis As Int32)
         For _counterI = 1 To 3
@@ -464,12 +461,12 @@ Partial Module CardGame
     End Function
     Public Sub SCHIOCCanim(i As Int32)
 
-        My.Forms.ScreenForm.anim(i).Width = My.Forms.ScreenForm.anim(i).Width * 5
+        My.Forms.ScreenForm.AnimLabels(i).Width = My.Forms.ScreenForm.AnimLabels(i).Width * 5
 
         ShowMessage("Buzz, buzz ...")
 
         ' Integer division brings the width back to its value before the message.
-        My.Forms.ScreenForm.anim(i).Width = My.Forms.ScreenForm.anim(i).Width \ 5
+        My.Forms.ScreenForm.AnimLabels(i).Width = My.Forms.ScreenForm.AnimLabels(i).Width \ 5
 
     End Sub
     Public Sub SCHIOCCbass1()
@@ -506,42 +503,42 @@ Partial Module CardGame
         ' Index 77 is handled as 76.
         If i = 77 Then i = 76
         _counterK = comi - RandomInt(tCOMINC)
-        My.Forms.GameForm2.alberi(i).Top = My.Forms.GameForm2.alberi(i).Top + _counterK * _scaleY
-        My.Forms.GameForm2.alberi(i).Left = My.Forms.GameForm2.alberi(i).Left + _counterK * _scaleX
+        My.Forms.bf.alberi(i).Top = My.Forms.bf.alberi(i).Top + _counterK * _scaleY
+        My.Forms.bf.alberi(i).Left = My.Forms.bf.alberi(i).Left + _counterK * _scaleX
 
         ' Hit box, measured the same way on both axes.
         _counterJ = 35.8 * _scaleX
-        If Math.Abs(My.Forms.GameForm2.hunter.Left - My.Forms.GameForm2.alberi(i).Left) < _counterJ And Math.Abs(My.Forms.GameForm2.hunter.Top - My.Forms.GameForm2.alberi(i).Top) < _counterJ Then
-            My.Forms.GameForm2.alberi(i).Visible = False
+        If Math.Abs(My.Forms.bf.hunter.Left - My.Forms.bf.alberi(i).Left) < _counterJ And Math.Abs(My.Forms.bf.hunter.Top - My.Forms.bf.alberi(i).Top) < _counterJ Then
+            My.Forms.bf.alberi(i).Visible = False
         End If
 
         ' lettera is set from 1000 to 1003 by the dominant axis and its direction. A tie counts as
         ' vertical.
-        If Math.Abs(My.Forms.GameForm2.hunter.Left - My.Forms.GameForm2.alberi(i).Left) > Math.Abs(My.Forms.GameForm2.hunter.Top - My.Forms.GameForm2.alberi(i).Top) Then
-            If My.Forms.GameForm2.hunter.Left < My.Forms.GameForm2.alberi(i).Left Then
+        If Math.Abs(My.Forms.bf.hunter.Left - My.Forms.bf.alberi(i).Left) > Math.Abs(My.Forms.bf.hunter.Top - My.Forms.bf.alberi(i).Top) Then
+            If My.Forms.bf.hunter.Left < My.Forms.bf.alberi(i).Left Then
                 lettera = 1001
             Else
                 lettera = 1000
             End If
         Else
-            If My.Forms.GameForm2.hunter.Top < My.Forms.GameForm2.alberi(i).Top Then
+            If My.Forms.bf.hunter.Top < My.Forms.bf.alberi(i).Top Then
                 lettera = 1003
             Else
                 lettera = 1002
             End If
         End If
 
-        If My.Forms.GameForm2.prova.Visible Then
+        If My.Forms.bf.prova.Visible Then
             ShowMessage("blocato sara'   BLOCATO + input")
             If _scaleY <> 1 Then
                 MsgBox("NON FUNZIONA FUORI DI GX = 1")
             End If
 
             _counterK = Val(InputBox(Str(i) & "albero   att+    ,0 per bf.prova.v=0    , 1 per fare solo su+"))
-            If _counterK = 0 Then My.Forms.GameForm2.prova.Visible = False
-            My.Forms.GameForm2.alberi(i).Left = My.Forms.GameForm2.alberi(i).Left + _counterK
+            If _counterK = 0 Then My.Forms.bf.prova.Visible = False
+            My.Forms.bf.alberi(i).Left = My.Forms.bf.alberi(i).Left + _counterK
 
-            My.Forms.GameForm2.alberi(i).Top = My.Forms.GameForm2.alberi(i).Top + Val(InputBox(Str(i) & "albero   su+ "))
+            My.Forms.bf.alberi(i).Top = My.Forms.bf.alberi(i).Top + Val(InputBox(Str(i) & "albero   su+ "))
 
 
         End If
@@ -553,17 +550,17 @@ Partial Module CardGame
         _counterI = 0
 
         ' The checks run in order, and each later match overrides the earlier ones.
-        If My.Forms.GameForm2.Visible Then _counterI = 2
+        If My.Forms.bf.Visible Then _counterI = 2
         If My.Forms.ScreenForm.Visible Then
             _counterI = 3
-            If My.Forms.ScreenForm.va(4).Visible Or My.Forms.ScreenForm.va(8).Visible Then
+            If My.Forms.ScreenForm.RideButtons(4).Visible Or My.Forms.ScreenForm.RideButtons(8).Visible Then
                 _counterI = 4
-                If My.Forms.ScreenForm.va(4).Text = "Spear..." Then
+                If My.Forms.ScreenForm.RideButtons(4).Text = "Spear..." Then
                     _counterI = 5
                 End If
 
             End If
-            If My.Forms.ScreenForm.va2(1).Visible Then _counterI = 6
+            If My.Forms.ScreenForm.DirectionButtons(1).Visible Then _counterI = 6
         End If
 
         ' fiumi(999) sits at -9999 when andare has hidden it, so this case applies only on the
@@ -578,7 +575,7 @@ Partial Module CardGame
                 s = "Explore a couple of the choices, then click '" + My.Forms.MainForm.Quit(0).Tag + " " + My.Forms.MainForm.Quit(1).Tag + "...'."
             Case 2
                 s = "Keep clicking trees or hills."
-                If My.Forms.GameForm2.botto(1000).Visible Then s = "USE  MOUSE.   Keep doing  'Up', 'Down', '<--', '-->'."
+                If My.Forms.bf.botto(1000).Visible Then s = "USE  MOUSE.   Keep doing  'Up', 'Down', '<--', '-->'."
 
             Case 3
                 s = "Read what is said, and then click the pictures."
@@ -595,7 +592,7 @@ Partial Module CardGame
         ShowMessage(s)
     End Sub
     Public Sub inse2()
-        If My.Forms.GameForm2.Visible Then
+        If My.Forms.bf.Visible Then
             ShowMessage("The blinking eyes and mouth")
         Else
             ' Style 4 is Yes/No, and 6 is the Yes result.

@@ -1,5 +1,4 @@
 Partial Module CardGame
-    Public Const tCOMINC = 20
     Public Sub risultato(stringg As String, stringtemp As String)
         Dim moltiplicatore As Single, stringa As String, positivo As Integer
         stringa = stringtemp
@@ -169,9 +168,9 @@ Partial Module CardGame
         My.Forms.ScreenForm.schermo(i).Height = _scaleY * 605
     End Sub
     Public Sub PERcom(i As Integer, j As Integer)
-        My.Forms.ScreenForm.persona(i).Width = My.Forms.ScreenForm.comp(j).Width
-        My.Forms.ScreenForm.persona(i).Height = My.Forms.ScreenForm.comp(j).Height
-        My.Forms.ScreenForm.persona(i).Image = My.Forms.ScreenForm.comp(j).Image
+        My.Forms.ScreenForm.persona(i).Width = My.Forms.ScreenForm.CompPictures(j).Width
+        My.Forms.ScreenForm.persona(i).Height = My.Forms.ScreenForm.CompPictures(j).Height
+        My.Forms.ScreenForm.persona(i).Image = My.Forms.ScreenForm.CompPictures(j).Image
     End Sub
     Public Sub PERqua(i As Integer, j As Integer)
         My.Forms.ScreenForm.persona(i).Width = My.Forms.MainForm.quadri(j).Width

@@ -1,11 +1,9 @@
 Partial Module CardGame
 
-    Public DealerIndex%, campoA%
+    Public DealerIndex%
 
     Public Duration#
 
-    Public punti$()
-    Public Const tCOMINC% = 20, comi% = 10
     Public Sub VUOLEstagionePunti()
         My.Forms.MainForm.StatusLabels(0).Text = "Which level?"
 

@@ -199,7 +199,7 @@ Partial Module CardGame
         My.Forms.ScreenForm.Hide()
         My.Forms.ScreenForm.BackColor = My.Forms.MainForm.column1.BackColor
         For _counterI = 1 To 8
-            My.Forms.ScreenForm.va(_counterI).Visible = False
+            My.Forms.ScreenForm.RideButtons(_counterI).Visible = False
         Next _counterI
         My.Forms.ScreenForm.parole.Left = -999999
         For _counterI = 0 To 23
@@ -253,30 +253,30 @@ Partial Module CardGame
         If k = 0 Then
             y = 669.2 * _scaleX 'spear
             zt = 92.1 * _scaleY
-            My.Forms.ScreenForm.va(4).Left = y
-            My.Forms.ScreenForm.va(4).Top = zt + 87.4 * _scaleY
-            My.Forms.ScreenForm.va(4).Text = "Spear..."
-            My.Forms.ScreenForm.va(7).Text = "Up" : My.Forms.ScreenForm.va(8).Text = "Down"
+            My.Forms.ScreenForm.RideButtons(4).Left = y
+            My.Forms.ScreenForm.RideButtons(4).Top = zt + 87.4 * _scaleY
+            My.Forms.ScreenForm.RideButtons(4).Text = "Spear..."
+            My.Forms.ScreenForm.RideButtons(7).Text = "Up" : My.Forms.ScreenForm.RideButtons(8).Text = "Down"
             For _counterI = 4 To 8
-                My.Forms.ScreenForm.va(_counterI).Visible = True
+                My.Forms.ScreenForm.RideButtons(_counterI).Visible = True
             Next _counterI
         Else
-            My.Forms.ScreenForm.va(4).Left = 66.02 * _scaleX 'spear
-            My.Forms.ScreenForm.va(4).Top = 540.7 * _scaleY
+            My.Forms.ScreenForm.RideButtons(4).Left = 66.02 * _scaleX 'spear
+            My.Forms.ScreenForm.RideButtons(4).Top = 540.7 * _scaleY
 
             For _counterI = 1 To 4
-                My.Forms.ScreenForm.va(_counterI).Visible = True
+                My.Forms.ScreenForm.RideButtons(_counterI).Visible = True
             Next _counterI
         End If
         ' Buttons 5 to 8 form a cross around (y, zt): 5 left, 6 right, 7 up, 8 down.
         For _counterI = 5 To 8
-            My.Forms.ScreenForm.va(_counterI).Left = y
-            My.Forms.ScreenForm.va(_counterI).Top = zt
+            My.Forms.ScreenForm.RideButtons(_counterI).Left = y
+            My.Forms.ScreenForm.RideButtons(_counterI).Top = zt
         Next _counterI
-        My.Forms.ScreenForm.va(7).Top = zt - 32.3 * _scaleY
-        My.Forms.ScreenForm.va(8).Top = zt + 48.4 * _scaleY
-        My.Forms.ScreenForm.va(5).Left = y - 16.5 * _scaleX
-        My.Forms.ScreenForm.va(6).Left = y + 49.5 * _scaleX
+        My.Forms.ScreenForm.RideButtons(7).Top = zt - 32.3 * _scaleY
+        My.Forms.ScreenForm.RideButtons(8).Top = zt + 48.4 * _scaleY
+        My.Forms.ScreenForm.RideButtons(5).Left = y - 16.5 * _scaleX
+        My.Forms.ScreenForm.RideButtons(6).Left = y + 49.5 * _scaleX
     End Sub
     Public Sub ShowMenuMessage(ByVal s As String)
         ' Text over 85 characters goes to the full message box with a marker in front instead of

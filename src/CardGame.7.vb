@@ -1,13 +1,5 @@
 Partial Module CardGame
     ''' <summary>
-    ''' FieldIndex uses these: each level takes 2 * comi lines in a 64-line block per position,
-    ''' starting tCOMINC lines in; vedi is how many card lines column1 shows.
-    ''' </summary>
-    Public Const tCOMINC As Integer = 20
-    Public Const comi As Integer = 10
-    Public Const vedi As Integer = 18
-
-    ''' <summary>
     ''' A first word of "SCRIVO" saves the current game under a name; anything else lists the saved
     ''' games and loads one.
     ''' </summary>

@@ -1,5 +1,4 @@
 Partial Module CardGame
-    Public Const tCOMINC = 20
 
 
     ''' <summary>
@@ -207,7 +206,7 @@ Partial Module CardGame
         StoryScenes.schermX3()
         ' Makes lanes 1-4 visible to match strada = 0. nuovaSTRADA toggles the groups, so it is
         ' called only when 5-8 are showing.
-        If ScreenForm.va(5).Visible = True Then nuovaSTRADA()
+        If ScreenForm.RideButtons(5).Visible = True Then nuovaSTRADA()
         strada = 0
         For GameModule._counterI = 0 To 1
             TESqua(22 + GameModule._counterI, 42 + GameModule._counterI)
@@ -236,7 +235,7 @@ Partial Module CardGame
         ' still counts as True and would treat this race like the slow one.
         If presto = 2 Then niente = 28 : presto = -1
         Do Until bastanza >= niente
-            If MainForm.Tag = "C:\WINDOWS\data9\" Then ScreenForm.va(2).Text = GameModule.IntToString(pros)
+            If MainForm.Tag = "C:\WINDOWS\data9\" Then ScreenForm.RideButtons(2).Text = GameModule.IntToString(pros)
 
             If blocato(strada, pros) = 0 Then
                 GOcard(1)
@@ -321,10 +320,10 @@ Partial Module CardGame
                         GameModule.ShowMessage("Space on left side...")
                         For GameModule._counterI = 1 To StoryScenes.GetValueText(12) - 1
                             If GameModule._counterI = 5 Then
-                                For GameModule._counterJ = 1 To 8 : ScreenForm.va(GameModule._counterJ).Visible = False : Next
+                                For GameModule._counterJ = 1 To 8 : ScreenForm.RideButtons(GameModule._counterJ).Visible = False : Next
                             End If
                             If GameModule._counterI = StoryScenes.GetValueText(12) - 5 Then
-                                For GameModule._counterJ = 5 To 8 : ScreenForm.va(GameModule._counterJ).Visible = True : Next
+                                For GameModule._counterJ = 5 To 8 : ScreenForm.RideButtons(GameModule._counterJ).Visible = True : Next
                             End If
                             ResetScreenSize(0, StoryScenes.GetValueText(12) - GameModule._counterI)
                             ScreenForm.schermo(1).Top = tCOMINC
@@ -363,15 +362,15 @@ Partial Module CardGame
         If picc <> 0 Then
 
             For GameModule._counterI = 0 To 1
-                ScreenForm.anim(GameModule._counterI).Width /= 0.8
-                ScreenForm.anim(GameModule._counterI).Height /= 0.8
+                ScreenForm.AnimLabels(GameModule._counterI).Width /= 0.8
+                ScreenForm.AnimLabels(GameModule._counterI).Height /= 0.8
             Next
 
         Else
 
             For GameModule._counterI = 0 To 1
-                ScreenForm.anim(GameModule._counterI).Width *= 0.8
-                ScreenForm.anim(GameModule._counterI).Height *= 0.8
+                ScreenForm.AnimLabels(GameModule._counterI).Width *= 0.8
+                ScreenForm.AnimLabels(GameModule._counterI).Height *= 0.8
             Next
 
         End If
@@ -401,7 +400,7 @@ Partial Module CardGame
             ScreenForm.testa(21).Left = -33333 'toglie 
             ScreenForm.testa(22).Left = 123 * GameModule._scaleX
             For GameModule._counterJ = 1 To 2
-                ScreenForm.testa(22).Left -= 61 * GameModule._scaleX : For GameModule._counterI = 1 To 4 : ScreenForm.va(GameModule._counterI).Left -= 61 * GameModule._scaleX : Next
+                ScreenForm.testa(22).Left -= 61 * GameModule._scaleX : For GameModule._counterI = 1 To 4 : ScreenForm.RideButtons(GameModule._counterI).Left -= 61 * GameModule._scaleX : Next
             Next
             ScreenForm.Left += 200 * GameModule._scaleX
             GameModule.ShowFormattedMessage(StoryScenes.GetEventText(8))
@@ -413,7 +412,7 @@ Partial Module CardGame
 
             ScreenForm.testa(22).Left = -9999 'toglie 
             For GameModule._counterJ = 1 To 4
-                ScreenForm.va(GameModule._counterJ).Left += 123 * GameModule._scaleX
+                ScreenForm.RideButtons(GameModule._counterJ).Left += 123 * GameModule._scaleX
             Next
 
         Else
@@ -430,7 +429,7 @@ Partial Module CardGame
             ScreenForm.testa(21).Left = -33333 ' toglie taxi 
             ScreenForm.testa(23).Left = 685 * GameModule._scaleX
             For GameModule._counterJ = 5 To 8
-                ScreenForm.va(GameModule._counterJ).Left += 200 * GameModule._scaleX
+                ScreenForm.RideButtons(GameModule._counterJ).Left += 200 * GameModule._scaleX
             Next
             ' The width shrink is temporary and is undone by the division after the message.
             ScreenForm.Width *= 0.8
@@ -441,7 +440,7 @@ Partial Module CardGame
 
             ScreenForm.testa(23).Left = -9999 ' lo toglie
             For GameModule._counterJ = 5 To 8
-                ScreenForm.va(GameModule._counterJ).Left -= 200 * GameModule._scaleX
+                ScreenForm.RideButtons(GameModule._counterJ).Left -= 200 * GameModule._scaleX
             Next
         Else
             strada = 1
@@ -452,9 +451,9 @@ Partial Module CardGame
     Sub nuovaSTRADA()
         ' A Boolean stored as Integer is -1 or 0, and Not turns these into 0 or -1, so the two
         ' lane groups always swap visibility. It toggles whatever strada holds.
-        GameModule._counterJ = ScreenForm.va(5).Visible
-        For GameModule._counterI = 1 To 4 : ScreenForm.va(GameModule._counterI).Visible = GameModule._counterJ : Next
-        For GameModule._counterI = 5 To 8 : ScreenForm.va(GameModule._counterI).Visible = Not GameModule._counterJ : Next
+        GameModule._counterJ = ScreenForm.RideButtons(5).Visible
+        For GameModule._counterI = 1 To 4 : ScreenForm.RideButtons(GameModule._counterI).Visible = GameModule._counterJ : Next
+        For GameModule._counterI = 5 To 8 : ScreenForm.RideButtons(GameModule._counterI).Visible = Not GameModule._counterJ : Next
         If GameModule._counterJ Then
             ScreenForm.testa(21).Left = 99 * GameModule._scaleX
         Else

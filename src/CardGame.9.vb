@@ -173,10 +173,10 @@ Partial Module CardGame
         End If
         ScreenForm.testa(io).Left = sbaX : ScreenForm.testa(io).Top = sbaY
 
-        If GetWord(ScreenForm.va2(1).Text, 1) = "Up" And Rnd() > 0.9 Then
-            ScreenForm.va2(1).Text = "North" : ScreenForm.va2(3).Text = "East" : ScreenForm.va2(5).Text = "South" : ScreenForm.va2(7).Text = "West"
+        If GetWord(ScreenForm.DirectionButtons(1).Text, 1) = "Up" And Rnd() > 0.9 Then
+            ScreenForm.DirectionButtons(1).Text = "North" : ScreenForm.DirectionButtons(3).Text = "East" : ScreenForm.DirectionButtons(5).Text = "South" : ScreenForm.DirectionButtons(7).Text = "West"
         ElseIf Rnd() > 0.9 Then
-            ScreenForm.va2(1).Text = "Up" : ScreenForm.va2(3).Text = "-->>>" : ScreenForm.va2(5).Text = "Down" : ScreenForm.va2(7).Text = "<<<--"
+            ScreenForm.DirectionButtons(1).Text = "Up" : ScreenForm.DirectionButtons(3).Text = "-->>>" : ScreenForm.DirectionButtons(5).Text = "Down" : ScreenForm.DirectionButtons(7).Text = "<<<--"
         End If
 
         ' Recurses once per move, so the walk ends only when row 1 of the current position is 0.
@@ -193,7 +193,7 @@ Partial Module CardGame
         End If
         dire0()
 
-        ScreenForm.va2(1).Visible = True : ScreenForm.va2(3).Visible = True : ScreenForm.va2(5).Visible = True : ScreenForm.va2(7).Visible = True
+        ScreenForm.DirectionButtons(1).Visible = True : ScreenForm.DirectionButtons(3).Visible = True : ScreenForm.DirectionButtons(5).Visible = True : ScreenForm.DirectionButtons(7).Visible = True
         ScreenForm.schermo(0).Visible = False
         blocGRAN()
         Dim larghtot As Integer
@@ -241,7 +241,7 @@ Partial Module CardGame
         Next
         pianta1(1, 0, 0, 0) : ShowMessage(fr) : dire0()
         ScreenForm.testa(0).Top = 33333 : ScreenForm.testa(1).Top = 33333 : ScreenForm.Hide()
-        ScreenForm.va2(1).Visible = False : ScreenForm.va2(3).Visible = False : ScreenForm.va2(5).Visible = False : ScreenForm.va2(7).Visible = False : ScreenForm.schermo(0).Visible = True : MainForm.Show() : For _counterI = 0 To 12 : ScreenForm.testa(_counterI).Visible = False : Next
+        ScreenForm.DirectionButtons(1).Visible = False : ScreenForm.DirectionButtons(3).Visible = False : ScreenForm.DirectionButtons(5).Visible = False : ScreenForm.DirectionButtons(7).Visible = False : ScreenForm.schermo(0).Visible = True : MainForm.Show() : For _counterI = 0 To 12 : ScreenForm.testa(_counterI).Visible = False : Next
     End Sub
 
 End Module

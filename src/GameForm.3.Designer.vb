@@ -1,4 +1,4 @@
-Partial Friend Class GameForm
+Partial Friend Class MainForm
     Inherits System.Windows.Forms.Form
 
     Public WithEvents _quadri_34 As System.Windows.Forms.PictureBox

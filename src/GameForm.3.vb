@@ -1,9 +1,9 @@
-Partial Class GameForm
+Partial Class MainForm
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart3()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(GameForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
         Me._cuore_20.Location = New System.Drawing.Point(-666, 560)
         Me._cuore_20.Name = "_cuore_20"
         Me._cuore_20.Size = New System.Drawing.Size(1, 1)

@@ -1,4 +1,4 @@
-Partial Class GameForm
+Partial Class MainForm
     Inherits System.Windows.Forms.Form
 
     Public WithEvents _fiumi_28 As System.Windows.Forms.PictureBox

@@ -1,4 +1,4 @@
-Partial Class GameForm
+Partial Class MainForm
     Inherits System.Windows.Forms.Form
 
 #Region "Codice generato da Progettazione Windows Form "

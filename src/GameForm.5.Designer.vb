@@ -1,9 +1,9 @@
-Partial Class GameForm
+Partial Class MainForm
     Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(GameForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.bass1 = New System.Windows.Forms.Button
         Me._sole_6 = New System.Windows.Forms.PictureBox

@@ -1,4 +1,4 @@
-Partial Friend Class GameForm
+Partial Friend Class MainForm
 	Inherits System.Windows.Forms.Form
 	Private Sub Contrls_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles CONTRLS.Click
 		lettera = 1000

@@ -1,9 +1,9 @@
-Partial Friend Class GameForm
+Partial Friend Class MainForm
     Inherits System.Windows.Forms.Form
 #Region "Codice generato da Progettazione Windows Form "
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart4()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(GameForm))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
         Me._cuore_2.Location = New System.Drawing.Point(45, 503)
         Me._cuore_2.Name = "_cuore_2"
         Me._cuore_2.Size = New System.Drawing.Size(17, 17)

@@ -1,5 +1,5 @@
 <Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Friend Class GameForm
+Partial Friend Class MainForm
     Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
     'Required by the Windows Form Designer

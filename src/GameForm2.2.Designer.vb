@@ -1,4 +1,4 @@
-Partial Class GameForm2
+Partial Class bf
     Inherits System.Windows.Forms.Form
 
     'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.

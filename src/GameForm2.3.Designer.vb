@@ -1,4 +1,4 @@
-Partial Class GameForm2
+Partial Class bf
 	Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
 	Public WithEvents _piedi_21 As System.Windows.Forms.Label

@@ -1,4 +1,4 @@
-Partial Friend Class GameForm2
+Partial Friend Class bf
     Inherits System.Windows.Forms.Form
 
     Public WithEvents _alberi_11 As System.Windows.Forms.PictureBox

@@ -1,10 +1,10 @@
-Partial Friend Class GameForm2
+Partial Friend Class bf
     Inherits System.Windows.Forms.Form
 
 #Region "Windows Form Designer generated code "
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(GameForm2))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(bf))
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(components)
         Me._botto_1000 = New System.Windows.Forms.Button()
         Me._botto_1001 = New System.Windows.Forms.Button()

@@ -1,4 +1,4 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Friend Class GameForm2
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Friend Class bf
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerNonUserCode()> Public Sub New()

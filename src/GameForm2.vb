@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 Imports Microsoft.VisualBasic.Compatibility
-Partial Friend Class GameForm2
+Partial Friend Class bf
     Inherits System.Windows.Forms.Form
 
     Private Sub botto_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles botto.Click

@@ -1,5 +1,5 @@
 Module GameModule
-    Public _entryText As String = My.Forms.MainForm.entr.Text
+    Public _entryText As String = My.Forms.MainForm.EntryBox.Text
     Public Const pCOMINC As Integer = 278
     Public Const MenuRunning As Integer = 999
     Public Const MaxLines As Integer = 9999
@@ -27,12 +27,12 @@ Module GameModule
         fp = New Font("Times New Roman", 56 * _scaleY)
         For _counterI = 0 To 4 : My.Forms.MainForm.Quit(_counterI).Left *= _scaleX : My.Forms.MainForm.Quit(_counterI).Top *= _scaleY : My.Forms.MainForm.Quit(_counterI).Width *= _scaleX : My.Forms.MainForm.Quit(_counterI).Height *= _scaleY : My.Forms.MainForm.Quit(_counterI).Font = fo : Next
         My.Forms.MainForm.Width = FormSize : My.Forms.MainForm.Height = FormSize
-        For _counterI = 0 To StoryScenes.GetValueText(17) : My.Forms.MainForm.bn(_counterI).Left *= _scaleX : My.Forms.MainForm.bn(_counterI).Top *= _scaleY : My.Forms.MainForm.bn(_counterI).Width *= _scaleX : My.Forms.MainForm.bn(_counterI).Height *= _scaleX : My.Forms.MainForm.bn(_counterI).Font = fp : Next
-        For _counterI = 0 To StoryScenes.GetValueText(18) : My.Forms.MainForm.fn(_counterI).Left *= _scaleX : My.Forms.MainForm.fn(_counterI).Top *= _scaleY : My.Forms.MainForm.fn(_counterI).Width *= _scaleX : My.Forms.MainForm.fn(_counterI).Height *= _scaleY : My.Forms.MainForm.fn(_counterI).Font = fo : Next
+        For _counterI = 0 To StoryScenes.GetValueText(17) : My.Forms.MainForm.ActionButtons(_counterI).Left *= _scaleX : My.Forms.MainForm.ActionButtons(_counterI).Top *= _scaleY : My.Forms.MainForm.ActionButtons(_counterI).Width *= _scaleX : My.Forms.MainForm.ActionButtons(_counterI).Height *= _scaleX : My.Forms.MainForm.ActionButtons(_counterI).Font = fp : Next
+        For _counterI = 0 To StoryScenes.GetValueText(18) : My.Forms.MainForm.StatusLabels(_counterI).Left *= _scaleX : My.Forms.MainForm.StatusLabels(_counterI).Top *= _scaleY : My.Forms.MainForm.StatusLabels(_counterI).Width *= _scaleX : My.Forms.MainForm.StatusLabels(_counterI).Height *= _scaleY : My.Forms.MainForm.StatusLabels(_counterI).Font = fo : Next
         For _counterI = 0 To 3
             My.Forms.MainForm.giallo(_counterI).Left *= _scaleX : My.Forms.MainForm.giallo(_counterI).Top *= _scaleY : My.Forms.MainForm.giallo(_counterI).Width *= _scaleX : My.Forms.MainForm.giallo(_counterI).Height *= _scaleY
         Next
-        My.Forms.MainForm.rifres.Left *= _scaleX : My.Forms.MainForm.rifres.Top *= _scaleY : My.Forms.MainForm.rifres.Width *= _scaleX : My.Forms.MainForm.rifres.Height *= _scaleY : My.Forms.MainForm.entr.Width *= _scaleX : My.Forms.MainForm.entr.Height *= _scaleY
+        My.Forms.MainForm.rifres.Left *= _scaleX : My.Forms.MainForm.rifres.Top *= _scaleY : My.Forms.MainForm.rifres.Width *= _scaleX : My.Forms.MainForm.rifres.Height *= _scaleY : My.Forms.MainForm.EntryBox.Width *= _scaleX : My.Forms.MainForm.EntryBox.Height *= _scaleY
     End Sub
     Sub ShowNotice3333()
         ShowMessage(3333) : End Sub
@@ -97,7 +97,7 @@ Module GameModule
             Select Case GetWord(StoryScenes.GetEventText(0), 1)
                 Case "Learn", "Drive"
                 Case Else
-                    For _counterI = 0 To StoryScenes.GetValueText(17) : My.Forms.MainForm.bn(_counterI).Visible = False : Next
+                    For _counterI = 0 To StoryScenes.GetValueText(17) : My.Forms.MainForm.ActionButtons(_counterI).Visible = False : Next
             End Select
             ' Example with le = 10 and _scaleX = 1: width 316.27, then left 192.57 - 68.8 =
             ' 123.77.

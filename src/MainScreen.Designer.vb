@@ -1,4 +1,4 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Class MainScreen
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Class ScreenForm
     Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
     'Form overrides dispose to clean up the component list.
@@ -129,7 +129,7 @@
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainScreen))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ScreenForm))
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
         Me.prova = New System.Windows.Forms.Button
         Me.DirectionButton5 = New System.Windows.Forms.Button

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 Imports Microsoft.VisualBasic.Compatibility
-Partial Class MainScreen
+Partial Class ScreenForm
 
     <System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
         MyBase.New()
