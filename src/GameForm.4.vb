@@ -8,7 +8,7 @@ Partial Class MainForm
     'Non modificarla con l'editor del codice.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart5()
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(803, 633)
         Me.ControlBox = False

@@ -4,11 +4,11 @@ Partial Friend Class MainForm
 		lettera = 1000
 	End Sub
 	''' <summary>
-	''' Load runs once, before the form is shown, so the game is started before any click can reach
-	''' the handlers below.
+	''' Load runs once, before the form is shown; the game starts from the message loop just after
+	''' it, once the window is mapped, before any click can reach the handlers below.
 	''' </summary>
 	Private Sub a_Load(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles MyBase.Load
-		OPENSTACK()
+		BeginInvoke(New MethodInvoker(AddressOf OPENSTACK))
 	End Sub
 	Private Sub PROVA_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles PROVA.Click
 		prova2()

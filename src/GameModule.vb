@@ -26,7 +26,8 @@ Module GameModule
         fo = New Font("Times New Roman", 12 * _scaleY)
         fp = New Font("Times New Roman", 56 * _scaleY)
         For _counterI = 0 To 4 : My.Forms.MainForm.Quit(_counterI).Left *= _scaleX : My.Forms.MainForm.Quit(_counterI).Top *= _scaleY : My.Forms.MainForm.Quit(_counterI).Width *= _scaleX : My.Forms.MainForm.Quit(_counterI).Height *= _scaleY : My.Forms.MainForm.Quit(_counterI).Font = fo : Next
-        My.Forms.MainForm.Width = FormSize : My.Forms.MainForm.Height = FormSize
+        ' Windows clamps a form to the largest window size; the clamp is written out for hosts that don't.
+        My.Forms.MainForm.Width = Math.Min(FormSize, SystemInformation.MaxWindowTrackSize.Width) : My.Forms.MainForm.Height = Math.Min(FormSize, SystemInformation.MaxWindowTrackSize.Height)
         For _counterI = 0 To StoryScenes.GetValueText(17) : My.Forms.MainForm.ActionButtons(_counterI).Left *= _scaleX : My.Forms.MainForm.ActionButtons(_counterI).Top *= _scaleY : My.Forms.MainForm.ActionButtons(_counterI).Width *= _scaleX : My.Forms.MainForm.ActionButtons(_counterI).Height *= _scaleX : My.Forms.MainForm.ActionButtons(_counterI).Font = fp : Next
         For _counterI = 0 To StoryScenes.GetValueText(18) : My.Forms.MainForm.StatusLabels(_counterI).Left *= _scaleX : My.Forms.MainForm.StatusLabels(_counterI).Top *= _scaleY : My.Forms.MainForm.StatusLabels(_counterI).Width *= _scaleX : My.Forms.MainForm.StatusLabels(_counterI).Height *= _scaleY : My.Forms.MainForm.StatusLabels(_counterI).Font = fo : Next
         For _counterI = 0 To 3
@@ -172,11 +173,11 @@ Module GameModule
         S0 = "quadri"
         ' Str on the counter adds a leading space, which Right drops; picture 3 loads
         ' "QUADRI3.BMP".
-        For _counterI = 1 To Qi : ss = Str(_counterI) : My.Forms.MainForm.quadri(_counterI).Image = Image.FromFile(n5n & "\QUADRI" & Right(Str(ss), Len(ss) - 1) & ".BMP")
+        For _counterI = 1 To Qi : ss = Str(_counterI) : My.Forms.MainForm.quadri(_counterI).Image = Image.FromFile(Replace(n5n & "\QUADRI" & Right(Str(ss), Len(ss) - 1) & ".BMP", "\", IO.Path.DirectorySeparatorChar))
             _quadriSizes(_counterI, 0) = My.Forms.MainForm.quadri(_counterI).Width : _quadriSizes(_counterI, 1) = My.Forms.MainForm.quadri(_counterI).Height
         Next
         S0 = "scherm"
-        For _counterI = 1 To Si : ss = Str(_counterI) : My.Forms.ScreenForm.schermo(_counterI).Image = Image.FromFile(n5n & "\SCHERM" & Right(Str(ss), Len(ss) - 1) & ".BMP")
+        For _counterI = 1 To Si : ss = Str(_counterI) : My.Forms.ScreenForm.schermo(_counterI).Image = Image.FromFile(Replace(n5n & "\SCHERM" & Right(Str(ss), Len(ss) - 1) & ".BMP", "\", IO.Path.DirectorySeparatorChar))
             _schermSizes(_counterI, 0) = My.Forms.ScreenForm.schermo(_counterI).Width : _schermSizes(_counterI, 1) = My.Forms.ScreenForm.schermo(_counterI).Height
         Next
         Exit Sub
