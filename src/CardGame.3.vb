@@ -470,7 +470,10 @@ Partial Module CardGame
 
     End Sub
     Public Sub SCHIOCCbass1()
+        ' The list runs its own wait; the menu waiting underneath goes on waiting.
+        Dim waiting As Integer = lettera
         mostraPUNTI2()
+        lettera = waiting
     End Sub
     Public Sub SCHIOCCquad0(i As Int32)
         If My.Forms.MainForm.StatusLabels(5).Visible Then

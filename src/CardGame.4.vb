@@ -1,6 +1,6 @@
 Partial Module CardGame
     Public Sub risultato(stringg As String, stringtemp As String)
-        Dim moltiplicatore As Single, stringa As String, positivo As Integer
+        Dim moltiplicatore As Single, stringa As String, positivo As Integer, posto As Integer
         stringa = stringtemp
         positivo = "1"
         ' A leading "0" marks a score that must not raise the heart. The "0" is removed before the
@@ -35,6 +35,7 @@ Partial Module CardGame
                 _counterI = _counterI + 1
                 If punti(_counterI) = stringa Then _counterJ = 999
             Loop
+            posto = _counterI
             moltiplicatore = 0.9
             If _counterJ <> 999 Then
                 moltiplicatore = 1.25
@@ -47,11 +48,11 @@ Partial Module CardGame
                 _counterJ = 999
                 ' Shifts each entry one slot up, from index 999 down to the insert point, so punti
                 ' must reach at least index 999. Whatever is in slot 999 is dropped.
-                Do While _counterJ <> _counterI
+                Do While _counterJ <> posto
                     punti(_counterJ) = punti(_counterJ - 1)
                     _counterJ = _counterJ - 1
                 Loop
-                punti(_counterI) = stringa
+                punti(posto) = stringa
             End If
             ' Adds strength times the multiplier to the total stored in punti(4). For example,
             ' with strength 140 a new score adds 175 (140 × 1.25) and a repeated one adds 126 (140

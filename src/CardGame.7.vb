@@ -97,7 +97,7 @@ Partial Module CardGame
                 ' skips the save.
                 Do Until Len(cname) > 2
                     cname = caricaN()
-                    If Len(cname) < 3 Then ShowMessage("-1 Too short.")
+                    If Len(cname) < 3 Then ShowMessage("Too short.")
                     _counterI = 1
                     Do Until scores(_counterI) = ""
                         If cname = scores(_counterI) Then ShowMessage("Not a new name.  NOT SAVED") : chiude() : GoTo F888
@@ -117,7 +117,7 @@ Partial Module CardGame
                     _savedLines(_counterJ) = punti(_counterK)
                     _counterK = _counterK + 1
                 Next
-                PlayerTurn = k + 1
+                PlayerTurn = k
                 My.Forms.MainForm.StatusLabels(7).Text = cname : My.Forms.MainForm.StatusLabels(7).Visible = True
             End If
             salva("SCRIVE")
@@ -156,8 +156,8 @@ Partial Module CardGame
             If Val(punti(4)) = 0 Then punti(4) = "12" ' to avoid division by zero
             punti(4) = Left(punti(4), 6)
             PlayerTurn = lettera
-            If GetWord(My.Forms.MainForm.ActionButtons(PlayerTurn).Text, 1) = "BlankGame" Then
-                ' Leaving PlayerTurn at 0 makes a later save ask for a new name rather than write
+            If GetWord(title, 1) = "BlankGame" Then
+                ' Setting PlayerTurn back to 0 makes a later save ask for a new name rather than write
                 ' over BlankGame.
                 PlayerTurn = 0 ' we read it, but we are NEVER going to SAVE here
             End If

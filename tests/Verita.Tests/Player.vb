@@ -9,6 +9,8 @@ Imports System.Threading
 Friend Module Player
     Public Const Timeout As Integer = 60000
     Public Errors As New List(Of Exception)
+    ''' <summary>What the main window showed when OPENSTACK first waited for a click: visible, question, choices.</summary>
+    Public FirstScreen As Tuple(Of Boolean, String, String())
     Private _game As MainForm
 
     ''' <summary>The running game's main window, started on first use from the shipped data file.</summary>
@@ -28,12 +30,18 @@ Friend Module Player
         Loop
         _game = Application.OpenForms.OfType(Of MainForm).First()
         WaitFor(Function() GameModule.lettera = GameModule.MenuRunning)
+        ' The game's windows live until the process ends; finalized at exit, they fail in libgdiplus.
+        OnUi(Function() {Verita.My.MyProject.Forms.MainForm, Verita.My.MyProject.Forms.ScreenForm, Verita.My.MyProject.Forms.bf}.All(Function(f)
+                                                                                                                                GC.SuppressFinalize(f)
+                                                                                                                                Return True
+                                                                                                                            End Function))
+        FirstScreen = OnUi(Function() Tuple.Create(_game.Visible, _game.StatusLabels(0).Text, Enumerable.Range(0, 41).Where(Function(i) _game.ActionButtons(i).Visible).Select(Function(i) _game.ActionButtons(i).Text).ToArray()))
         Return _game
     End Function
 
     ''' <summary>Runs f on the game's thread, between its DoEvents, and returns what it gives.</summary>
     Function OnUi(Of T)(ByVal f As Func(Of T)) As T
-        Dim ar = _game.BeginInvoke(f)
+        Dim ar = Game().BeginInvoke(f)
         If Not ar.AsyncWaitHandle.WaitOne(Timeout) Then Throw New TimeoutException("the game does not answer")
         Return CType(_game.EndInvoke(ar), T)
     End Function
@@ -47,9 +55,10 @@ Friend Module Player
         Loop
     End Sub
 
-    ''' <summary>Clicks a button as the mouse would, without waiting for what the click starts.</summary>
-    Sub Click(ByVal button As Func(Of Button))
-        _game.BeginInvoke(New MethodInvoker(Sub() button().PerformClick()))
+    ''' <summary>Clicks a control as the mouse would, without waiting for what the click starts.</summary>
+    Sub Click(ByVal control As Func(Of Control))
+        Dim onClick = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Game().BeginInvoke(New MethodInvoker(Sub() onClick.Invoke(control(), {EventArgs.Empty})))
     End Sub
 
     ''' <summary>Waits for the game's menu (menu2) to wait for a click.</summary>
@@ -76,7 +85,41 @@ Friend Module Player
                             If input IsNot Nothing Then entry.Text = input
                         Next
                         box.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = button).PerformClick()
+                        ' Mono leaves the closed box undisposed; finalized at exit, it fails in libgdiplus.
+                        GC.SuppressFinalize(box)
                         Return text
                     End Function)
     End Function
+End Module
+
+Friend Module Choices
+    ''' <summary>Waits for the menu, then clicks the visible choice whose caption holds text.</summary>
+    Sub Choose(ByVal text As String)
+        Dim form = Player.Game()
+        Player.WaitForMenu()
+        Dim index = Player.OnUi(Function() Enumerable.Range(0, 41).First(Function(i) form.ActionButtons(i).Visible AndAlso form.ActionButtons(i).Text.Contains(text)))
+        Player.Click(Function() form.ActionButtons(index))
+    End Sub
+
+    ''' <summary>Waits for the menu and gives its question.</summary>
+    Function Question() As String
+        Player.WaitForMenu()
+        Return Player.OnUi(Function() Player.Game().StatusLabels(0).Text)
+    End Function
+
+    ''' <summary>Plays the first level from its start to the "Who was there?" quiz, answering right.</summary>
+    Sub PlayToWhoWasThere()
+        If Question().Contains("Will you do") Then Choose("Yes")
+        If Question().Contains("Jesus born in") Then Choose("Bethlehem")
+        If Question().Contains("His mother") Then Choose("Mary")
+        If Question().Contains("Jesus was born in") Then Choose("a stable")
+        Assert.Equal("Who was there?", Question())
+    End Sub
+
+    ''' <summary>Answers the "Who was there?" quiz with who, and goes on past its reply.</summary>
+    Sub AnswerWhoWasThere(ByVal who As String)
+        Choose(who)
+        Choose("...OK")
+        Assert.Equal("Who was there?", Question())
+    End Sub
 End Module

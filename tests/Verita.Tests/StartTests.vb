@@ -3,11 +3,10 @@ Public Class StartTests
     <Fact>
     Public Sub StartShowsTheMainWindowAndItsFirstStoryMenu()
         Dim form = Player.Game()
-        Player.WaitForMenu()
-        Assert.True(Player.OnUi(Function() form.Visible))
+        Assert.True(Player.FirstScreen.Item1)
+        Assert.Equal("Will you do a helping or prayer thing in your own time?", Player.FirstScreen.Item2)
+        Assert.Contains("Yes      <<CLICK  HERE", Player.FirstScreen.Item3)
         Assert.Equal(GetEventText(0), Player.OnUi(Function() form.StatusLabels(5).Text))
-        Assert.NotEqual("", Player.OnUi(Function() form.StatusLabels(0).Text))
-        Assert.True(Player.OnUi(Function() form.ActionButtons(0).Visible))
         Assert.Empty(Player.Errors)
     End Sub
 End Class

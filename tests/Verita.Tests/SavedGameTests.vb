@@ -1,0 +1,114 @@
+''' <summary>
+''' Saved games and the score list, played in one running game in the order of their names: each
+''' test goes on from where the one before left the game.
+''' </summary>
+<Collection("game"), TestCaseOrderer("Verita.Tests.ByName", "Verita.Tests")>
+Public Class SavedGameTests
+    Private Shared Function Scores() As List(Of String)
+        Return CardGame.punti.Skip(3).TakeWhile(Function(s) s <> "").ToList()
+    End Function
+
+    Private Shared Function SavedRecord(ByVal name As String) As List(Of String)
+        Return IO.File.ReadAllLines(IO.Path.Combine("data9", "jesuDATAame.LNO")).SkipWhile(Function(l) l <> "%" & name).Skip(1).TakeWhile(Function(l) l <> "" AndAlso Not l.StartsWith("%")).ToList()
+    End Function
+
+    Private Shared Sub Controls(ByVal choice As String)
+        Player.WaitForMenu()
+        Player.Click(Function() Player.Game().CONTRLS)
+        Choose(choice)
+    End Sub
+
+    <Fact>
+    Public Sub A_SaveUnderANewNameWritesEveryScore()
+        PlayToWhoWasThere()
+        For Each who In {"shepherds", "Mary", "Joseph"}
+            AnswerWhoWasThere(who)
+        Next
+        Controls("SAVE")
+        Assert.Equal("Type your name...", Player.Answer("OK", "ab"))
+        Assert.Equal("Too short.", Player.Answer())
+        Player.Answer("OK", "anna")
+        Assert.Equal("Score saved...", Question())
+        Assert.Equal(5, Scores().Count - 2)
+        Assert.Equal(Scores(), SavedRecord("Anna"))
+        Choose("...OK")
+    End Sub
+
+    <Fact>
+    Public Sub B_SaveAgainReplacesTheOldScore()
+        Choose("wise men")
+        Choose("the east")
+        Question()
+        Assert.Contains("Family born wise men east", Scores())
+        Controls("SAVE")
+        Assert.Equal("Score saved...", Question())
+        Assert.Equal(Scores(), SavedRecord("Anna"))
+        Choose("...OK")
+    End Sub
+
+    <Fact>
+    Public Sub C_LoadGivesTheSavedScoresBack()
+        Dim saved = SavedRecord("Anna")
+        Choose("knew a lot")
+        Player.WaitFor(Function() GameModule.lettera = GameModule.MenuRunning)
+        Assert.NotEqual(saved, Scores())
+        Controls("LOAD")
+        Choose("Anna")
+        Question()
+        Assert.Equal(saved, Scores())
+    End Sub
+
+    <Fact>
+    Public Sub D_LoadBlankGameThenSaveAsksAName()
+        Controls("LOAD")
+        Choose("BlankGame")
+        PlayToWhoWasThere()
+        For Each who In {"shepherds", "Mary", "Joseph"}
+            AnswerWhoWasThere(who)
+        Next
+        Controls("SAVE")
+        Assert.Equal("Type your name...", Player.Answer("OK", "bea"))
+        Assert.Equal("Score saved...", Question())
+        Assert.Equal(Scores(), SavedRecord("Bea"))
+        Assert.Equal({"0 Family"}, SavedRecord("BlankGame"))
+        Choose("...OK")
+    End Sub
+
+    <Fact>
+    Public Sub E_ListAllLeavesTheMenuWaiting()
+        Dim form = Player.Game()
+        Dim question = Choices.Question()
+        Dim total = CardGame.punti(4)
+        Player.Click(Function() form.bass1)
+        Player.WaitFor(Function() form.column1.Visible AndAlso GameModule.lettera = GameModule.MenuRunning)
+        Player.Click(Function() form.GoButtons2(2))
+        Player.WaitFor(Function() Not form.column1.Visible)
+        Threading.Thread.Sleep(1000)
+        Assert.Equal(question, Choices.Question())
+        Assert.Equal(total, CardGame.punti(4))
+    End Sub
+
+    <Fact>
+    Public Sub F_EasyReadingKeepsEveryNewScoreInTheList()
+        Controls("Easy or harder reading")
+        Choose("Easy")
+        Player.WaitForMenu()
+        Assert.Equal("Reading:- easy", Player.OnUi(Function() Player.Game().wisdom.Text))
+        For i = 1 To 10
+            Dim score = "easy score " & i
+            Player.OnUi(Function()
+                            CardGame.risultato("", score)
+                            Return True
+                        End Function)
+            Assert.Contains(CardGame.punt3() & " " & score, Scores())
+        Next
+    End Sub
+End Class
+
+Public Class ByName
+    Implements Xunit.Sdk.ITestCaseOrderer
+
+    Public Function OrderTestCases(Of T As Xunit.Abstractions.ITestCase)(ByVal testCases As IEnumerable(Of T)) As IEnumerable(Of T) Implements Xunit.Sdk.ITestCaseOrderer.OrderTestCases
+        Return testCases.OrderBy(Function(c) c.TestMethod.Method.Name)
+    End Function
+End Class
