@@ -57,6 +57,7 @@ Friend Module Player
 
     ''' <summary>Clicks a control as the mouse would, without waiting for what the click starts.</summary>
     Sub Click(ByVal control As Func(Of Control))
+        If Not OnUi(Function() control().Visible) Then Throw New InvalidOperationException("a player can't click a hidden control")
         Dim onClick = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Game().BeginInvoke(New MethodInvoker(Sub() onClick.Invoke(control(), {EventArgs.Empty})))
     End Sub

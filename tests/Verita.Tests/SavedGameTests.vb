@@ -12,6 +12,13 @@ Public Class SavedGameTests
         Return IO.File.ReadAllLines(IO.Path.Combine("data9", "jesuDATAame.LNO")).SkipWhile(Function(l) l <> "%" & name).Skip(1).TakeWhile(Function(l) l <> "" AndAlso Not l.StartsWith("%")).ToList()
     End Function
 
+    Private Shared Sub PlayTheFirstFiveScores()
+        PlayToWhoWasThere()
+        For Each who In {"shepherds", "Mary", "Joseph"}
+            AnswerWhoWasThere(who)
+        Next
+    End Sub
+
     Private Shared Sub Controls(ByVal choice As String)
         Player.WaitForMenu()
         Player.Click(Function() Player.Game().CONTRLS)
@@ -20,10 +27,7 @@ Public Class SavedGameTests
 
     <Fact>
     Public Sub A_SaveUnderANewNameWritesEveryScore()
-        PlayToWhoWasThere()
-        For Each who In {"shepherds", "Mary", "Joseph"}
-            AnswerWhoWasThere(who)
-        Next
+        PlayTheFirstFiveScores()
         Controls("SAVE")
         Assert.Equal("Type your name...", Player.Answer("OK", "ab"))
         Assert.Equal("Too short.", Player.Answer())
@@ -62,10 +66,7 @@ Public Class SavedGameTests
     Public Sub D_LoadBlankGameThenSaveAsksAName()
         Controls("LOAD")
         Choose("BlankGame")
-        PlayToWhoWasThere()
-        For Each who In {"shepherds", "Mary", "Joseph"}
-            AnswerWhoWasThere(who)
-        Next
+        PlayTheFirstFiveScores()
         Controls("SAVE")
         Assert.Equal("Type your name...", Player.Answer("OK", "bea"))
         Assert.Equal("Score saved...", Question())
