@@ -31,10 +31,9 @@ Friend Module Player
         _game = Application.OpenForms.OfType(Of MainForm).First()
         WaitFor(Function() GameModule.lettera = GameModule.MenuRunning)
         ' The game's windows live until the process ends; finalized at exit, they fail in libgdiplus.
-        OnUi(Function() {Verita.My.MyProject.Forms.MainForm, Verita.My.MyProject.Forms.ScreenForm, Verita.My.MyProject.Forms.bf}.All(Function(f)
-                                                                                                                                GC.SuppressFinalize(f)
-                                                                                                                                Return True
-                                                                                                                            End Function))
+        For Each window In OnUi(Function() New Form() {Verita.My.MyProject.Forms.MainForm, Verita.My.MyProject.Forms.ScreenForm, Verita.My.MyProject.Forms.bf})
+            GC.SuppressFinalize(window)
+        Next
         FirstScreen = OnUi(Function() Tuple.Create(_game.Visible, _game.StatusLabels(0).Text, Enumerable.Range(0, 41).Where(Function(i) _game.ActionButtons(i).Visible).Select(Function(i) _game.ActionButtons(i).Text).ToArray()))
         Return _game
     End Function
@@ -82,9 +81,7 @@ Friend Module Player
         Return OnUi(Function()
                         Dim field = box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                         Dim text = If(field IsNot Nothing, CStr(field.GetValue(box)), String.Join(" ", box.Controls.OfType(Of Label).Select(Function(l) l.Text)))
-                        For Each entry In box.Controls.OfType(Of TextBox)()
-                            If input IsNot Nothing Then entry.Text = input
-                        Next
+                        If input IsNot Nothing Then box.Controls.OfType(Of TextBox)().First().Text = input
                         box.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = button).PerformClick()
                         ' Mono leaves the closed box undisposed; finalized at exit, it fails in libgdiplus.
                         GC.SuppressFinalize(box)
