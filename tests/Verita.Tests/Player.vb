@@ -105,6 +105,21 @@ Friend Module Choices
         Return Player.OnUi(Function() Player.Game().StatusLabels(0).Text)
     End Function
 
+    ''' <summary>Waits for the menu, clicks Controls and chooses choice in its menu.</summary>
+    Sub Controls(ByVal choice As String)
+        Player.WaitForMenu()
+        Player.Click(Function() Player.Game().CONTRLS)
+        Choose(choice)
+    End Sub
+
+    ''' <summary>Starts the game over from the first level: Controls, LOAD, BlankGame. Each test
+    ''' class starts with it, wherever the one before left the game.</summary>
+    Sub NewGame()
+        If Question().Contains("Will you do") Then Choose("Yes")
+        Controls("LOAD")
+        Choose("BlankGame")
+    End Sub
+
     ''' <summary>Plays the first level from its start to the "Who was there?" quiz, answering right.</summary>
     Sub PlayToWhoWasThere()
         If Question().Contains("Will you do") Then Choose("Yes")

@@ -19,14 +19,9 @@ Public Class SavedGameTests
         Next
     End Sub
 
-    Private Shared Sub Controls(ByVal choice As String)
-        Player.WaitForMenu()
-        Player.Click(Function() Player.Game().CONTRLS)
-        Choose(choice)
-    End Sub
-
     <Fact>
     Public Sub A_SaveUnderANewNameWritesEveryScore()
+        NewGame()
         PlayTheFirstFiveScores()
         Controls("SAVE")
         Assert.Equal("Type your name...", Player.Answer("OK", "ab"))
