@@ -14,6 +14,8 @@ Partial Friend Class MainForm
 		prova2()
 	End Sub
 	Private Sub wisdom_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles wisdom.Click
+		' The menu below waits inside this click; the label lets go of the mouse so the clicks reach the buttons.
+		wisdom.Capture = False
 		SCHIOCCwisd()
 	End Sub
 	Private Sub rifres_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles rifres.Click
