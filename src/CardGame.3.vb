@@ -493,7 +493,8 @@ Partial Module CardGame
         ShowFormattedMessage("This lizard is saying you made it to a new level.")
     End Sub
     Public Sub SCHIOCCwisd()
-        facile()
+        ' The menu waiting underneath takes 1000 and redraws itself, rather than this menu's pick.
+        facile() : lettera = 1000
     End Sub
     Public Sub SCHIOCCcuor(i As Int32)
         If i < 4 Then
