@@ -94,24 +94,22 @@ Module GameModule
         ' the length.
         le = Len(s) : S0 = Val(GetWord(s, 1)) : If S0 <> 0 Then s = RemoveFirstWord(s)
         If S0 = 1 Then My.Forms.MainForm.Quit(3).BackColor = My.Forms.MainForm.giallo(0).BackColor
-        If le < 38 Then
-            Select Case GetWord(StoryScenes.GetEventText(0), 1)
-                Case "Learn", "Drive"
-                Case Else
-                    For _counterI = 0 To StoryScenes.GetValueText(17) : My.Forms.MainForm.ActionButtons(_counterI).Visible = False : Next
-            End Select
-            ' Example with le = 10 and _scaleX = 1: width 316.27, then left 192.57 - 68.8 =
-            ' 123.77.
-            s = " " & s : l = 27.5 * _scaleX * le + 41.27 * _scaleX : For _counterJ = 3 To 4 : My.Forms.MainForm.Quit(_counterJ).Width = l : Next
-            My.Forms.MainForm.Quit(3).Text = s : l = 192.57 * _scaleX - 6.88 * _scaleX * le : If l < 0 Then l = 0
-            For _counterJ = 3 To 4 : My.Forms.MainForm.Quit(_counterJ).Left = l : Next
-            livello = Val(_savedLines(3)) : l = 1 : If livello > 0 And livello < 31 Then _counterI = livello
-            l += le / 3
-            If Not CheckChallenge() Then l *= 1.7
-            ' ShowMessage is modal, so the text stays on the buttons until the box is closed;
-            ' moving them to -FormSize then hides them.
-            rifres2() : ShowMessage(s) : For _counterJ = 3 To 4 : My.Forms.MainForm.Quit(_counterJ).Left = -FormSize : Next
-        End If
+        Select Case GetWord(StoryScenes.GetEventText(0), 1)
+            Case "Learn", "Drive"
+            Case Else
+                For _counterI = 0 To StoryScenes.GetValueText(17) : My.Forms.MainForm.ActionButtons(_counterI).Visible = False : Next
+        End Select
+        ' Example with le = 10 and _scaleX = 1: width 316.27, then left 192.57 - 68.8 =
+        ' 123.77.
+        s = " " & s : l = 27.5 * _scaleX * le + 41.27 * _scaleX : For _counterJ = 3 To 4 : My.Forms.MainForm.Quit(_counterJ).Width = l : Next
+        My.Forms.MainForm.Quit(3).Text = s : l = 192.57 * _scaleX - 6.88 * _scaleX * le : If l < 0 Then l = 0
+        For _counterJ = 3 To 4 : My.Forms.MainForm.Quit(_counterJ).Left = l : Next
+        livello = Val(_savedLines(3)) : l = 1 : If livello > 0 And livello < 31 Then _counterI = livello
+        l += le / 3
+        If Not CheckChallenge() Then l *= 1.7
+        ' ShowMessage is modal, so the text stays on the buttons until the box is closed;
+        ' moving them to -FormSize then hides them.
+        rifres2() : ShowMessage(s) : For _counterJ = 3 To 4 : My.Forms.MainForm.Quit(_counterJ).Left = -FormSize : Next
         If S0 = 1 Then S0 = -1
         My.Forms.MainForm.Quit(3).BackColor = My.Forms.MainForm.Quit(5).BackColor
     End Sub

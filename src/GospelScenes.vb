@@ -315,7 +315,7 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                risultato("", "preach cure deaf")
+                risultato("", "preach cure blind")
             Case 1
                 risultato("", "preach cure deaf")
             Case 2
@@ -1400,10 +1400,10 @@ Module GospelScenes
                 ' The question is asked at most four times. Each answer for which ShowChoiceMenu
                 ' returns True shows the correction and asks again. A False answer leaves the loop
                 ' early. The key is recorded however the loop ends.
-                For _counterI = 0 To 3
+                For i As Integer = 0 To 3
                     If Not ShowChoiceMenu("Did Santa have red clothes?@Yes   .@No    .") Then Exit For
                     ShowMenuMessage("Never wore red.")
-                Next _counterI
+                Next i
                 risultato("", "Christmas ,no red suit")
                 nicol6()
             Case 3
