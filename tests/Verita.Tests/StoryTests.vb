@@ -171,7 +171,7 @@ Public Class StoryTests
     End Sub
 
     <Fact>
-    Public Sub I_ASideChoiceGoesOnEitherWay()
+    Public Sub I_TheSideChoiceGoesOnToTheHouses()
         Choose("Go on")
         Assert.Equal("Jesus prayed...", Question())
         Choose("at night")
@@ -179,8 +179,7 @@ Public Class StoryTests
         Choose("Go on")
         Assert.Equal("(Does not matter)", Question())
         Choose("Wiggle some pictures")
-        Dim houses = Question()
-        Assert.NotEqual("(Does not matter)", houses)
+        Assert.Equal("Houses were made of...", Question())
         Assert.Equal("1 Life", CardGame.punti(3))
     End Sub
 
@@ -219,11 +218,10 @@ Public Class StoryTests
     Public Sub Z_RunningOutOfHeartEndsTheProgram()
         If InChild Then
             Choose("Yes")
-            Dim text As String
-            Do
+            For i = 1 To 99
                 Choose("Jerusalem")
-                text = Player.Answer()
-            Loop Until text.Contains("OH!")
+                If Player.Answer().Contains("OH!") Then Exit For
+            Next
             Console.WriteLine(Player.Answer())
             Console.WriteLine(Player.Answer())
             Threading.Thread.Sleep(Player.Timeout)
