@@ -245,17 +245,18 @@ Partial Module CardGame
                     ScreenForm.perGIRARE.Text = "            " & StoryScenes.GetEventText(15)
                     If presto <> 0 Then bastanza += 1
                     ScreenForm.perGIRARE.Top = 310.3 * GameModule._scaleY
-                    ScreenForm.perGIRARE.Top = -999
                     menu2()
+                    ScreenForm.perGIRARE.Top = -999
                 End If
             Else
                 ' A blocked lane pushes the player back one step. The hint shows only after 9
-                ' ticks, and the message box appears once, at tick 14.
+                ' ticks, and the message box appears once, at tick 14 or 15: the bounce back and
+                ' forth reaches a blocked square only every other tick.
                 Dim zz As Integer = 9
                 If bastanza > zz Then
                     ScreenForm.perGIRARE.Text = "  G O    A R O U N D    I T."
                     ScreenForm.perGIRARE.Top = 172.4 * GameModule._scaleY
-                    If bastanza = zz + 5 Then GameModule.ShowFormattedMessage("Go around it.")
+                    If bastanza = zz + 5 Or bastanza = zz + 6 Then GameModule.ShowFormattedMessage("Go around it.")
                 End If
                 GOcard(-1)
             End If
