@@ -286,7 +286,7 @@ esci:
     Public Sub bisciaCORRE(ByVal ALTObasso$)
         Dim v!, verso%
         My.Forms.MainForm.StatusLabels(0).Text = Chr(164)
-        Dim h!, alfa!, dePASSSO!, i%, p%
+        Dim h!, alfa!, dePASSSO!, i%, p%, k%
         dePASSSO = 1.24 * _scaleX
         v = dePASSSO * Int(580 * Rnd()) + 103.2
         alfa = dePASSSO * (40 + Int(50 * Rnd()))
@@ -316,7 +316,7 @@ esci:
                 My.Forms.MainForm.biscia(i).Top = h
                 My.Forms.MainForm.biscia(p).Top = h
                 ' Frames i and p alternate four times at the fifth step.
-                For _counterJ = 1 To 4
+                For k = 1 To 4
                     My.Forms.MainForm.biscia(p).Left = -999
                     My.Forms.MainForm.biscia(i).Left = v
                     My.Forms.MainForm.biscia(i).Left = -999
