@@ -150,13 +150,13 @@ Partial Module CardGame
             posizione += 1 : TESqua(Math.Abs(1 - io), posizione + GetValueText(5) - 1)
             If lettera = 1 Or lettera = 5 Then : For _counterI = 1 To 3
                     ScreenForm.testa(0).Left = -33333 : ScreenForm.testa(1).Left = -33333
-                    ScreenForm.testa(io).Top -= 2999.9700000000003 * _scaleY * dir : ScreenForm.testa(Math.Abs(io - 1)).Top = (ScreenForm.testa(io).Top + 9000 * _scaleY * dir)
+                    ScreenForm.testa(io).Top -= ConvertToUnitsB(2999.9700000000003) * _scaleY * dir : ScreenForm.testa(Math.Abs(io - 1)).Top = (ScreenForm.testa(io).Top + ConvertToUnitsB(SsuLimit) * _scaleY * dir)
                     ScreenForm.testa(0).Left = 0 : ScreenForm.testa(1).Left = 0
                 Next
             Else
                 For _counterI = 1 To 3
                     ScreenForm.testa(0).Top = -33333 : ScreenForm.testa(1).Top = -33333
-                    ScreenForm.testa(io).Left -= 3988.96011 * _scaleX * dir : ScreenForm.testa(Math.Abs(io - 1)).Left = (ScreenForm.testa(io).Left + 11967 * _scaleX * dir)
+                    ScreenForm.testa(io).Left -= ConvertToUnitsA(3988.96011) * _scaleX * dir : ScreenForm.testa(Math.Abs(io - 1)).Left = (ScreenForm.testa(io).Left + ConvertToUnitsA(SatLimit) * _scaleX * dir)
                     ScreenForm.testa(0).Top = 0 : ScreenForm.testa(1).Top = 0
                 Next
             End If
@@ -167,9 +167,9 @@ Partial Module CardGame
 
         ElseIf lettera = 1 Or lettera = 5 Then
             ' Drift grows by a sixteenth of a tile per call and stops near a quarter of a tile.
-            If dir * (0 - sbaY) < (9000 * _scaleY / 4) Then : sbaY -= (9000 * _scaleY / 16) * dir : End If
-        ElseIf dir * (0 - sbaX) < (11967 * _scaleX / 4) Then
-            sbaX -= (11967 * _scaleX / 16) * dir
+            If dir * (0 - sbaY) < (ConvertToUnitsB(SsuLimit) * _scaleY / 4) Then : sbaY -= (ConvertToUnitsB(SsuLimit) * _scaleY / 16) * dir : End If
+        ElseIf dir * (0 - sbaX) < (ConvertToUnitsA(SatLimit) * _scaleX / 4) Then
+            sbaX -= (ConvertToUnitsA(SatLimit) * _scaleX / 16) * dir
         End If
         ScreenForm.testa(io).Left = sbaX : ScreenForm.testa(io).Top = sbaY
 

@@ -91,13 +91,15 @@ Module StoryScenes
 
     End Sub
     ''' <summary>
-    ''' Only 15 leads to vapasqua. Every other value, zero and negatives included, shows the
-    ''' message.
+    ''' 15 leads to vapasqua and 16 to VApianta. Every other value, zero and negatives included,
+    ''' shows the message.
     ''' </summary>
     Sub ValidateChoice(ByVal i As Integer)
 
         If i = 15 Then
             vapasqua()
+        ElseIf i = 16 Then
+            VApianta()
         Else
             ShowMessage("Niente scielto...")
         End If
