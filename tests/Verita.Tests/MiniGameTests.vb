@@ -15,24 +15,30 @@ Public Class MiniGameTests
 
     ''' <summary>Answers the open box with OK, or No where it asks (Quit, Try again...).</summary>
     Private Shared Function AnswerBox() As String
+        Player.WaitFor(AddressOf BoxOpen)
         Dim ok = Player.OnUi(Function() Application.OpenForms.Cast(Of Form).Last(Function(f) f.Modal).Controls.OfType(Of Button).Any(Function(b) b.Text.Replace("&", "") = "OK"))
         Return Player.Answer(If(ok, "OK", "No")).Replace(" ", "").ToUpper()
     End Function
 
     ''' <summary>Clicks control as Player.Click does, but from a timer tick: a handler that opens a
     ''' box straight away hangs in libgdiplus when it runs inside the test's invoke.</summary>
+    Private Shared presses As Integer
+
     Private Shared Sub Press(ByVal control As Func(Of Control))
         If Not Player.OnUi(Function() control().Visible) Then Throw New InvalidOperationException("a player can't click a hidden control")
         Dim onClick = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim clicked = False
         Player.OnUi(Function()
                         Dim tick As New Timer With {.Interval = 1}
                         AddHandler tick.Tick, Sub()
                                                   tick.Dispose()
+                                                  clicked = True : presses += 1
                                                   onClick.Invoke(control(), {EventArgs.Empty})
                                               End Sub
                         tick.Start()
                         Return True
                     End Function)
+        Player.WaitFor(Function() clicked)
     End Sub
 
     ''' <summary>Clicks control and answers each box the click opens until the game waits again; gives their texts.</summary>
@@ -49,17 +55,21 @@ Public Class MiniGameTests
     ''' <summary>Sails with the ride button move gives, answering each box, until a box says upTo
     ''' or the boat sinks; checks that "A sail fell off" stays up while the race waits for it.</summary>
     Private Shared Function Sail(ByVal move As Func(Of Integer), ByVal upTo As String) As List(Of String)
-        Dim said As New List(Of String), sailUp As Boolean
+        Dim said As New List(Of String), shownAt = -1, dropped = False
+        Player.WaitFor(Function() Screen().Visible)
         Dim label = Player.OnUi(Function() Screen().perGIRARE)
-        Dim shown As EventHandler = Sub() If label.Top > 0 AndAlso label.Text.Contains(StoryScenes.GetEventText(15)) Then sailUp = True
+        ' The label goes up when a sail falls off, and must not go before a click lets the race on.
+        Dim moved As EventHandler = Sub()
+                                        If Not label.Text.Contains(StoryScenes.GetEventText(15)) Then Return
+                                        If label.Top > 0 Then shownAt = presses Else dropped = dropped OrElse shownAt = presses : shownAt = -1
+                                    End Sub
         Player.OnUi(Function()
-                        AddHandler label.LocationChanged, shown
+                        AddHandler label.LocationChanged, moved
                         Return True
                     End Function)
         Try
             Do Until said.Any(Function(s) s.Contains(upTo) OrElse s.Contains("BOATSINKS"))
                 If Player.OnUi(AddressOf BoxOpen) Then said.Add(AnswerBox()) : Continue Do
-                If sailUp Then Assert.True(Player.OnUi(Function() label.Top > 0), "A sail fell off is gone while the race waits") : sailUp = False
                 Dim ticks = Player.OnUi(Function() CardGame.bastanza)
                 Dim button = Player.OnUi(move)
                 Press(Function() Screen().RideButtons(button))
@@ -67,10 +77,11 @@ Public Class MiniGameTests
             Loop
         Finally
             Player.OnUi(Function()
-                            RemoveHandler label.LocationChanged, shown
+                            RemoveHandler label.LocationChanged, moved
                             Return True
                         End Function)
         End Try
+        Assert.False(dropped, "A sail fell off went before the race went on")
         Return said
     End Function
 
@@ -103,5 +114,88 @@ Public Class MiniGameTests
         ' Steering into the side already taken costs a second each time.
         Assert.Contains(Sail(Function() If(CardGame.strada = 0, 1, 6), "BOATSINKS"), Function(s) s.Contains("THEBOATSINKS."))
         Assert.Equal("Jesus preached because...", Question())
+    End Sub
+
+    <Fact>
+    Public Sub B_TempleWalkFromTheJumpListKeepsScoreAndHeart()
+        Dim question = Choices.Question()
+        JumpTo("2")
+        Dim walk = Player.OnUi(Function() Verita.My.MyProject.Forms.bf)
+        Assert.Contains("USETHEMOUSE", AnswerBox())
+        AnswerBox()
+        Dim kept = Player.OnUi(Function() CardGame.punti(4) & " " & Player.Game().StatusLabels(6).Text)
+        Assert.False(Player.OnUi(Function() Player.Game().PROVA.Visible))
+        Assert.Contains(Act(Function() walk.Quit(1)), Function(s) s.Contains("KEEP"))
+        Assert.Contains(Act(Function() walk.Quit(0)), Function(s) s.Contains("QUITALTOGETHER"))
+        Dim said As New List(Of String)
+        Do Until said.Any(Function(s) s.Contains("YOUWALKINTOTHETEMPLEAT"))
+            ' Left to the temple's column, then down to its row, with the arrows or by the trees.
+            Dim way = Player.OnUi(Function() If(walk.hunter.Left \ CLng(19.6 * GameModule._scaleX) > 5, 1000, If(walk.hunter.Top \ CLng(20 * GameModule._scaleY) < 25, 1003, 1001)))
+            If Player.OnUi(Function() walk.botto(1000).Visible) Then
+                said.AddRange(Act(Function() walk.botto(way)))
+            Else
+                Dim tree = Player.OnUi(Function() Enumerable.Range(2, 75).First(Function(i)
+                                                                                    Dim dx = walk.hunter.Left - walk.alberi(i).Left, dy = walk.alberi(i).Top - walk.hunter.Top
+                                                                                    Return walk.alberi(i).Visible AndAlso If(way = 1000, dx - Math.Abs(dy), dy - Math.Abs(dx)) > 30
+                                                                                End Function))
+                said.AddRange(Act(Function() walk.alberi(tree)))
+            End If
+        Loop
+        Assert.Equal(question, Choices.Question())
+        Assert.Equal(kept, Player.OnUi(Function() CardGame.punti(4) & " " & Player.Game().StatusLabels(6).Text))
+    End Sub
+
+    <Fact>
+    Public Sub C_ResurrectionPeopleScenesPlayToTheirQuestions()
+        Dim question = Choices.Question()
+        JumpTo("15")
+        Dim people = Player.OnUi(AddressOf Screen)
+        Assert.Contains("READWHAT'SSAID", AnswerBox())
+        Assert.Contains(Act(Function() people.AnimLabels(0)), Function(s) s.Contains("BUZZ"))
+        Assert.Contains(Act(Function() people.Quit(1)), Function(s) s.Contains("READWHATISSAID"))
+        Assert.Contains(Act(Function() people.Quit(0)), Function(s) s.Contains("QUITALTOGETHER"))
+        ' The walk to the tomb, the open tomb and the locked room: each person's lines in turn.
+        For Each who In {5, 5, 0, 0, 0, 1, 1, 4, 0, 0, 0, 1, 1, 2, 2, 2, 98, 0, 0, 0, 1, 1, 3, 3, 2, 2, 2}
+            Dim one = who
+            Act(Function() If(one = 98, CType(people.vetro(98), Control), people.persona(one)))
+        Next
+        Choose("Jesus")
+        Choose("Peace be with you")
+        Choose("Do questions")
+        Assert.Equal(question, Choices.Question())
+    End Sub
+
+    <Fact>
+    Public Sub D_JumpListHeadWalkStaysOnScreenAndUnknownNumbersAreRefused()
+        Dim question = Choices.Question()
+        JumpTo("16")
+        Choose("long trips")
+        Dim heads = Player.OnUi(AddressOf Screen)
+        Player.WaitFor(Function() heads.DirectionButtons(1).Visible AndAlso GameModule.lettera = GameModule.MenuRunning)
+        Dim places As New List(Of Drawing.Point)
+        Dim moved As EventHandler = Sub(head, e) places.Add(CType(head, Control).Location)
+        Player.OnUi(Function()
+                        AddHandler heads.testa(0).LocationChanged, moved : AddHandler heads.testa(1).LocationChanged, moved
+                        Return True
+                    End Function)
+        ' One step the walk does not take (the heads drift), then the walk's own steps.
+        Act(Function() heads.DirectionButtons({1, 3, 5, 7}.First(Function(i) i <> CardGame.Cnascosto(1, 1) AndAlso i <> CardGame.Cnascosto(2, 1))))
+        Dim said As New List(Of String)
+        For steps = 1 To 9
+            Dim forward = Player.OnUi(Function() CardGame.Cnascosto(1, steps))
+            If forward = 0 Then Exit For
+            said = Act(Function() heads.DirectionButtons(forward))
+        Next
+        Player.OnUi(Function()
+                        RemoveHandler heads.testa(0).LocationChanged, moved : RemoveHandler heads.testa(1).LocationChanged, moved
+                        Return True
+                    End Function)
+        Assert.Contains(said, Function(s) s.StartsWith("HERE"))
+        Dim screenSize = Player.OnUi(Function() Windows.Forms.Screen.PrimaryScreen.Bounds.Size)
+        Assert.All(places.Where(Function(p) Math.Abs(p.X) < 30000 AndAlso Math.Abs(p.Y) < 30000), Sub(p) Assert.True(Math.Abs(p.X) <= screenSize.Width AndAlso Math.Abs(p.Y) <= screenSize.Height, p.ToString()))
+        Assert.Equal(question, Choices.Question())
+        JumpTo("13")
+        Assert.Equal("NIENTESCIELTO...", AnswerBox())
+        Assert.Equal(question, Choices.Question())
     End Sub
 End Class
