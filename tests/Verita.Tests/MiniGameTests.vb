@@ -53,7 +53,7 @@ Public Class MiniGameTests
     End Function
 
     ''' <summary>Sails with the ride button move gives, answering each box, until a box says upTo
-    ''' or the boat sinks; checks that "A sail fell off" stays up while the race waits for it.</summary>
+    ''' or the race ends; checks that "A sail fell off" stays up while the race waits for it.</summary>
     Private Shared Function Sail(ByVal move As Func(Of Integer), ByVal upTo As String) As List(Of String)
         Dim said As New List(Of String), shownAt = -1, dropped = False
         Player.WaitFor(Function() Screen().Visible)
@@ -68,10 +68,11 @@ Public Class MiniGameTests
                         Return True
                     End Function)
         Try
-            Do Until said.Any(Function(s) s.Contains(upTo) OrElse s.Contains("BOATSINKS"))
+            Do Until said.Any(Function(s) s.Contains(upTo) OrElse s.Contains("BOATSINKS") OrElse s.Contains("WONTHERACE"))
                 If Player.OnUi(AddressOf BoxOpen) Then said.Add(AnswerBox()) : Continue Do
                 Dim ticks = Player.OnUi(Function() CardGame.bastanza)
                 Dim button = Player.OnUi(move)
+                If Not Player.OnUi(Function() Screen().RideButtons(button).Visible) Then Continue Do
                 Press(Function() Screen().RideButtons(button))
                 Player.WaitFor(Function() BoxOpen() OrElse CardGame.bastanza <> ticks)
             Loop
@@ -85,6 +86,12 @@ Public Class MiniGameTests
         Return said
     End Function
 
+    ''' <summary>Answers Yes at the opening question and waits for Controls to show.</summary>
+    Private Shared Sub SayYes()
+        Choose("Yes")
+        Player.WaitFor(Function() Player.Game().CONTRLS.Visible)
+    End Sub
+
     ''' <summary>Controls, ..for teacher, Slow down rushing, 4171, then choice in the jump list.</summary>
     Private Shared Sub JumpTo(ByVal choice As String)
         Controls("..for teacher")
@@ -96,8 +103,9 @@ Public Class MiniGameTests
 
     <Fact>
     Public Sub A_SailingRaceWonThenLostReturnsToTheStory()
+        If Question().Contains("Will you do") Then SayYes()
         NewGame()
-        Choose("Yes")
+        SayYes()
         Controls("Switch level")
         Choose("Life")
         Choose("fishermen")
@@ -111,8 +119,8 @@ Public Class MiniGameTests
         Choose("Very fast")
         Choose("...OK")
         Choose("...OK")
-        ' Steering into the side already taken costs a second each time.
-        Assert.Contains(Sail(Function() If(CardGame.strada = 0, 1, 6), "BOATSINKS"), Function(s) s.Contains("THEBOATSINKS."))
+        ' More sails straight into the first rock: pushed back each time until the time runs out.
+        Assert.Contains(Sail(Function() 3, "BOATSINKS"), Function(s) s.Contains("THEBOATSINKS."))
         Assert.Equal("Jesus preached because...", Question())
     End Sub
 
@@ -197,5 +205,56 @@ Public Class MiniGameTests
         JumpTo("13")
         Assert.Equal("NIENTESCIELTO...", AnswerBox())
         Assert.Equal(question, Choices.Question())
+    End Sub
+
+    <Fact>
+    Public Sub E_PictureClicksAndTheLevelUpRunWithThreeLizards()
+        Dim form = Player.Game()
+        Choices.Question()
+        Dim onScreen = Function(p As Control) p.Visible AndAlso p.Left >= 0 AndAlso p.Left < form.Width
+        Dim sun = Player.OnUi(Function() {1, 2, 3, 4}.First(Function(i) onScreen(form.SunPictures(i))))
+        Assert.Contains(Act(Function() form.SunPictures(sun)), Function(s) s.Contains("THESUNSHOWSTHESEASON"))
+        Dim heart = Player.OnUi(Function() {0, 1}.First(Function(i) onScreen(form.cuore(i))))
+        Assert.Contains(Act(Function() form.cuore(heart)), Function(s) s.Contains("BEATINGHEART"))
+        Assert.Contains(Act(Function() form.quadri(0)), Function(s) s.Contains("THISPICTUREIS"))
+        ' On the Life level a click on the rivers splashes some of them.
+        Dim rivers = Function() String.Join(" ", Enumerable.Range(1, 67).Select(Function(i) form.fiumi(i).Location.ToString()))
+        Dim before = Player.OnUi(rivers)
+        Act(Function() form.fiumi(Enumerable.Range(46, 22).First(Function(i) onScreen(form.fiumi(i)))))
+        Assert.NotEqual(before, Player.OnUi(rivers))
+        ' The level-up run, as DIvita starts it at a level's end: each lizard run starts at its own Top.
+        Dim lizard As Single = 1.24F * GameModule._scaleX
+        Dim runs = 0, tops As New Dictionary(Of Object, Integer)
+        Dim ran As EventHandler = Sub(picture, e)
+                                      Dim p = CType(picture, PictureBox), last = 0
+                                      If tops.TryGetValue(p, last) AndAlso last = p.Top Then Return
+                                      tops(p) = p.Top
+                                      If p.Top = CInt(lizard * If(p Is form.biscia(1), 442, 15)) Then runs += 1
+                                  End Sub
+        Player.OnUi(Function()
+                        AddHandler form.biscia(1).LocationChanged, ran : AddHandler form.biscia(3).LocationChanged, ran
+                        ' Run inside the menu's wait, it then leaves that menu waiting on, as SCHIOCCbass1 does.
+                        form.BeginInvoke(New MethodInvoker(Sub()
+                                                               CardGame.treCORRE("")
+                                                               GameModule.lettera = GameModule.MenuRunning
+                                                           End Sub))
+                        Return True
+                    End Function)
+        Choose("No")
+        Player.WaitFor(Function() BoxOpen() OrElse form.StatusLabels(0).Text.Contains("NEXT LEVEL"))
+        If Player.OnUi(AddressOf BoxOpen) Then
+            Assert.Contains("NEWLEVEL", AnswerBox())
+        Else
+            Assert.Contains(Act(Function() form.biscia(2)), Function(s) s.Contains("LIZARD"))
+            Choose("...OK")
+        End If
+        Player.OnUi(Function()
+                        RemoveHandler form.biscia(1).LocationChanged, ran : RemoveHandler form.biscia(3).LocationChanged, ran
+                        Return True
+                    End Function)
+        Assert.Equal(3, runs)
+        Controls("Switch level")
+        Choose("Family")
+        Assert.Contains("Will you do", Question())
     End Sub
 End Class
