@@ -208,9 +208,22 @@ Public Class MiniGameTests
     End Sub
 
     <Fact>
-    Public Sub E_PictureClicksAndTheLevelUpRunWithThreeLizards()
+    Public Sub E_WigglePictureClicksAndTheLevelUpRunWithThreeLizards()
         Dim form = Player.Game()
-        Choices.Question()
+        ' The Life level's houses scene offers to wiggle the pictures: they shrink.
+        Controls("Switch level")
+        Choose("Life,            b")
+        If Question() = "Jesus prayed..." Then
+            Choose("dad")
+            Choose("...OK")
+            Choose("Go on")
+        End If
+        Assert.Equal("(Does not matter)", Question())
+        Dim sizes = Function() String.Join(" ", Enumerable.Range(1, 67).Select(Function(i) form.fiumi(i).Size.ToString()))
+        Dim unwiggled = Player.OnUi(sizes)
+        Choose("Wiggle some pictures")
+        Assert.Equal("Houses were made of...", Question())
+        Assert.NotEqual(unwiggled, Player.OnUi(sizes))
         Dim onScreen = Function(p As Control) p.Visible AndAlso p.Left >= 0 AndAlso p.Left < form.Width
         Dim sun = Player.OnUi(Function() {1, 2, 3, 4}.First(Function(i) onScreen(form.SunPictures(i))))
         Assert.Contains(Act(Function() form.SunPictures(sun)), Function(s) s.Contains("THESUNSHOWSTHESEASON"))
