@@ -20,10 +20,10 @@ Public Class MiniGameTests
         Return Player.Answer(If(ok, "OK", "No")).Replace(" ", "").ToUpper()
     End Function
 
-    ''' <summary>Clicks control as Player.Click does, but from a timer tick: a handler that opens a
-    ''' box straight away hangs in libgdiplus when it runs inside the test's invoke.</summary>
     Private Shared presses As Integer
 
+    ''' <summary>Clicks control as Player.Click does, but from a timer tick: a handler that opens a
+    ''' box straight away hangs in libgdiplus when it runs inside the test's invoke.</summary>
     Private Shared Sub Press(ByVal control As Func(Of Control))
         If Not Player.OnUi(Function() control().Visible) Then Throw New InvalidOperationException("a player can't click a hidden control")
         Dim onClick = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
