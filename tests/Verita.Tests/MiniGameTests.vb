@@ -86,12 +86,6 @@ Public Class MiniGameTests
         Return said
     End Function
 
-    ''' <summary>Answers Yes at the opening question and waits for Controls to show.</summary>
-    Private Shared Sub SayYes()
-        Choose("Yes")
-        Player.WaitFor(Function() Player.Game().CONTRLS.Visible)
-    End Sub
-
     ''' <summary>Controls, ..for teacher, Slow down rushing, 4171, then choice in the jump list.</summary>
     Private Shared Sub JumpTo(ByVal choice As String)
         Controls("..for teacher")
@@ -103,7 +97,6 @@ Public Class MiniGameTests
 
     <Fact>
     Public Sub A_SailingRaceWonThenLostReturnsToTheStory()
-        If Question().Contains("Will you do") Then SayYes()
         NewGame()
         SayYes()
         Controls("Switch level")

@@ -112,10 +112,16 @@ Friend Module Choices
         Choose(choice)
     End Sub
 
+    ''' <summary>Answers Yes at the opening question and waits for Controls to show.</summary>
+    Sub SayYes()
+        Choose("Yes")
+        Player.WaitFor(Function() Player.Game().CONTRLS.Visible)
+    End Sub
+
     ''' <summary>Starts the game over from the first level: Controls, LOAD, BlankGame. Each test
     ''' class starts with it, wherever the one before left the game.</summary>
     Sub NewGame()
-        If Question().Contains("Will you do") Then Choose("Yes")
+        If Question().Contains("Will you do") Then SayYes()
         Controls("LOAD")
         Choose("BlankGame")
     End Sub

@@ -50,7 +50,7 @@ Public Class StoryTests
     Public Sub A_YesThenARightAnswerScoresAndAWrongOneShowsItsHint()
         NewGame()
         Assert.Equal("Will you do a helping or prayer thing in your own time?", Question())
-        Choose("Yes")
+        SayYes()
         Assert.Contains("Jesus born in...", Question())
         ' The heart and the explore warning work in the harder reading only.
         Controls("Easy or harder reading")
