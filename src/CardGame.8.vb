@@ -278,8 +278,8 @@ Partial Module CardGame
         Loop
 
 
-        ' GOcard's 999 never equals niente, so this branch is the time running out.
-        If bastanza = niente Then
+        ' GOcard's 999 marks the arrival; under it, the time ran out (a lane change can pass niente).
+        If bastanza < 999 Then
             GameModule.ShowFormattedMessage(StoryScenes.GetEventText(10))
             If Not presto Then
                 If MsgBox("Try again?", MsgBoxStyle.YesNo, Chr(164)) = MsgBoxResult.Yes Then

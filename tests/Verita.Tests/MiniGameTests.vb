@@ -112,8 +112,9 @@ Public Class MiniGameTests
         Choose("Very fast")
         Choose("...OK")
         Choose("...OK")
-        ' More sails straight into the first rock: pushed back each time until the time runs out.
-        Assert.Contains(Sail(Function() 3, "BOATSINKS"), Function(s) s.Contains("THEBOATSINKS."))
+        ' More sails straight into the first rock until the time runs out; a lane change in the
+        ' last second costs a second more, and the race is still lost.
+        Assert.Contains(Sail(Function() If(CardGame.bastanza = 27, 1, 3), "BOATSINKS"), Function(s) s.Contains("THEBOATSINKS."))
         Assert.Equal("Jesus preached because...", Question())
     End Sub
 
