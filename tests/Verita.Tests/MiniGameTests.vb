@@ -1,7 +1,8 @@
 ''' <summary>
 ''' The mini-games and the other two windows, played in one running game in the order of their
 ''' names: the sailing race, the jump list's temple walk, people scene and head walk, and the
-''' picture clicks on the main window. Each test ends back at a main window menu.
+''' picture clicks on the main window, and the story's routes to the walk and the game menu. Each test
+''' ends back at a main window menu.
 ''' </summary>
 <Collection("game"), TestCaseOrderer("Verita.Tests.ByName", "Verita.Tests")>
 Public Class MiniGameTests
@@ -86,6 +87,27 @@ Public Class MiniGameTests
         Return said
     End Function
 
+    ''' <summary>Walks to the temple, left to its column and down to its row, with the arrows or by
+    ''' the trees, answering each box; checks that the score and heart are kept.</summary>
+    Private Shared Sub WalkToTheTemple()
+        Dim walk = Player.OnUi(Function() Verita.My.MyProject.Forms.bf)
+        Dim kept = Player.OnUi(Function() CardGame.punti(4) & " " & Player.Game().StatusLabels(6).Text)
+        Dim said As New List(Of String)
+        Do Until said.Any(Function(s) s.Contains("YOUWALKINTOTHETEMPLEAT"))
+            Dim way = Player.OnUi(Function() If(walk.hunter.Left \ CLng(19.6 * GameModule._scaleX) > 5, 1000, If(walk.hunter.Top \ CLng(20 * GameModule._scaleY) < 25, 1003, 1001)))
+            If Player.OnUi(Function() walk.botto(1000).Visible) Then
+                said.AddRange(Act(Function() walk.botto(way)))
+            Else
+                Dim tree = Player.OnUi(Function() Enumerable.Range(2, 75).First(Function(i)
+                                                                                    Dim dx = walk.hunter.Left - walk.alberi(i).Left, dy = walk.alberi(i).Top - walk.hunter.Top
+                                                                                    Return walk.alberi(i).Visible AndAlso If(way = 1000, dx - Math.Abs(dy), dy - Math.Abs(dx)) > 30
+                                                                                End Function))
+                said.AddRange(Act(Function() walk.alberi(tree)))
+            End If
+        Loop
+        Assert.Equal(kept, Player.OnUi(Function() CardGame.punti(4) & " " & Player.Game().StatusLabels(6).Text))
+    End Sub
+
     ''' <summary>Controls, ..for teacher, Slow down rushing, 4171, then choice in the jump list.</summary>
     Private Shared Sub JumpTo(ByVal choice As String)
         Controls("..for teacher")
@@ -125,26 +147,11 @@ Public Class MiniGameTests
         Dim walk = Player.OnUi(Function() Verita.My.MyProject.Forms.bf)
         Assert.Contains("USETHEMOUSE", AnswerBox())
         AnswerBox()
-        Dim kept = Player.OnUi(Function() CardGame.punti(4) & " " & Player.Game().StatusLabels(6).Text)
         Assert.False(Player.OnUi(Function() Player.Game().PROVA.Visible))
         Assert.Contains(Act(Function() walk.Quit(1)), Function(s) s.Contains("KEEP"))
         Assert.Contains(Act(Function() walk.Quit(0)), Function(s) s.Contains("QUITALTOGETHER"))
-        Dim said As New List(Of String)
-        Do Until said.Any(Function(s) s.Contains("YOUWALKINTOTHETEMPLEAT"))
-            ' Left to the temple's column, then down to its row, with the arrows or by the trees.
-            Dim way = Player.OnUi(Function() If(walk.hunter.Left \ CLng(19.6 * GameModule._scaleX) > 5, 1000, If(walk.hunter.Top \ CLng(20 * GameModule._scaleY) < 25, 1003, 1001)))
-            If Player.OnUi(Function() walk.botto(1000).Visible) Then
-                said.AddRange(Act(Function() walk.botto(way)))
-            Else
-                Dim tree = Player.OnUi(Function() Enumerable.Range(2, 75).First(Function(i)
-                                                                                    Dim dx = walk.hunter.Left - walk.alberi(i).Left, dy = walk.alberi(i).Top - walk.hunter.Top
-                                                                                    Return walk.alberi(i).Visible AndAlso If(way = 1000, dx - Math.Abs(dy), dy - Math.Abs(dx)) > 30
-                                                                                End Function))
-                said.AddRange(Act(Function() walk.alberi(tree)))
-            End If
-        Loop
+        WalkToTheTemple()
         Assert.Equal(question, Choices.Question())
-        Assert.Equal(kept, Player.OnUi(Function() CardGame.punti(4) & " " & Player.Game().StatusLabels(6).Text))
     End Sub
 
     <Fact>
@@ -263,5 +270,50 @@ Public Class MiniGameTests
         Controls("Switch level")
         Choose("Family")
         Assert.Contains("Will you do", Question())
+    End Sub
+
+    <Fact>
+    Public Sub F_StoryRoutesToTheTempleWalkAndTheGameMenuReturnToTheStory()
+        NewGame()
+        SayYes()
+        Controls("Easy or harder reading")
+        Choose("Hard")
+        ' The Family level: "to the temple.", two questions, the walk, then that menu again.
+        PlayToWhoWasThere()
+        AnswerWhoWasThere("shepherds")
+        Choose("Go on")
+        Choose("Mary, Joseph and Jesus")
+        Choose("Father, Son and Holy Spirit")
+        Choose("to the temple.")
+        Choose("Jerusalem.")
+        Choose("a walk of 120 km.")
+        Choose("ONE god.")
+        AnswerBox() : AnswerBox()
+        WalkToTheTemple()
+        Assert.Equal("Mary and Joseph taught Jesus...", Question())
+        ' The Suffering level's second scene ends in the game menu at the harder reading.
+        Controls("Switch level")
+        Choose("Suffering,            b")
+        Choose("the Romans")
+        Choose("big.")
+        Choose("built good roads")
+        Choose("for army.")
+        Choose("...OK")
+        Choose("Go on")
+        Choose("Go on")
+        Choose("No thanks")
+        Assert.Equal("Do any you like...", Question())
+        Choose("Click any of the pictures...")
+        Assert.Contains("CLICKANYOFTHOSE", AnswerBox())
+        Assert.Equal("Do any you like...", Question())
+        Choose("Go to temple game")
+        Choose("Jerusalem")
+        AnswerBox() : AnswerBox()
+        WalkToTheTemple()
+        ' The menu returns to the scene's end: the level is done and the next one starts.
+        Choose("No")
+        Player.WaitFor(Function() BoxOpen() OrElse GameModule.lettera = GameModule.MenuRunning)
+        If Player.OnUi(AddressOf BoxOpen) Then AnswerBox() Else Choose("...OK")
+        Assert.Equal("Resurrection means Jesus...", Question())
     End Sub
 End Class
