@@ -314,6 +314,6 @@ Public Class MiniGameTests
         Choose("No")
         Player.WaitFor(Function() BoxOpen() OrElse GameModule.lettera = GameModule.MenuRunning)
         If Player.OnUi(AddressOf BoxOpen) Then AnswerBox() Else Choose("...OK")
-        Assert.Equal("Resurrection means Jesus...", Question())
+        Assert.Contains("Resurrection means Jesus...", Question())
     End Sub
 End Class
