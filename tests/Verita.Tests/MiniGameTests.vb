@@ -10,47 +10,27 @@ Public Class MiniGameTests
         Return Verita.My.MyProject.Forms.ScreenForm
     End Function
 
-    Private Shared Function BoxOpen() As Boolean
-        Return Application.OpenForms.Cast(Of Form).Any(Function(f) f.Modal AndAlso f.Visible)
-    End Function
-
-    ''' <summary>Answers the open box with OK, or No where it asks (Quit, Try again...).</summary>
+    ''' <summary>Answers the open box with OK, or No where it asks; gives its text in capitals, without spaces.</summary>
     Private Shared Function AnswerBox() As String
-        Player.WaitFor(AddressOf BoxOpen)
-        Dim ok = Player.OnUi(Function() Application.OpenForms.Cast(Of Form).Last(Function(f) f.Modal).Controls.OfType(Of Button).Any(Function(b) b.Text.Replace("&", "") = "OK"))
-        Return Player.Answer(If(ok, "OK", "No")).Replace(" ", "").ToUpper()
+        Return Player.AnswerOkOrNo().Replace(" ", "").ToUpper()
     End Function
 
     Private Shared presses As Integer
 
-    ''' <summary>Clicks control as Player.Click does, but from a timer tick: a handler that opens a
-    ''' box straight away hangs in libgdiplus when it runs inside the test's invoke.</summary>
+    ''' <summary>Clicks control, counting the clicks the race has been given.</summary>
     Private Shared Sub Press(ByVal control As Func(Of Control))
-        If Not Player.OnUi(Function() control().Visible) Then Throw New InvalidOperationException("a player can't click a hidden control")
-        Dim onClick = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Dim clicked = False
-        Player.OnUi(Function()
-                        Dim tick As New Timer With {.Interval = 1}
-                        AddHandler tick.Tick, Sub()
-                                                  tick.Dispose()
-                                                  clicked = True : presses += 1
-                                                  onClick.Invoke(control(), {EventArgs.Empty})
-                                              End Sub
-                        tick.Start()
-                        Return True
-                    End Function)
-        Player.WaitFor(Function() clicked)
+        presses += 1
+        Player.Click(control)
     End Sub
 
     ''' <summary>Clicks control and answers each box the click opens until the game waits again; gives their texts.</summary>
     Private Shared Function Act(ByVal control As Func(Of Control)) As List(Of String)
         Dim said As New List(Of String)
         Press(control)
-        Do
-            Player.WaitFor(Function() BoxOpen() OrElse GameModule.lettera = GameModule.MenuRunning)
-            If Not Player.OnUi(AddressOf BoxOpen) Then Return said
+        Do While Player.WaitForBoxOrMenu()
             said.Add(AnswerBox())
         Loop
+        Return said
     End Function
 
     ''' <summary>Sails with the ride button move gives, answering each box, until a box says upTo
@@ -70,12 +50,12 @@ Public Class MiniGameTests
                     End Function)
         Try
             Do Until said.Any(Function(s) s.Contains(upTo) OrElse s.Contains("BOATSINKS") OrElse s.Contains("WONTHERACE"))
-                If Player.OnUi(AddressOf BoxOpen) Then said.Add(AnswerBox()) : Continue Do
+                If Player.OnUi(AddressOf Player.BoxOpen) Then said.Add(AnswerBox()) : Continue Do
                 Dim ticks = Player.OnUi(Function() CardGame.bastanza)
                 Dim button = Player.OnUi(move)
                 If Not Player.OnUi(Function() Screen().RideButtons(button).Visible) Then Continue Do
                 Press(Function() Screen().RideButtons(button))
-                Player.WaitFor(Function() BoxOpen() OrElse CardGame.bastanza <> ticks)
+                Player.WaitFor(Function() Player.BoxOpen() OrElse CardGame.bastanza <> ticks)
             Loop
         Finally
             Player.OnUi(Function()
@@ -255,8 +235,8 @@ Public Class MiniGameTests
                         Return True
                     End Function)
         Choose("No")
-        Player.WaitFor(Function() BoxOpen() OrElse form.StatusLabels(0).Text.Contains("NEXT LEVEL"))
-        If Player.OnUi(AddressOf BoxOpen) Then
+        Player.WaitFor(Function() Player.BoxOpen() OrElse form.StatusLabels(0).Text.Contains("NEXT LEVEL"))
+        If Player.OnUi(AddressOf Player.BoxOpen) Then
             Assert.Contains("NEWLEVEL", AnswerBox())
         Else
             Assert.Contains(Act(Function() form.biscia(2)), Function(s) s.Contains("LIZARD"))
@@ -311,9 +291,7 @@ Public Class MiniGameTests
         AnswerBox() : AnswerBox()
         WalkToTheTemple()
         ' The menu returns to the scene's end: the level is done and the next one starts.
-        Choose("No")
-        Player.WaitFor(Function() BoxOpen() OrElse GameModule.lettera = GameModule.MenuRunning)
-        If Player.OnUi(AddressOf BoxOpen) Then AnswerBox() Else Choose("...OK")
+        PassTheLevelUp("Resurrection")
         Assert.Contains("Resurrection means Jesus...", Question())
     End Sub
 End Class

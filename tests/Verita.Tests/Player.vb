@@ -54,20 +54,51 @@ Friend Module Player
         Loop
     End Sub
 
-    ''' <summary>Clicks a control as the mouse would, without waiting for what the click starts.</summary>
+    ''' <summary>Clicks a control as the mouse would, from a timer tick of the game's own message
+    ''' loop: a handler that opens a box straight away hangs in libgdiplus when it runs inside an
+    ''' invoke. Returns once the click has begun, without waiting for what it starts.</summary>
     Sub Click(ByVal control As Func(Of Control))
         If Not OnUi(Function() control().Visible) Then Throw New InvalidOperationException("a player can't click a hidden control")
         Dim onClick = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Game().BeginInvoke(New MethodInvoker(Sub() onClick.Invoke(control(), {EventArgs.Empty})))
+        Dim clicked = False
+        OnUi(Function()
+                 Dim tick As New Windows.Forms.Timer With {.Interval = 1}
+                 AddHandler tick.Tick, Sub()
+                                           tick.Dispose()
+                                           clicked = True
+                                           onClick.Invoke(control(), {EventArgs.Empty})
+                                       End Sub
+                 tick.Start()
+                 Return True
+             End Function)
+        WaitFor(Function() clicked)
     End Sub
 
     ''' <summary>Waits for the game's menu (menu2) to wait for a click.</summary>
     Sub WaitForMenu()
-        WaitFor(Function() GameModule.lettera = GameModule.MenuRunning AndAlso Not OpenBoxes().Any())
+        WaitFor(Function() GameModule.lettera = GameModule.MenuRunning AndAlso Not BoxOpen())
     End Sub
 
     Private Function OpenBoxes() As IEnumerable(Of Form)
         Return Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
+    End Function
+
+    ''' <summary>True while a message or input box is open (on the game's thread).</summary>
+    Function BoxOpen() As Boolean
+        Return OpenBoxes().Any()
+    End Function
+
+    ''' <summary>Waits for the game to wait for a click or an answer; True for a box.</summary>
+    Function WaitForBoxOrMenu() As Boolean
+        WaitFor(Function() BoxOpen() OrElse GameModule.lettera = GameModule.MenuRunning)
+        Return OnUi(AddressOf BoxOpen)
+    End Function
+
+    ''' <summary>Answers the next box with OK, or with No where it asks (Quit, Try again...); gives its text.</summary>
+    Function AnswerOkOrNo() As String
+        WaitFor(AddressOf BoxOpen)
+        Dim ok = OnUi(Function() OpenBoxes().Last().Controls.OfType(Of Button).Any(Function(b) b.Text.Replace("&", "") = "OK"))
+        Return Answer(If(ok, "OK", "No"))
     End Function
 
     ''' <summary>Waits for a message or input box, then answers it: fills its text field with
@@ -124,6 +155,18 @@ Friend Module Choices
         If Question().Contains("Will you do") Then SayYes()
         Controls("LOAD")
         Choose("BlankGame")
+    End Sub
+
+    ''' <summary>Says No to seeing the score at the level's end, and goes on past the new level's message.</summary>
+    Sub PassTheLevelUp(ByVal level As String)
+        Player.WaitForMenu()
+        Player.Click(Function() Player.Game().ActionButtons(1))
+        If Player.WaitForBoxOrMenu() Then
+            Assert.Contains("NEW  LEVEL    " & level, Player.Answer())
+        Else
+            Assert.Contains("YOU MADE IT TO THE NEXT LEVEL", Question())
+            Choose("...OK")
+        End If
     End Sub
 
     ''' <summary>Plays the first level from its start to the "Who was there?" quiz, answering right.</summary>

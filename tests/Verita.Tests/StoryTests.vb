@@ -9,42 +9,27 @@ Public Class StoryTests
         Return CardGame.punti.Skip(5).TakeWhile(Function(s) s <> "").ToList()
     End Function
 
-    Private Shared Function BoxOpen() As Boolean
-        Return Application.OpenForms.Cast(Of Form).Any(Function(f) f.Modal)
-    End Function
+    Private Shared ReadOnly InChild As Boolean = Environment.GetEnvironmentVariable("VERITA_CHILD") = "1"
 
-    ''' <summary>Waits for the game to wait for a click or an answer; True for a box.</summary>
-    Private Shared Function WaitForBoxOrMenu() As Boolean
-        Player.WaitFor(Function() BoxOpen() OrElse GameModule.lettera = GameModule.MenuRunning)
-        Return Player.OnUi(Function() BoxOpen())
-    End Function
-
-    ''' <summary>Says No to seeing the score at the level's end, and goes on past the new level's message.</summary>
-    Private Shared Sub PassTheLevelUp(ByVal level As String)
-        Player.WaitForMenu()
-        Player.Click(Function() Player.Game().ActionButtons(1))
-        If WaitForBoxOrMenu() Then
-            Assert.Contains("NEW  LEVEL    " & level, Player.Answer())
-        Else
-            Assert.Contains("YOU MADE IT TO THE NEXT LEVEL", Question())
-            Choose("...OK")
+    ''' <summary>In a child test process (VERITA_CHILD set), plays to the program's end and waits
+    ''' past it; here, runs the calling test alone in such a child and checks that the child said
+    ''' lastWords and ended before its test could finish.</summary>
+    Private Shared Sub EndsTheProgram(ByVal play As Action, ByVal lastWords As String, <Runtime.CompilerServices.CallerMemberName> Optional ByVal test As String = "")
+        If InChild Then
+            play()
+            Threading.Thread.Sleep(Player.Timeout)
+            Return
         End If
-    End Sub
-
-    ''' <summary>Runs one test of this class alone in a new test process that plays it with
-    ''' VERITA_CHILD set; gives the child's output, once it has ended.</summary>
-    Private Shared Function RunChild(ByVal test As String) As String
         Dim start As New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}"" -noappdomain -method Verita.Tests.StoryTests.{2}", Environment.GetCommandLineArgs()(0), GetType(StoryTests).Assembly.Location, test))
         start.UseShellExecute = False : start.RedirectStandardOutput = True
         start.EnvironmentVariables("VERITA_CHILD") = "1"
         Using child = Process.Start(start)
             Dim output = child.StandardOutput.ReadToEnd()
             Assert.True(child.WaitForExit(Player.Timeout))
-            Return output
+            Assert.Contains(lastWords, output)
+            Assert.DoesNotContain("Total: 1", output)
         End Using
-    End Function
-
-    Private Shared ReadOnly InChild As Boolean = Environment.GetEnvironmentVariable("VERITA_CHILD") = "1"
+    End Sub
 
     <Fact>
     Public Sub A_YesThenARightAnswerScoresAndAWrongOneShowsItsHint()
@@ -151,10 +136,10 @@ Public Class StoryTests
         Choose("nice and early")
         ' The sailing race: goes on until the story comes back, however the race ends.
         Dim form = Player.Game(), screen = Player.OnUi(Function() Verita.My.MyProject.Forms.ScreenForm), start = Environment.TickCount
-        Do Until Player.OnUi(Function() form.Visible AndAlso form.StatusLabels(0).Text = "Jesus preached because..." AndAlso Not BoxOpen())
+        Do Until Player.OnUi(Function() form.Visible AndAlso form.StatusLabels(0).Text = "Jesus preached because..." AndAlso Not Player.BoxOpen())
             Assert.True(Environment.TickCount - start < 4 * Player.Timeout)
-            If Player.OnUi(Function() BoxOpen()) Then
-                Player.Answer(If(Player.OnUi(Function() Application.OpenForms.Cast(Of Form).Last(Function(f) f.Modal).Controls.OfType(Of Button).Count() > 1), "No", "OK"))
+            If Player.OnUi(AddressOf Player.BoxOpen) Then
+                Player.AnswerOkOrNo()
             ElseIf Player.OnUi(Function() screen.Visible AndAlso GameModule.lettera = GameModule.MenuRunning) Then
                 Player.Click(Function() screen.RideButtons(If(screen.RideButtons(3).Visible, 3, 7)))
             ElseIf Player.OnUi(Function() form.Visible AndAlso GameModule.lettera = GameModule.MenuRunning) Then
@@ -203,32 +188,22 @@ Public Class StoryTests
 
     <Fact>
     Public Sub Y_NoAtTheOpeningQuestionEndsTheProgram()
-        If InChild Then
-            Choose("No")
-            Console.WriteLine(Player.Answer())
-            Threading.Thread.Sleep(Player.Timeout)
-            Return
-        End If
-        Dim output = RunChild("Y_NoAtTheOpeningQuestionEndsTheProgram")
-        Assert.Contains("Start over.", output)
-        Assert.DoesNotContain("Total: 1", output)
+        EndsTheProgram(Sub()
+                           Choose("No")
+                           Console.WriteLine(Player.Answer())
+                       End Sub, "Start over.")
     End Sub
 
     <Fact>
     Public Sub Z_RunningOutOfHeartEndsTheProgram()
-        If InChild Then
-            Choose("Yes")
-            For i = 1 To 99
-                Choose("Jerusalem")
-                If Player.Answer().Contains("OH!") Then Exit For
-            Next
-            Console.WriteLine(Player.Answer())
-            Console.WriteLine(Player.Answer())
-            Threading.Thread.Sleep(Player.Timeout)
-            Return
-        End If
-        Dim output = RunChild("Z_RunningOutOfHeartEndsTheProgram")
-        Assert.Contains("You died. Start over", output)
-        Assert.DoesNotContain("Total: 1", output)
+        EndsTheProgram(Sub()
+                           Choose("Yes")
+                           For i = 1 To 99
+                               Choose("Jerusalem")
+                               If Player.Answer().Contains("OH!") Then Exit For
+                           Next
+                           Console.WriteLine(Player.Answer())
+                           Console.WriteLine(Player.Answer())
+                       End Sub, "You died. Start over")
     End Sub
 End Class
