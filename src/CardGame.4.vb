@@ -19,6 +19,7 @@ Partial Module CardGame
                 If Right$(ultimo6(_counterI), 1) = "<" Then _counterJ = 0
             Next _counterI
             ultimo6(6) = stringa
+            _textBuffer = ""
             For _counterI = 1 To 23 - Len(RemoveFirstWord(stringa))
                 _textBuffer = _textBuffer & "<"
             Next _counterI
@@ -245,12 +246,12 @@ Partial Module CardGame
         End Select
     End Sub
     Public Sub mostraPUNTI2()
-        Dim pageSize As Integer, page As Integer, last As Integer
+        Dim pageSize As Integer, page As Integer, last As Integer, shown As New Dictionary(Of Integer, Boolean)
         ' The placeholder is written into punti itself, so it stays in the list after the display
         ' closes.
         For _counterI = 4 To 7 : If punti(_counterI) = "" Then punti(_counterI) = "Find more things for here"
         Next _counterI
-        For _counterI = bottA To bottW : My.Forms.MainForm.ActionButtons(_counterI).Visible = False
+        For _counterI = bottA To bottW : shown(_counterI) = My.Forms.MainForm.ActionButtons(_counterI).Visible : My.Forms.MainForm.ActionButtons(_counterI).Visible = False
         Next _counterI
         My.Forms.MainForm.basso.Visible = False
         _counterJ = 0
@@ -284,8 +285,9 @@ Partial Module CardGame
         My.Forms.MainForm.basso.Visible = True
         For _counterI = 0 To 2 : My.Forms.MainForm.GoButtons2(_counterI).Visible = False
         Next _counterI
-        For _counterI = bottA To bottW : My.Forms.MainForm.ActionButtons(_counterI).Visible = True
-        Next _counterI
+        ' Each button comes back as the menu left it.
+        For Each button In shown : My.Forms.MainForm.ActionButtons(button.Key).Visible = button.Value
+        Next button
     End Sub
     Public Sub ShowOptionsMenu()
         My.Forms.MainForm.StatusLabels(0).Text = ""

@@ -238,8 +238,10 @@ esci:
 
         andare(0, 1, 0)
         ShowMenu()
-        ' Not on an Integer is bitwise, so this returns -1 when lettera is 0 (first button), 0
-        ' when it is 1, and n-1 for any other n, such as 999 for 1000.
+        ' A choice of 1000 shows the Controls menu, then asks this question again.
+        If lettera = 1000 Then mostraPUNTI() : ShowChoiceMenu = ShowChoiceMenu(n) : Exit Function
+        ' Not on an Integer is bitwise, so this returns -1 when lettera is 0 (first button) and 0
+        ' when it is 1.
         ShowChoiceMenu = Not (0 - lettera)
         Exit Function
     End Function

@@ -18,7 +18,7 @@ Partial Module CardGame
 
             var = ChooseLevel()
             d1 = "New qs in level  '" & StoryScenes.GetEventText(var + 3) & "'        S  T  E  P  S :-"
-            d2 = "Type in menu1?[yes/no/cancel]  Type menu2? Type menu2?"
+            d2 = "Type in menu1?[yes/no/cancel]  Type menu2? Type menu3?"
             d6 = "       ...[type question/ right answer/ wrong/ hints for a wrong]"
             d3 = "       ...menu 3 is [type title/ explore items/ response to item]"
             d4 = "Then play each menu [with pink buttons]"

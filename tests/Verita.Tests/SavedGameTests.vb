@@ -71,10 +71,14 @@ Public Class SavedGameTests
     End Sub
 
     <Fact>
-    Public Sub E_ListAllLeavesTheMenuWaiting()
+    Public Sub E_ListAllLeavesTheMenuWaitingWithItsButtonsAsTheyWere()
         Dim form = Player.Game()
+        ' The load menu hides its first button, which no saved game fills.
+        Controls("LOAD")
         Dim question = Choices.Question()
         Dim total = CardGame.punti(4)
+        Dim shown = Function() Enumerable.Range(0, 41).Where(Function(i) form.ActionButtons(i).Visible).ToArray()
+        Dim before = Player.OnUi(shown)
         Player.Click(Function() form.bass1)
         Player.WaitFor(Function() form.column1.Visible AndAlso GameModule.lettera = GameModule.MenuRunning)
         Player.Click(Function() form.GoButtons2(2))
@@ -82,6 +86,8 @@ Public Class SavedGameTests
         Threading.Thread.Sleep(1000)
         Assert.Equal(question, Choices.Question())
         Assert.Equal(total, CardGame.punti(4))
+        Assert.Equal(before, Player.OnUi(shown))
+        Choose("Bea")
     End Sub
 
     <Fact>

@@ -163,6 +163,10 @@ Public Class StoryTests
         Choose("...OK")
         Choose("Go on")
         Assert.Equal("(Does not matter)", Question())
+        ' Controls at a two-way choice shows the Controls menu, then the same choice again.
+        Controls("What is everything?")
+        Player.Answer()
+        Assert.Equal("(Does not matter)", Question())
         Choose("Wiggle some pictures")
         Assert.Equal("Houses were made of...", Question())
         Assert.Equal("1 Life", CardGame.punti(3))

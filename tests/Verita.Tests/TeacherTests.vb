@@ -196,4 +196,22 @@ Public Class TeacherTests
         Assert.Equal("Reading:- challenge", Player.OnUi(Function() Player.Game().wisdom.Text))
         Assert.Equal("N", Lines()(10))
     End Sub
+
+    <Fact>
+    Public Sub J_TheOwnQuestionsScoreCarriesOnlyItsOwnPadding()
+        ' A new game has no author and no padded score: the typed name must not join the entry.
+        NewGame()
+        SayYes()
+        Controls("Make up your own questions")
+        Player.Answer("OK", "ann")
+        Choose("Family")
+        Player.Answer() : Player.Answer()
+        Player.Answer("Cancel")
+        Player.Answer("No") : Player.Answer("No")
+        For i = 1 To 4
+            Player.Answer()
+        Next
+        Question()
+        Assert.Equal("Family own questions" & StrDup(10, "<"c), CardGame.ultimo6(6))
+    End Sub
 End Class
