@@ -152,8 +152,8 @@ Partial Module CardGame
                 SOLqua(45 + _counterK)
             Case Int(0.4 * xa)
                 SOLqua(46 + _counterK)
-            ' menuP is a whole number, so this reset matches only when xa is whole too, as with
-            ' the fallback of 8000.
+            ' Select Case converts xa to menuP's type, Long, with rounding, so the cycle starts again
+            ' when menuP reaches xa rounded to a whole number.
             Case xa
                 menuP = 0
         End Select

@@ -143,10 +143,13 @@ Public Class MiniGameTests
         Assert.Contains(Act(Function() people.AnimLabels(0)), Function(s) s.Contains("BUZZ"))
         Assert.Contains(Act(Function() people.Quit(1)), Function(s) s.Contains("READWHATISSAID"))
         Assert.Contains(Act(Function() people.Quit(0)), Function(s) s.Contains("QUITALTOGETHER"))
-        ' The walk to the tomb, the open tomb and the locked room: each person's lines in turn.
+        ' The walk to the tomb, the open tomb and the locked room: each person's lines in turn,
+        ' each clicked where it shows at least partly on screen.
         For Each who In {5, 5, 0, 0, 0, 1, 1, 4, 0, 0, 0, 1, 1, 2, 2, 2, 98, 0, 0, 0, 1, 1, 3, 3, 2, 2, 2}
             Dim one = who
-            Act(Function() If(one = 98, CType(people.vetro(98), Control), people.persona(one)))
+            Dim actor = Function() If(one = 98, CType(people.vetro(98), Control), people.persona(one))
+            Assert.True(Player.OnUi(Function() Windows.Forms.Screen.PrimaryScreen.Bounds.IntersectsWith(people.RectangleToScreen(actor().Bounds))), "actor " & one & " lies off screen")
+            Act(actor)
         Next
         Choose("Jesus")
         Choose("Peace be with you")
@@ -293,5 +296,29 @@ Public Class MiniGameTests
         ' The menu returns to the scene's end: the level is done and the next one starts.
         PassTheLevelUp("Resurrection")
         Assert.Contains("Resurrection means Jesus...", Question())
+    End Sub
+
+    <Fact>
+    Public Sub G_TheIdleAnimationStartsItsCycleAgain()
+        ' The jump list's first entry sets the speed: 80000 is kept as 80099, whose cycle is about
+        ' 162.1 calls of pigro, so it starts again after 162.
+        Dim measured = Player.OnUi(Function() GameModule.velocita)
+        JumpTo("1")
+        Player.Answer()
+        Player.Answer("OK", "80000")
+        Question()
+        Dim calls = Player.OnUi(Function()
+                                    GameModule.menuP = 0
+                                    For n = 1 To 1000
+                                        CardGame.pigro()
+                                        If GameModule.menuP = 0 Then Return n
+                                    Next
+                                    Return -1
+                                End Function)
+        Player.OnUi(Function()
+                        GameModule.velocita = measured
+                        Return True
+                    End Function)
+        Assert.Equal(162, calls)
     End Sub
 End Class
