@@ -254,6 +254,7 @@ Partial Module CardGame
         For _counterI = bottA To bottW : shown(_counterI) = My.Forms.MainForm.ActionButtons(_counterI).Visible : My.Forms.MainForm.ActionButtons(_counterI).Visible = False
         Next _counterI
         My.Forms.MainForm.basso.Visible = False
+        My.Forms.MainForm.bass1.Visible = False
         _counterJ = 0
         ' The extra page buttons show only when the list reaches punti(30). Otherwise only button
         ' 2 is shown.
@@ -283,6 +284,7 @@ Partial Module CardGame
         Loop
         My.Forms.MainForm.column1.Visible = False
         My.Forms.MainForm.basso.Visible = True
+        My.Forms.MainForm.bass1.Visible = True
         For _counterI = 0 To 2 : My.Forms.MainForm.GoButtons2(_counterI).Visible = False
         Next _counterI
         ' Each button comes back as the menu left it.

@@ -81,12 +81,15 @@ Public Class SavedGameTests
         Dim before = Player.OnUi(shown)
         Player.Click(Function() form.bass1)
         Player.WaitFor(Function() form.column1.Visible AndAlso GameModule.lettera = GameModule.MenuRunning)
+        ' While the list shows, List all.. can't open it a second time.
+        Assert.False(Player.OnUi(Function() form.bass1.Visible))
         Player.Click(Function() form.GoButtons2(2))
         Player.WaitFor(Function() Not form.column1.Visible)
         Threading.Thread.Sleep(1000)
         Assert.Equal(question, Choices.Question())
         Assert.Equal(total, CardGame.punti(4))
         Assert.Equal(before, Player.OnUi(shown))
+        Assert.True(Player.OnUi(Function() form.bass1.Visible))
         Choose("Bea")
     End Sub
 
