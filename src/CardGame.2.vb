@@ -88,7 +88,7 @@ Partial Module CardGame
             CopyRiverPicture(_counterI, 1001)
         Next
         MainForm.quadri(0).Left = MainForm.quadri(0).Left * _scaleX
-        MainForm.quadri(0).Top = MainForm.quadri(0).Top * _scaleX
+        MainForm.quadri(0).Top = MainForm.quadri(0).Top * _scaleY
         Duration = (_scaleX - 1) / 3.8
         If _scaleX < 1 Then Duration = 0
         MainForm.CONTRLS.Left = MainForm.CONTRLS.Left * _scaleX

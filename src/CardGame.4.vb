@@ -347,6 +347,7 @@ Partial Module CardGame
         If _savedLines(3) = "" Then _savedLines(3) = "7"
         _counterK = Val(_savedLines(3))
         If _counterK > 30 Then _savedLines(3) = "30"
+        If _counterK < 1 Then _savedLines(3) = "1"
         ' This runs after the check for 30, so a value above 4000 is stored as 1, not 30.
         ' _counterK keeps the typed value, which is what the checks for 4170 and 4171 below use.
         If _counterK > 4000 Then _savedLines(3) = "1"

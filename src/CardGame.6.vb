@@ -33,9 +33,9 @@ Partial Module CardGame
         bf.piedi(102).Left = bf.botto(1000).Left + 32 * _scaleX
         bf.piedi(102).Top = bf.botto(1000).Top - 4 * _scaleY
         Dim fo As Long, j As Integer, tasto As Integer
-        ' Seconds elapsed in the day, built from the clock's hh, mm and ss fields; time below is
-        ' measured against this.
-        Dim timeinit As Long = CLng(60 * 60 * Val(Format(Now(), "hh")) + 60 * Val(Format(Now(), "mm")) + Val(Format(Now(), "ss")))
+        ' Seconds elapsed in the day, built from the clock's HH (24-hour), mm and ss fields; time
+        ' below is measured against this, round midnight too.
+        Dim timeinit As Long = CLng(60 * 60 * Val(Format(Now(), "HH")) + 60 * Val(Format(Now(), "mm")) + Val(Format(Now(), "ss")))
         Dim time As Long = 0
         tasto = 1
         fo = GetValueText(0)
@@ -142,7 +142,7 @@ Partial Module CardGame
                 ' Walking leaves punti(2) at its value from entry.
                 punti(2) = emme
             End If
-            time = CLng(60 * 60 * Val(Format(Now(), "hh")) + 60 * Val(Format(Now(), "mm")) + Val(Format(Now(), "ss")) - timeinit)
+            time = (CLng(60 * 60 * Val(Format(Now(), "HH")) + 60 * Val(Format(Now(), "mm")) + Val(Format(Now(), "ss")) - timeinit) + 86400) Mod 86400
             ' The walk ends within 5.5 steps across and 3.36 down of the target, or after 120
             ' seconds once more than 13 footprints exist.
             If (fo > GetValueText(2) - 5.5) And (fo < GetValueText(2) + 5.5) And (a > (GetValueText(3)) - 3.36) And (a < GetValueText(3) + 3.36) Or _
@@ -374,7 +374,7 @@ Partial Module CardGame
         My.Forms.MainForm.cuore(y).Top = (561.1 + RandomInt(8)) * _scaleY
         My.Forms.MainForm.cuore(y).Width = (31.7 + RandomInt(5)) * _scaleX
         My.Forms.MainForm.cuore(y).Height = (29.9 + RandomInt(5)) * _scaleX
-        If punti(4) < "1500" Then My.Forms.MainForm.cuore(6).Top = -9999
+        If Val(punti(4)) < 1500 Then My.Forms.MainForm.cuore(6).Top = -9999
     End Sub
     Sub cuore(ByVal aa As Integer, ByVal b As Integer)
 

@@ -90,6 +90,12 @@ Partial Module CardGame
                     _savedLines(_counterJ) = gioco(_counterK)
                     _counterK = _counterK + 1
                 Next
+                ' A score shorter than the one saved before leaves old lines after this end; they
+                ' are cleared up to the first empty one.
+                For _counterK = _counterJ To 9999
+                    If _savedLines(_counterK) = "" Then Exit For
+                    _savedLines(_counterK) = ""
+                Next
             Else
                 'first time play is saving
                 cname = ""

@@ -263,13 +263,13 @@ Partial Module CardGame
 
 
             lettera = 999
-            ' Waits for a move (lettera no longer 999) or any advance of tymer. DoEvents lets the
+            ' Waits for a move (lettera no longer 999) or any change of tymer. DoEvents lets the
             ' input handlers run meanwhile.
             GameModule._counterI = GameModule.tymer
             Do
                 pigro2()
                 My.Application.DoEvents()
-                If lettera <> 999 Or GameModule.tymer > GameModule._counterI + 0.00000001 Then Exit Do
+                If lettera <> 999 Or GameModule.tymer <> GameModule._counterI Then Exit Do
             Loop
 
 
@@ -412,8 +412,9 @@ Partial Module CardGame
             If prestto <> 0 Then bastanza += 1
 
             ScreenForm.testa(22).Left = -9999 'toglie 
+            ' Back by the two steps as they were rounded, so the lane ends where it began.
             For GameModule._counterJ = 1 To 4
-                ScreenForm.RideButtons(GameModule._counterJ).Left += 123 * GameModule._scaleX
+                ScreenForm.RideButtons(GameModule._counterJ).Left += 2 * CInt(61 * GameModule._scaleX)
             Next
 
         Else

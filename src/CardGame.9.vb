@@ -39,7 +39,7 @@ Partial Module CardGame
         If dire(chi, 0) = "NON" Then : ScreenForm.parole.Visible = False : End If
         ScreenForm.parole.Left = sx
         If ScreenForm.parole.Left < 7.2 Then : ScreenForm.parole.Left = 7 : End If
-        If ScreenForm.parole.Width > (ScreenForm.Width - ScreenForm.parole.Left) Then : ScreenForm.parole.Left = 9 + (ScreenForm.Width - ScreenForm.parole.Width) : End If
+        If ScreenForm.parole.Width > (ScreenForm.Width - ScreenForm.parole.Left) Then : ScreenForm.parole.Left = (ScreenForm.Width - ScreenForm.parole.Width) - 9 : End If
         If sy < 76.9 Then
             ScreenForm.parole.Top = 538 * _scaleY
         Else
@@ -53,7 +53,7 @@ Partial Module CardGame
 
         ' blocatoT(0, chi) acts as a flag. When it is nonzero, the two heads follow a fixed 0, 1,
         ' 2 cycle instead of random remarks.
-        If (Rnd() > 0.8) And Not blocatoT(0, chi) Then
+        If (Rnd() > 0.8) And blocatoT(0, chi) = 0 Then
             ScreenForm.testa(_textBuffer).Left = sx : ShowMessage(frasi(RandomInt(5)))
             ScreenForm.testa(_textBuffer).Left = -9999
             ScreenForm.testa(i0).Left = sx : ShowMessage(frasi(RandomInt(5)) + "       " + Chr(164))
@@ -68,7 +68,7 @@ Partial Module CardGame
         End If
         blocato(0, chi) += 1
         ' Undoes the jiggle offset so the speaker returns to its first spot.
-        If ScreenForm.Tag = chi Then : muova(chi, sx - gira, sy - gira * 0.7) : End If
+        If gira <> 0 Then : muova(chi, sx - gira, sy - gira * 0.7) : End If
 
 
     End Sub

@@ -28,7 +28,7 @@ Module GameModule
         For _counterI = 0 To 4 : My.Forms.MainForm.Quit(_counterI).Left *= _scaleX : My.Forms.MainForm.Quit(_counterI).Top *= _scaleY : My.Forms.MainForm.Quit(_counterI).Width *= _scaleX : My.Forms.MainForm.Quit(_counterI).Height *= _scaleY : My.Forms.MainForm.Quit(_counterI).Font = fo : Next
         ' Windows clamps a form to the largest window size; the clamp is written out for hosts that don't.
         My.Forms.MainForm.Width = Math.Min(FormSize, SystemInformation.MaxWindowTrackSize.Width) : My.Forms.MainForm.Height = Math.Min(FormSize, SystemInformation.MaxWindowTrackSize.Height)
-        For _counterI = 0 To StoryScenes.GetValueText(17) : My.Forms.MainForm.ActionButtons(_counterI).Left *= _scaleX : My.Forms.MainForm.ActionButtons(_counterI).Top *= _scaleY : My.Forms.MainForm.ActionButtons(_counterI).Width *= _scaleX : My.Forms.MainForm.ActionButtons(_counterI).Height *= _scaleX : My.Forms.MainForm.ActionButtons(_counterI).Font = fp : Next
+        For _counterI = 0 To StoryScenes.GetValueText(17) : My.Forms.MainForm.ActionButtons(_counterI).Left *= _scaleX : My.Forms.MainForm.ActionButtons(_counterI).Top *= _scaleY : My.Forms.MainForm.ActionButtons(_counterI).Width *= _scaleX : My.Forms.MainForm.ActionButtons(_counterI).Height *= _scaleY : My.Forms.MainForm.ActionButtons(_counterI).Font = fp : Next
         For _counterI = 0 To StoryScenes.GetValueText(18) : My.Forms.MainForm.StatusLabels(_counterI).Left *= _scaleX : My.Forms.MainForm.StatusLabels(_counterI).Top *= _scaleY : My.Forms.MainForm.StatusLabels(_counterI).Width *= _scaleX : My.Forms.MainForm.StatusLabels(_counterI).Height *= _scaleY : My.Forms.MainForm.StatusLabels(_counterI).Font = fo : Next
         For _counterI = 0 To 3
             My.Forms.MainForm.giallo(_counterI).Left *= _scaleX : My.Forms.MainForm.giallo(_counterI).Top *= _scaleY : My.Forms.MainForm.giallo(_counterI).Width *= _scaleX : My.Forms.MainForm.giallo(_counterI).Height *= _scaleY
@@ -54,8 +54,9 @@ Module GameModule
     Sub WaitSeconds(ByVal t As Single)
         Dim co As Long = 0, x As Single = 0
         ' tymer counts whole seconds, so this always waits at least until the clock's next second
-        ' ticks over; for t = 6 the limit is 0.5, so a 1-second difference ends it.
-        co = tymer() : Do : Loop While tymer() - co <= t / 12
+        ' ticks over; for t = 6 the limit is 0.5, so a 1-second difference ends it. The difference
+        ' is taken round midnight, where tymer goes back to 0.
+        co = tymer() : Do : Loop While (tymer() - co + 86400) Mod 86400 <= t / 12
         If t > 9 Then x = 0.1
         If t < 10 And t > 0 Then x = 1
         If t > 0.001 And t < 1 Then x = 1
@@ -132,7 +133,7 @@ Module GameModule
     Sub salva(ByVal scri As String)
         'il file si chiama come il nome di dove sei ma puo' essere modificato
         If My.Forms.MainForm.Tag <> "data9\" Then Exit Sub
-        Dim conta As Integer = 0, nomef As String, er As String
+        Dim conta As Integer = 0, nomef As String, er As String, errAt As Integer
         ' Example: scene text "Drive home" with Tag "data9\" gives "data9\drivDATAome.LNO".
         nomef = My.Forms.MainForm.Tag + LCase(Left(StoryScenes.GetEventText(0), 4)) + "DATA" + LCase(Right(StoryScenes.GetEventText(0), 3)) + ".LNO" : On Error GoTo 90
         If scri = "SCRIVE" Then        'WRITE
@@ -154,10 +155,13 @@ Module GameModule
             Next
         End If
         GoTo 11
-90:     If Err.Number = 75 Or conta > 1 Then : ShowQuitButtonText("-1 " & er) : Exit Sub : End If
-        If conta < 1 And (Err.Number = 52 Or Err.Number = 53) Then : ShowQuitButtonText("-1 " & er)
+        ' ShowQuitButtonText changes _counterI, so the line being read or written is kept in errAt.
+        ' A file that can't be opened, or an error past the second, goes to 11, which closes it.
+90:     errAt = _counterI
+        If Err.Number = 75 Or conta > 1 Then : ShowQuitButtonText("-1 " & er) : Resume 11 : End If
+        If conta < 1 And (Err.Number = 52 Or Err.Number = 53) Then : ShowQuitButtonText("-1 " & er) : Resume 11
         Else : ShowQuitButtonText("-1 Done   " & Str(Err.Number)) : End If
-        conta += 1 : Resume Next
+        conta += 1 : _counterI = errAt : Resume Next
 11:     FileClose() : If GetWord(_savedLines(3), 1) = "" Then _savedLines(3) = "7" 'default value
         ' Only the first two characters count as the number, and it is stored without Str's
         ' leading space; "123" becomes "12".
@@ -167,7 +171,7 @@ Module GameModule
         'Scansiona loading da File (nome = dove ti trovi (n5n))
         'preleva figure e loro dimensione
         If My.Forms.MainForm.Tag <> "data9\" Then Exit Sub Else n5n = CStr(My.Forms.MainForm.Tag + n5n)
-        Dim conta As Integer = 0 : Dim ss As String, S0 As String : On Error GoTo 90
+        Dim conta As Integer = 0 : Dim ss As String, S0 As String, errAt As Integer : On Error GoTo 90
         S0 = "quadri"
         ' Str on the counter adds a leading space, which Right drops; picture 3 loads
         ' "QUADRI3.BMP".
@@ -179,10 +183,12 @@ Module GameModule
             _schermSizes(_counterI, 0) = My.Forms.ScreenForm.schermo(_counterI).Width : _schermSizes(_counterI, 1) = My.Forms.ScreenForm.schermo(_counterI).Height
         Next
         Exit Sub
-90:     If conta < 1 And (Err.Number = 52 Or Err.Number = 53 Or Err.Number = 76) Then
+        ' ShowQuitButtonText changes _counterI, so the picture's number is kept in errAt.
+90:     errAt = _counterI
+        If conta < 1 And (Err.Number = 52 Or Err.Number = 53 Or Err.Number = 76) Then
             ShowQuitButtonText("-1 Picture lost-> " & S0 & Str(_counterI) & ".bmp")
             ShowQuitButtonText("-1 in-->    \" & n5n)
-        ElseIf conta < 4 Then : ShowQuitButtonText("-1 Done   " & Str(Err.Number)) : End If : conta += 1 : Resume Next
+        ElseIf conta < 4 Then : ShowQuitButtonText("-1 Done   " & Str(Err.Number)) : End If : conta += 1 : _counterI = errAt : Resume Next
     End Sub
     Sub ShowMenu()
         If Val(_savedLines(3)) > 20 Then CardGame.boom2(4)

@@ -1024,7 +1024,7 @@ Module GospelScenes
                 ' tegola has no case for its correct choice 1, so that choice comes straight back
                 ' here, and the result is recorded on the next line.
                 tegola()
-                risultato("", "romans cities statues")
+                risultato("", "romans cities mosaics")
                 cittA()
             Case 4
                 acqua()
@@ -1715,7 +1715,7 @@ Module GospelScenes
                 Else
                     ' Setting _counterI to 3 when it reaches 2 skips actor 2 here as well.
                     For _counterI = 0 To 3 : If _counterI = 2 Then _counterI = 3
-                        If ScreenForm.persona(_counterI).Top < 462 Then ScreenForm.persona(_counterI).Top = 554 + Rnd(46) * _scaleX
+                        If ScreenForm.persona(_counterI).Top < 462 Then ScreenForm.persona(_counterI).Top = 554 + Rnd(46) * _scaleY
                     Next _counterI
                 End If
         End Select

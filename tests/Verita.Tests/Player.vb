@@ -60,18 +60,24 @@ Friend Module Player
     Sub Click(ByVal control As Func(Of Control))
         If Not OnUi(Function() control().Visible) Then Throw New InvalidOperationException("a player can't click a hidden control")
         Dim onClick = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Dim clicked = False
+        Run(Sub() onClick.Invoke(control(), {EventArgs.Empty}))
+    End Sub
+
+    ''' <summary>Runs action on the game's thread as Click runs a handler, from a timer tick;
+    ''' returns once it has begun.</summary>
+    Sub Run(ByVal action As Action)
+        Dim started = False
         OnUi(Function()
                  Dim tick As New Windows.Forms.Timer With {.Interval = 1}
                  AddHandler tick.Tick, Sub()
                                            tick.Dispose()
-                                           clicked = True
-                                           onClick.Invoke(control(), {EventArgs.Empty})
+                                           started = True
+                                           action()
                                        End Sub
                  tick.Start()
                  Return True
              End Function)
-        WaitFor(Function() clicked)
+        WaitFor(Function() started)
     End Sub
 
     ''' <summary>Waits for the game's menu (menu2) to wait for a click.</summary>

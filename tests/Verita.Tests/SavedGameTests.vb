@@ -1,6 +1,6 @@
 ''' <summary>
-''' Saved games and the score list, played in one running game in the order of their names: each
-''' test goes on from where the one before left the game.
+''' Saved games, the score list and the pictures, played in one running game in the order of their
+''' names: each test goes on from where the one before left the game.
 ''' </summary>
 <Collection("game"), TestCaseOrderer("Verita.Tests.ByName", "Verita.Tests")>
 Public Class SavedGameTests
@@ -107,6 +107,41 @@ Public Class SavedGameTests
                         End Function)
             Assert.Contains(CardGame.punt3() & " " & score, Scores())
         Next
+    End Sub
+
+    <Fact>
+    Public Sub G_ALostPictureIsNamedAndThePicturesAfterItStillLoad()
+        Dim form = Player.Game()
+        Dim lost = IO.Path.Combine("data9", "jesuDATAame", "QUADRI3.BMP")
+        Dim pictures = Function() Enumerable.Range(1, 60).Select(Function(i) form.quadri(i).Image).ToArray()
+        Dim before = Player.OnUi(pictures)
+        IO.File.Move(lost, lost & ".lost")
+        Try
+            Dim done = False
+            Player.Run(Sub()
+                           GameModule.salva2("jesuDATAame", StoryScenes.GetValueText(11), 0)
+                           done = True
+                       End Sub)
+            Assert.Contains("Picture lost-> quadri 3.bmp", Player.Answer())
+            Player.Answer()
+            Player.WaitFor(Function() done OrElse Player.BoxOpen())
+            Assert.True(Player.OnUi(Function() done))
+            Dim after = Player.OnUi(pictures)
+            Assert.Equal(59, Enumerable.Range(0, 60).Count(Function(i) after(i) IsNot before(i)))
+        Finally
+            IO.File.Move(lost & ".lost", lost)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub H_SaveWithTheSavedGamesFileGoneSaysSoOnceAndWritesItAgain()
+        IO.File.Delete(IO.Path.Combine("data9", "jesuDATAame.LNO"))
+        Controls("SAVE")
+        Assert.Contains("Can't read file named", Player.Answer())
+        Assert.False(Player.WaitForBoxOrMenu())
+        Assert.Equal("Score saved...", Question())
+        Assert.Equal(Scores(), SavedRecord("Bea"))
+        Choose("...OK")
     End Sub
 End Class
 
