@@ -6,7 +6,7 @@ Partial Class MainForm
     'NOTA: la procedura che segue è richiesta da Progettazione Windows Form
     'Può essere modificata in Progettazione Windows Form.  
     'Non modificarla con l'editor del codice.
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart5()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeForm()
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))

@@ -2,7 +2,7 @@ Partial Friend Class MainForm
     Inherits System.Windows.Forms.Form
 #Region "Codice generato da Progettazione Windows Form "
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeFiumi()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
         Me._cuore_2.Location = New System.Drawing.Point(45, 503)
         Me._cuore_2.Name = "_cuore_2"

@@ -1,7 +1,7 @@
 Partial Class MainForm
     Inherits System.Windows.Forms.Form
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart2()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeButtons()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainForm))
         Me.BoardButton38.CausesValidation = False
         Me.BoardButton38.Cursor = System.Windows.Forms.Cursors.Default

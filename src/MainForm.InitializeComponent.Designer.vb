@@ -1013,10 +1013,10 @@ Partial Class MainForm
         'BoardButton38
         '
         Me.BoardButton38.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
+        InitializeButtons()
+        InitializeQuadri()
+        InitializeFiumi()
+        InitializeForm()
     End Sub
 #End Region
 End Class
