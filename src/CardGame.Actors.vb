@@ -76,7 +76,7 @@ Partial Module CardGame
         If chi < 85 Then
             ' Parking Left off-screen first keeps the control from showing at the new Top with the
             ' old Left.
-            ScreenForm.persona(chi).Left = -33333
+            ScreenForm.persona(chi).Left = -FormSize
             ScreenForm.persona(chi).Top = y
             ScreenForm.persona(chi).Left = x
         Else
@@ -109,7 +109,7 @@ Partial Module CardGame
     ''' </summary>
     Sub PlaceActor(ByVal chi As Integer, x As Integer, y As Integer)
         If chi < 85 Then
-            ScreenForm.persona(chi).Left = -33333
+            ScreenForm.persona(chi).Left = -FormSize
             ScreenForm.persona(chi).Top = y * _scaleY
             ScreenForm.persona(chi).Left = x * _scaleX
         Else
@@ -149,13 +149,13 @@ Partial Module CardGame
             If lettera = Cnascosto(2, posizione) Then : posizione -= 2 : End If
             posizione += 1 : TESqua(Math.Abs(1 - io), posizione + GetValueText(5) - 1)
             If lettera = 1 Or lettera = 5 Then : For _counterI = 1 To 3
-                    ScreenForm.testa(0).Left = -33333 : ScreenForm.testa(1).Left = -33333
+                    ScreenForm.testa(0).Left = -FormSize : ScreenForm.testa(1).Left = -FormSize
                     ScreenForm.testa(io).Top -= ConvertToUnitsB(2999.9700000000003) * _scaleY * dir : ScreenForm.testa(Math.Abs(io - 1)).Top = (ScreenForm.testa(io).Top + ConvertToUnitsB(SsuLimit) * _scaleY * dir)
                     ScreenForm.testa(0).Left = 0 : ScreenForm.testa(1).Left = 0
                 Next
             Else
                 For _counterI = 1 To 3
-                    ScreenForm.testa(0).Top = -33333 : ScreenForm.testa(1).Top = -33333
+                    ScreenForm.testa(0).Top = -FormSize : ScreenForm.testa(1).Top = -FormSize
                     ScreenForm.testa(io).Left -= ConvertToUnitsA(3988.96011) * _scaleX * dir : ScreenForm.testa(Math.Abs(io - 1)).Left = (ScreenForm.testa(io).Left + ConvertToUnitsA(SatLimit) * _scaleX * dir)
                     ScreenForm.testa(0).Top = 0 : ScreenForm.testa(1).Top = 0
                 Next
@@ -201,7 +201,7 @@ Partial Module CardGame
             End If : Next : larghtot = (larghtot - 1) / 2
 
         For _counterI = 0 To 23
-            ScreenForm.testa(_counterI).Left = -33333
+            ScreenForm.testa(_counterI).Left = -FormSize
         Next
         For _counterI = 0 To 12
             ScreenForm.testa(_counterI).Visible = False
@@ -229,7 +229,7 @@ Partial Module CardGame
             End If
         Next
 
-        ScreenForm.testa(1).Left = -33333 : ScreenForm.testa(0).Top = 0 : ScreenForm.testa(0).Left = 0 : TESqua(0, GetValueText(5))
+        ScreenForm.testa(1).Left = -FormSize : ScreenForm.testa(0).Top = 0 : ScreenForm.testa(0).Left = 0 : TESqua(0, GetValueText(5))
         For _counterI = 1 To 250 : If GetWord(bf.Quit(0).Tag, _counterI) = "" Then : Exit For
             End If
             For _counterJ = 0 To 1
@@ -240,7 +240,7 @@ Partial Module CardGame
             Next
         Next
         pianta1(1, 0, 0, 0) : ShowMessage(fr) : dire0()
-        ScreenForm.testa(0).Top = 33333 : ScreenForm.testa(1).Top = 33333 : ScreenForm.Hide()
+        ScreenForm.testa(0).Top = FormSize : ScreenForm.testa(1).Top = FormSize : ScreenForm.Hide()
         ScreenForm.DirectionButtons(1).Visible = False : ScreenForm.DirectionButtons(3).Visible = False : ScreenForm.DirectionButtons(5).Visible = False : ScreenForm.DirectionButtons(7).Visible = False : ScreenForm.schermo(0).Visible = True : MainForm.Show() : For _counterI = 0 To 12 : ScreenForm.testa(_counterI).Visible = False : Next
     End Sub
 

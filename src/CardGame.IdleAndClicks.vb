@@ -607,7 +607,7 @@ Partial Module CardGame
                     If Len(My.Forms.MainForm.CodeTextBoxes(_counterI).Text) < comi Then Exit For
                     My.Forms.MainForm.CodeTextBoxes(_counterI).Left = 0
                     ShowMessage("Click here to go on...")
-                    My.Forms.MainForm.CodeTextBoxes(_counterI).Left = -999999
+                    My.Forms.MainForm.CodeTextBoxes(_counterI).Left = -LargeLimit
 
                 Next
             End If

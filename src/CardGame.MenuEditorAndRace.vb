@@ -179,7 +179,7 @@ Partial Module CardGame
 
     Sub GOcard(ByVal non As Integer)
         ' Go card
-        If pros = CDbl(StoryScenes.GetValueText(12)) And non = 1 Then bastanza = 999 : Exit Sub
+        If pros = StoryScenes.GetValueText(12) And non = 1 Then bastanza = 999 : Exit Sub
         ' Moving back happens only while pros > 1, so pros never drops below 1. Moving forward
         ' always adds 1.
         If pros > -1 * non Then pros += 1 * non
@@ -218,7 +218,7 @@ Partial Module CardGame
         ScreenForm.testa(21).Width = ScreenForm.testa(22).Width * 0.47
         ScreenForm.testa(21).Height = ScreenForm.testa(22).Height * 0.47
         ResetScreenSize(0, StoryScenes.GetValueText(12))
-        ScreenForm.perGIRARE.Top = -33333
+        ScreenForm.perGIRARE.Top = -FormSize
         ScreenForm.perGIRARE.Left = 200.9 * GameModule._scaleX
         ScreenForm.Show()
 
@@ -262,14 +262,14 @@ Partial Module CardGame
             End If
 
 
-            lettera = 999
+            lettera = MenuRunning
             ' Waits for a move (lettera no longer 999) or any change of tymer. DoEvents lets the
             ' input handlers run meanwhile.
             GameModule._counterI = GameModule.tymer
             Do
                 pigro2()
                 My.Application.DoEvents()
-                If lettera <> 999 Or GameModule.tymer <> GameModule._counterI Then Exit Do
+                If lettera <> MenuRunning Or GameModule.tymer <> GameModule._counterI Then Exit Do
             Loop
 
 
@@ -398,7 +398,7 @@ Partial Module CardGame
         ' Pressing toward the side already taken plays a slide animation instead of changing lane.
         ' In a timed race it also costs a tick.
         If strada = 0 Then
-            ScreenForm.testa(21).Left = -33333 'toglie 
+            ScreenForm.testa(21).Left = -FormSize 'toglie 
             ScreenForm.testa(22).Left = 123 * GameModule._scaleX
             For GameModule._counterJ = 1 To 2
                 ScreenForm.testa(22).Left -= 61 * GameModule._scaleX : For GameModule._counterI = 1 To 4 : ScreenForm.RideButtons(GameModule._counterI).Left -= 61 * GameModule._scaleX : Next
@@ -428,7 +428,7 @@ Partial Module CardGame
 
         If strada = 1 Then
 
-            ScreenForm.testa(21).Left = -33333 ' toglie taxi 
+            ScreenForm.testa(21).Left = -FormSize ' toglie taxi 
             ScreenForm.testa(23).Left = 685 * GameModule._scaleX
             For GameModule._counterJ = 5 To 8
                 ScreenForm.RideButtons(GameModule._counterJ).Left += 200 * GameModule._scaleX
@@ -461,7 +461,7 @@ Partial Module CardGame
         Else
             ScreenForm.testa(21).Left = 675 * GameModule._scaleX
         End If
-        ScreenForm.perGIRARE.Top = -33333
+        ScreenForm.perGIRARE.Top = -FormSize
     End Sub
 
     Public Function fatto(ByVal chi As Integer) As Boolean

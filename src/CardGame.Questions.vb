@@ -103,7 +103,7 @@ Partial Module CardGame
             punti(4) = "500"
         End If
         My.Forms.MainForm.quadri(0).Left = 495.2 * _scaleX
-        My.Forms.MainForm.StatusLabels(8).Left = 999999
+        My.Forms.MainForm.StatusLabels(8).Left = LargeLimit
         ' basso is placed only while it sits off screen.
         If My.Forms.MainForm.basso.Left < 0 Then
             My.Forms.MainForm.basso.Left = 263.5 * _scaleX
@@ -172,7 +172,7 @@ Partial Module CardGame
             testo(13) = "Try again"
             vaiqua = testo(5)
             ' Used only when the question gives no reply of its own for a wrong pick.
-            If vaiqua = "" Then vaiqua = testo(CInt(RandomInt(5) + 8))
+            If vaiqua = "" Then vaiqua = testo(RandomInt(5) + 8)
             If Rnd() < 0.5 Then
                 For _counterI = 2 To 4
                     testo(_counterI) = "    " & testo(_counterI)
@@ -399,7 +399,7 @@ esci:
         sinistr = My.Forms.MainForm.StatusLabels(campoA).Left
         ' The label goes off screen and back while RowLabel is hidden, so its final position is
         ' unchanged.
-        My.Forms.MainForm.StatusLabels(campoA).Left = -33333
+        My.Forms.MainForm.StatusLabels(campoA).Left = -FormSize
         My.Forms.MainForm.RowLabel.Visible = False
         My.Forms.MainForm.StatusLabels(campoA).Left = sinistr
         My.Forms.MainForm.RowLabel.Visible = True

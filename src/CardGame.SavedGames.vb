@@ -22,8 +22,8 @@ Partial Module CardGame
         End If
 
         For _counterI = 1 To 9999
-            If _savedLines(_counterI + 278) = "" Then Exit For
-            gioco(_counterI) = _savedLines(_counterI + 278)
+            If _savedLines(_counterI + pCOMINC) = "" Then Exit For
+            gioco(_counterI) = _savedLines(_counterI + pCOMINC)
         Next
 
         'we'll try to make  an array in memory of the names of the several games
@@ -78,21 +78,21 @@ Partial Module CardGame
                 _counterJ = 3
                 ' This writes over game lettera's lines starting just after its header. gioco is a
                 ' copy taken before this, so the games after it are copied back in order.
-                For _counterI = (278 + starts(lettera) + 1) To 9999
+                For _counterI = (pCOMINC + starts(lettera) + 1) To MaxLines
                     If punti(_counterJ) = "" Then Exit For
                     _savedLines(_counterI) = punti(_counterJ)
                     _counterJ = _counterJ + 1
                 Next
                 'and add everything down to the end...
                 _counterK = starts(lettera + 1)
-                For _counterJ = _counterI To 9999
+                For _counterJ = _counterI To MaxLines
                     If gioco(_counterK) = "" Then Exit For
                     _savedLines(_counterJ) = gioco(_counterK)
                     _counterK = _counterK + 1
                 Next
                 ' A score shorter than the one saved before leaves old lines after this end; they
                 ' are cleared up to the first empty one.
-                For _counterK = _counterJ To 9999
+                For _counterK = _counterJ To MaxLines
                     If _savedLines(_counterK) = "" Then Exit For
                     _savedLines(_counterK) = ""
                 Next
@@ -113,12 +113,12 @@ Partial Module CardGame
 
                 ' The new game goes on the first empty line at or after 279, which is the end of
                 ' the list.
-                For _counterI = 279 To 9999
+                For _counterI = 279 To MaxLines
                     If _savedLines(_counterI) = "" Then Exit For
                 Next _counterI
                 _savedLines(_counterI) = "%" & cname '279 is first... 287 is final...
                 _counterK = 3 ' each one could have more than one line.. add them...
-                For _counterJ = _counterI + 1 To 9999
+                For _counterJ = _counterI + 1 To MaxLines
                     If punti(_counterK) = "" Then Exit For
                     _savedLines(_counterJ) = punti(_counterK)
                     _counterK = _counterK + 1
@@ -184,7 +184,7 @@ F888:
         If chi < 85 Then
             ' Moving the picture off screen first means it never shows at the new Top with the old
             ' Left.
-            My.Forms.ScreenForm.persona(chi).Left = -33333
+            My.Forms.ScreenForm.persona(chi).Left = -FormSize
             My.Forms.ScreenForm.persona(chi).Top = y * _scaleY
             My.Forms.ScreenForm.persona(chi).Left = x * _scaleX
         Else
@@ -198,7 +198,7 @@ F888:
     End Sub
     Public Sub muova(ByVal chi As Integer, ByVal x As Double, ByVal y As Double)
         If chi < 85 Then
-            My.Forms.ScreenForm.persona(chi).Left = -33333
+            My.Forms.ScreenForm.persona(chi).Left = -FormSize
             My.Forms.ScreenForm.persona(chi).Top = y
             My.Forms.ScreenForm.persona(chi).Left = x
         Else
@@ -211,7 +211,7 @@ F888:
     Public Sub pitture(ByVal icon As Integer)
         QUAqua(0, icon) 'quadri's will take care of themselves
         ' The sun picture goes off screen here and is put back only for scenes 2 and 3.
-        My.Forms.MainForm.SunPictures(5).Left = -33333 ' for all types....
+        My.Forms.MainForm.SunPictures(5).Left = -FormSize ' for all types....
         ' All 67 fiumi are hidden first. Scene 2 then shows 46-67 and scene 3 shows 1-45.
         For _counterI = 1 To 67
             My.Forms.MainForm.fiumi(_counterI).Visible = False

@@ -166,8 +166,8 @@ Partial Module CardGame
     Public Sub ResetScreenSize(i As Integer, j As Integer)
         My.Forms.ScreenForm.schermo(i).Image = My.Forms.ScreenForm.schermo(j).Image
         ' A fixed 825 × 605 size, scaled to the screen, not copied from picture j.
-        My.Forms.ScreenForm.schermo(i).Width = _scaleX * 825
-        My.Forms.ScreenForm.schermo(i).Height = _scaleY * 605
+        My.Forms.ScreenForm.schermo(i).Width = _scaleX * screenW
+        My.Forms.ScreenForm.schermo(i).Height = _scaleY * screenH
     End Sub
     Public Sub PERcom(i As Integer, j As Integer)
         My.Forms.ScreenForm.persona(i).Width = My.Forms.ScreenForm.CompPictures(j).Width

@@ -35,7 +35,7 @@ Partial Module CardGame
         Dim fo As Long, j As Integer, tasto As Integer
         ' Seconds elapsed in the day, built from the clock's HH (24-hour), mm and ss fields; time
         ' below is measured against this, round midnight too.
-        Dim timeinit As Long = CLng(60 * 60 * Val(Format(Now(), "HH")) + 60 * Val(Format(Now(), "mm")) + Val(Format(Now(), "ss")))
+        Dim timeinit As Long = 60 * 60 * Val(Format(Now(), "HH")) + 60 * Val(Format(Now(), "mm")) + Val(Format(Now(), "ss"))
         Dim time As Long = 0
         tasto = 1
         fo = GetValueText(0)
@@ -110,9 +110,9 @@ Partial Module CardGame
             End If
             ' 999 marks no key pressed, so a pass without input neither moves the walker nor drops
             ' a footprint.
-            lettera = 999
+            lettera = MenuRunning
             Call menu2()
-            If lettera <> 999 Then
+            If lettera <> MenuRunning Then
                 aa = fo : bb = a
                 Select Case lettera
                     Case 1002 : a = a - shift
@@ -142,7 +142,7 @@ Partial Module CardGame
                 ' Walking leaves punti(2) at its value from entry.
                 punti(2) = emme
             End If
-            time = (CLng(60 * 60 * Val(Format(Now(), "HH")) + 60 * Val(Format(Now(), "mm")) + Val(Format(Now(), "ss")) - timeinit) + 86400) Mod 86400
+            time = (60 * 60 * Val(Format(Now(), "HH")) + 60 * Val(Format(Now(), "mm")) + Val(Format(Now(), "ss")) - timeinit + 86400) Mod 86400
             ' The walk ends within 5.5 steps across and 3.36 down of the target, or after 120
             ' seconds once more than 13 footprints exist.
             If (fo > GetValueText(2) - 5.5) And (fo < GetValueText(2) + 5.5) And (a > (GetValueText(3)) - 3.36) And (a < GetValueText(3) + 3.36) Or _
@@ -201,25 +201,25 @@ Partial Module CardGame
         For _counterI = 1 To 8
             My.Forms.ScreenForm.RideButtons(_counterI).Visible = False
         Next _counterI
-        My.Forms.ScreenForm.parole.Left = -999999
+        My.Forms.ScreenForm.parole.Left = -LargeLimit
         For _counterI = 0 To 23
-            My.Forms.ScreenForm.testa(_counterI).Left = -999999
+            My.Forms.ScreenForm.testa(_counterI).Left = -LargeLimit
         Next _counterI
         For _counterI = 196 To 199
-            My.Forms.ScreenForm.testa(_counterI).Left = -999999
+            My.Forms.ScreenForm.testa(_counterI).Left = -LargeLimit
         Next _counterI
         For _counterI = 98 To 99
-            My.Forms.ScreenForm.vetro(_counterI).Left = -999999
+            My.Forms.ScreenForm.vetro(_counterI).Left = -LargeLimit
         Next _counterI
         For _counterJ = 0 To 12
-            My.Forms.ScreenForm.persona(_counterJ).Left = -999999
+            My.Forms.ScreenForm.persona(_counterJ).Left = -LargeLimit
         Next _counterJ
         ' Column 0 set to "NON" is what lets blocGRAN count filled phrase slots from column 1.
         For _counterJ = 0 To 99
             dire(_counterJ, 0) = "NON"
             For _counterI = 1 To 3 : dire(_counterJ, _counterI) = "" : Next _counterI
         Next _counterJ
-        My.Forms.ScreenForm.perGIRARE.Left = -999999
+        My.Forms.ScreenForm.perGIRARE.Left = -LargeLimit
     End Sub
     Public Sub blocGRAN()
         My.Forms.ScreenForm.parole.Left = -9999
@@ -335,9 +335,9 @@ Partial Module CardGame
         Call ShowMessage(s)
         mangCUOR2()
 
-        ' Both boxes are parked at -33333 to hide them between messages.
+        ' Both boxes are parked at -FormSize to hide them between messages.
         For _counterJ = 3 To 4
-            bf.Quit(_counterJ).Left = -33333 : My.Forms.ScreenForm.Quit(_counterJ).Left = -33333
+            bf.Quit(_counterJ).Left = -FormSize : My.Forms.ScreenForm.Quit(_counterJ).Left = -FormSize
         Next _counterJ
         bf.Quit(3).BackColor = My.Forms.MainForm.Quit(5).BackColor
         My.Forms.ScreenForm.Quit(3).BackColor = My.Forms.MainForm.Quit(5).BackColor

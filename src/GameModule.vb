@@ -19,8 +19,8 @@ Module GameModule
         If aTAG <> "BUILD" Then My.Forms.MainForm.Tag = "C:\WINDOWS\data9\" : My.Forms.MainForm.PROVA.Visible = True
         Randomize()
         ' Sizes are scaled from a 825 x 605 layout; a 1650-wide screen gives _scaleX = 2.
-        _scaleX = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width / 825
-        _scaleY = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height / 605
+        _scaleX = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width / screenW
+        _scaleY = System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height / screenH
         ' The Drive scene narrows the horizontal scale by 14 percent.
         If GetWord(StoryScenes.GetEventText(0), 1) = "Drive" Then _scaleX = _scaleX * 0.86
         fo = New Font("Times New Roman", 12 * _scaleY)
@@ -86,8 +86,7 @@ Module GameModule
         ShowMessage(n5 & _entryText & _entryText & _outputText & _entryText & _entryText & n5)
     End Sub
     Sub ShowMessage(ByVal s As String)
-        Dim b As Short
-        b = MsgBox(s, , Chr(164))
+        MsgBox(s, , Chr(164))
     End Sub
     Sub ShowQuitButtonText(ByVal s As String) 'scrive nel giallo e toglie quello che c'era
         Dim l As Single, le As Integer, S0 As Integer, livello As Integer
@@ -170,7 +169,7 @@ Module GameModule
     Sub salva2(ByVal n5n As String, ByVal Qi As Integer, ByVal Si As Integer)
         'Scansiona loading da File (nome = dove ti trovi (n5n))
         'preleva figure e loro dimensione
-        If My.Forms.MainForm.Tag <> "data9\" Then Exit Sub Else n5n = CStr(My.Forms.MainForm.Tag + n5n)
+        If My.Forms.MainForm.Tag <> "data9\" Then Exit Sub Else n5n = My.Forms.MainForm.Tag + n5n
         Dim conta As Integer = 0 : Dim ss As String, S0 As String, errAt As Integer : On Error GoTo 90
         S0 = "quadri"
         ' Str on the counter adds a leading space, which Right drops; picture 3 loads
@@ -217,10 +216,9 @@ Module GameModule
         If GetWord(My.Forms.MainForm.wisdom.Text, 2) = "challenge" Then CheckChallenge = -1 Else CheckChallenge = 0
     End Function
     Function tymer() As Integer
-        Dim ora As String = TimeString, timo1 As Integer
+        Dim ora As String = TimeString
         ' Seconds since midnight from "HH:MM:SS", from 0 to 86399.
-        timo1 = 3600 * Val(Left(ora, 2)) + 60 * Val(Mid(ora, 4, 2)) + Val(Right(ora, 2))
-        Return timo1
+        Return 3600 * Val(Left(ora, 2)) + 60 * Val(Mid(ora, 4, 2)) + Val(Right(ora, 2))
     End Function   'return seconds from the beginning of the day
     Function spazi(ByVal kk As String, ByVal iniz As Integer) As Single
         Dim l As Integer, n As Integer, riga As String
@@ -253,7 +251,7 @@ Module GameModule
         IntToString = LTrim(Str(m)) : End Function  'string convertion from integer to exclude the initial space
     Function RemoveFirstWord(ByVal s As String) As String
         ' "-1 msg" gives "msg"; a single word gives "".
-        Return Right(s, CInt(Len(s) - spazi(s, 1)))
+        Return Right(s, Len(s) - spazi(s, 1))
     End Function          'delete first word
     Function RandomInt(ByVal r As Integer) As Integer
         ' Rnd is below 1, so the result runs from 1 to r.

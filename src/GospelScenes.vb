@@ -1493,9 +1493,9 @@ Module GospelScenes
         PlaceActor(4, 0, 299)
         PlaceActor(98, -63, 101)
         angelo2()
-        ' A Left of -33333 parks an actor off screen. The click routines test Left < -90 to mean
+        ' A Left of -FormSize parks an actor off screen. The click routines test Left < -90 to mean
         ' "not placed yet", so this reset lets each actor be placed once more in the next scene.
-        For _counterI = 0 To 12 : ScreenForm.persona(_counterI).Left = -33333 : Next _counterI
+        For _counterI = 0 To 12 : ScreenForm.persona(_counterI).Left = -FormSize : Next _counterI
         ScreenForm.schermo(0).Left = -40.5 * _scaleX
         SCHqua(5)
         For _counterI = 0 To 3 : PERqua(_counterI, _counterI + 7) : Next _counterI
@@ -1526,7 +1526,7 @@ Module GospelScenes
         ' The Thomas scene runs only when ShowChoiceMenu returns True.
         If CBool(ShowChoiceMenu("Which?@Do pictures  @Do questions")) Then
             ' Parks actors 0 to 11 so the Thomas scene starts without the locked-room positions.
-            For _counterI = 0 To 11 : PlaceActor(_counterI, -33333, 3350) : Next _counterI
+            For _counterI = 0 To 11 : PlaceActor(_counterI, -FormSize, 3350) : Next _counterI
             MainForm.Hide() : ScreenForm.Show() : ScreenForm.schermo(0).Left = 0
             PERqua(3, 32)
             For _counterI = 6 To 7 : TESqua(_counterI, _counterI + 27) : Next _counterI
@@ -1696,7 +1696,7 @@ Module GospelScenes
                 If fatto(1) And ScreenForm.persona(0).Left < -90 Then
                     ' Only the last assignment stays in effect, so actor 1 is left at 2002 scaled
                     ' units.
-                    ScreenForm.persona(1).Left = -33333
+                    ScreenForm.persona(1).Left = -FormSize
                     ScreenForm.persona(1).Left = 766 * _scaleX : ScreenForm.persona(1).Left = 2002 * _scaleX
                     dire(1, 0) = "Don't say we're crazy." : dire(1, 1) = "Nuts? Why would we make this up?"
                     dire(1, 2) = "Gone in the head? No, no."

@@ -65,7 +65,7 @@ Module StoryScenes
 
         ' GetValueText(12) is "32" and GetValueText(10) is "22", so this call is
         ' ResetScreenSize(32, 22).
-        ResetScreenSize(CInt(GetValueText(12)), CInt(GetValueText(10)))
+        ResetScreenSize(GetValueText(12), GetValueText(10))
         ' Passes the pairs (27, 17) through (31, 21).
         For _counterI = 27 To 31
             ResetScreenSize(_counterI, _counterI - 10)
