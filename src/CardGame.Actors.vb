@@ -131,12 +131,12 @@ Partial Module CardGame
             .Left = 0 : .Top = 0
         End With
     End Sub
-    Function ConvertToUnitsA(ByVal ii As Integer) As Integer
+    Function TwipsToPixelsX(ByVal ii As Integer) As Integer
         ' The result is rounded to Integer; 100 gives 6.86, stored as 7.
-        ConvertToUnitsA = ii / 14.57
+        TwipsToPixelsX = ii / 14.57
     End Function
-    Function ConvertToUnitsB(ByVal ii As Integer) As Integer
-        ConvertToUnitsB = ii / 15
+    Function TwipsToPixelsY(ByVal ii As Integer) As Integer
+        TwipsToPixelsY = ii / 15
     End Function
     Sub pianta1(ByVal posizione As Integer, ByVal io As Integer, ByVal sbaX As Integer, ByVal sbaY As Integer)
         menu2()
@@ -150,13 +150,13 @@ Partial Module CardGame
             posizione += 1 : TESqua(Math.Abs(1 - io), posizione + GetValueText(5) - 1)
             If lettera = 1 Or lettera = 5 Then : For _counterI = 1 To 3
                     ScreenForm.testa(0).Left = -FormSize : ScreenForm.testa(1).Left = -FormSize
-                    ScreenForm.testa(io).Top -= ConvertToUnitsB(2999.9700000000003) * _scaleY * dir : ScreenForm.testa(Math.Abs(io - 1)).Top = (ScreenForm.testa(io).Top + ConvertToUnitsB(SsuLimit) * _scaleY * dir)
+                    ScreenForm.testa(io).Top -= TwipsToPixelsY(2999.9700000000003) * _scaleY * dir : ScreenForm.testa(Math.Abs(io - 1)).Top = (ScreenForm.testa(io).Top + TwipsToPixelsY(ScreenHeightTwips) * _scaleY * dir)
                     ScreenForm.testa(0).Left = 0 : ScreenForm.testa(1).Left = 0
                 Next
             Else
                 For _counterI = 1 To 3
                     ScreenForm.testa(0).Top = -FormSize : ScreenForm.testa(1).Top = -FormSize
-                    ScreenForm.testa(io).Left -= ConvertToUnitsA(3988.96011) * _scaleX * dir : ScreenForm.testa(Math.Abs(io - 1)).Left = (ScreenForm.testa(io).Left + ConvertToUnitsA(SatLimit) * _scaleX * dir)
+                    ScreenForm.testa(io).Left -= TwipsToPixelsX(3988.96011) * _scaleX * dir : ScreenForm.testa(Math.Abs(io - 1)).Left = (ScreenForm.testa(io).Left + TwipsToPixelsX(ScreenWidthTwips) * _scaleX * dir)
                     ScreenForm.testa(0).Top = 0 : ScreenForm.testa(1).Top = 0
                 Next
             End If
@@ -167,9 +167,9 @@ Partial Module CardGame
 
         ElseIf lettera = 1 Or lettera = 5 Then
             ' Drift grows by a sixteenth of a tile per call and stops near a quarter of a tile.
-            If dir * (0 - sbaY) < (ConvertToUnitsB(SsuLimit) * _scaleY / 4) Then : sbaY -= (ConvertToUnitsB(SsuLimit) * _scaleY / 16) * dir : End If
-        ElseIf dir * (0 - sbaX) < (ConvertToUnitsA(SatLimit) * _scaleX / 4) Then
-            sbaX -= (ConvertToUnitsA(SatLimit) * _scaleX / 16) * dir
+            If dir * (0 - sbaY) < (TwipsToPixelsY(ScreenHeightTwips) * _scaleY / 4) Then : sbaY -= (TwipsToPixelsY(ScreenHeightTwips) * _scaleY / 16) * dir : End If
+        ElseIf dir * (0 - sbaX) < (TwipsToPixelsX(ScreenWidthTwips) * _scaleX / 4) Then
+            sbaX -= (TwipsToPixelsX(ScreenWidthTwips) * _scaleX / 16) * dir
         End If
         ScreenForm.testa(io).Left = sbaX : ScreenForm.testa(io).Top = sbaY
 

@@ -290,7 +290,7 @@ Partial Module CardGame
                 GospelScenes.ShowCrossScene()
 
             Case "1 " & StoryScenes.GetEventText(6)
-                GospelScenes.RomanSceneEnd()
+                GospelScenes.StartRomansScene()
 
 
             Case "0 " & StoryScenes.GetEventText(7)
@@ -357,7 +357,7 @@ Partial Module CardGame
             sBAS = ultimo6(_counterI)
             sBAS = RemoveFirstWord(sBAS)
 
-            My.Forms.MainForm.basso.Text = My.Forms.MainForm.basso.Text & sBAS & _entryText
+            My.Forms.MainForm.basso.Text = My.Forms.MainForm.basso.Text & sBAS & _lineBreak
         Next
 
         Dim bo As Single, bG As Int32, bbA As Int32, bbW As Int32
@@ -381,10 +381,10 @@ Partial Module CardGame
 
             ' This widens buttons more than the screen scale. For example, _scaleX 1.5 gives a
             ' factor of 1.75, and bo 22 gives (3.44 + 181.5) * 1.75, about 323.6.
-            Duration = (_scaleX - 1) / 2
-            If _scaleX < 1 Then Duration = 0
+            WidthBoost = (_scaleX - 1) / 2
+            If _scaleX < 1 Then WidthBoost = 0
             For _counterI = 0 To boW
-                My.Forms.MainForm.ActionButtons(_counterI).Width = (3.44 + bo * 8.25) * (_scaleX + Duration)
+                My.Forms.MainForm.ActionButtons(_counterI).Width = (3.44 + bo * 8.25) * (_scaleX + WidthBoost)
             Next
         End If
 
@@ -604,10 +604,10 @@ Partial Module CardGame
                 For _counterI = 1 To 8
                     ' The help pages are shown one at a time. The loop stops at the first box with
                     ' fewer than comi characters.
-                    If Len(My.Forms.MainForm.CodeTextBoxes(_counterI).Text) < comi Then Exit For
-                    My.Forms.MainForm.CodeTextBoxes(_counterI).Left = 0
+                    If Len(My.Forms.MainForm.HelpPageBoxes(_counterI).Text) < comi Then Exit For
+                    My.Forms.MainForm.HelpPageBoxes(_counterI).Left = 0
                     ShowMessage("Click here to go on...")
-                    My.Forms.MainForm.CodeTextBoxes(_counterI).Left = -LargeLimit
+                    My.Forms.MainForm.HelpPageBoxes(_counterI).Left = -FarOffScreen
 
                 Next
             End If

@@ -23,24 +23,24 @@ Partial Module CardGame
             d3 = "       ...menu 3 is [type title/ explore items/ response to item]"
             d4 = "Then play each menu [with pink buttons]"
             d5 = "K E E P   T H A T   M E N U?   [Yes/No]      'No' deletes that menu."
-            MainForm.column1.Text = d1 & MainForm.CodeTextBoxes(0).Text & MainForm.CodeTextBoxes(0).Text & MainForm.CodeTextBoxes(0).Text & MainForm.CodeTextBoxes(0).Text & d2 & MainForm.CodeTextBoxes(0).Text & d6 & MainForm.CodeTextBoxes(0).Text & d3 & MainForm.CodeTextBoxes(0).Text & _
-                MainForm.CodeTextBoxes(0).Text & MainForm.CodeTextBoxes(0).Text & d4 & MainForm.CodeTextBoxes(0).Text & MainForm.CodeTextBoxes(0).Text & MainForm.CodeTextBoxes(0).Text & d5
+            MainForm.column1.Text = d1 & MainForm.HelpPageBoxes(0).Text & MainForm.HelpPageBoxes(0).Text & MainForm.HelpPageBoxes(0).Text & MainForm.HelpPageBoxes(0).Text & d2 & MainForm.HelpPageBoxes(0).Text & d6 & MainForm.HelpPageBoxes(0).Text & d3 & MainForm.HelpPageBoxes(0).Text & _
+                MainForm.HelpPageBoxes(0).Text & MainForm.HelpPageBoxes(0).Text & d4 & MainForm.HelpPageBoxes(0).Text & MainForm.HelpPageBoxes(0).Text & MainForm.HelpPageBoxes(0).Text & d5
             MainForm.column1.Visible = True
-            GameModule.ShowMessage("There are 3 menus for your data;" & GameModule._entryText & "2 are right and wrong menus and the third is an explore menu (all right).")
+            GameModule.ShowMessage("There are 3 menus for your data;" & GameModule._lineBreak & "2 are right and wrong menus and the third is an explore menu (all right).")
             GameModule.ShowMessage("Click 'Cancel' to keep your old data.")
         End If
 
         Dim b As Integer, z As String, c As Integer, i As Integer
 
-        ' Duration is used here as a flag: -1 means type menu 1, 0 means skip it. It stays -1 only
+        ' WidthBoost is used here as a flag: -1 means type menu 1, 0 means skip it. It stays -1 only
         ' when dif = 0 or the player answers Yes.
-        Duration = -1
+        WidthBoost = -1
         If dif = 0 Then GoTo 1
         If MsgBox("Type in menu 1?", MsgBoxStyle.YesNoCancel, Chr(164)) = MsgBoxResult.Yes Then GoTo 1
-        Duration = 0
+        WidthBoost = 0
 1:
 
-        If Duration <> 0 Then
+        If WidthBoost <> 0 Then
             domanda("question", 1)
             giusto(2)
             sbaglio(4, "", dif)
@@ -138,7 +138,7 @@ Partial Module CardGame
 
             c = FieldIndex("M", i, var)
             If GameModule.GetWord(GameModule._savedLines(c), 1) <> "" Then
-                ShowAnswerItems(GameModule.IntToString(i) + " " + z)
+                AskOwnQuestion(GameModule.IntToString(i) + " " + z)
                 If MsgBox("KEEP  THAT  MENU?", MsgBoxStyle.YesNo, Chr(164)) = MsgBoxResult.No Then   'clears bits
                     ' Clears tCOMINC lines from the start of the M field. The ME lines are left as
                     ' they are.
@@ -183,7 +183,7 @@ Partial Module CardGame
         ' Moving back happens only while pros > 1, so pros never drops below 1. Moving forward
         ' always adds 1.
         If pros > -1 * non Then pros += 1 * non
-        ResetScreenSize(0, pros)
+        SCHsch(0, pros)
     End Sub
 
 
@@ -217,13 +217,13 @@ Partial Module CardGame
         ScreenForm.testa(21).Left = 89.1 * GameModule._scaleX
         ScreenForm.testa(21).Width = ScreenForm.testa(22).Width * 0.47
         ScreenForm.testa(21).Height = ScreenForm.testa(22).Height * 0.47
-        ResetScreenSize(0, StoryScenes.GetValueText(12))
+        SCHsch(0, StoryScenes.GetValueText(12))
         ScreenForm.perGIRARE.Top = -FormSize
         ScreenForm.perGIRARE.Left = 200.9 * GameModule._scaleX
         ScreenForm.Show()
 
 
-        ResetScreenSize(0, pros)
+        SCHsch(0, pros)
 
         If presto = 0 Then GameModule.ShowMessage("MOUSE-CLICK the yellow    <-- -->" & Chr(13) & Chr(13) & "If something gets in your way go to other side.")
 
@@ -326,7 +326,7 @@ Partial Module CardGame
                             If GameModule._counterI = StoryScenes.GetValueText(12) - 5 Then
                                 For GameModule._counterJ = 5 To 8 : ScreenForm.RideButtons(GameModule._counterJ).Visible = True : Next
                             End If
-                            ResetScreenSize(0, StoryScenes.GetValueText(12) - GameModule._counterI)
+                            SCHsch(0, StoryScenes.GetValueText(12) - GameModule._counterI)
                             ScreenForm.schermo(1).Top = tCOMINC
                             GameModule.ShowMessage(GameModule.IntToString(GameModule.RandomInt(22)) & " metres")
                             ScreenForm.schermo(1).Top = 0

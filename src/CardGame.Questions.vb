@@ -1,8 +1,8 @@
 Partial Module CardGame
 
-    Public DealerIndex%
+    Public ExploreCount%
 
-    Public Duration#
+    Public WidthBoost#
 
     Public Sub VUOLEstagionePunti()
         My.Forms.MainForm.StatusLabels(0).Text = "Which level?"
@@ -59,7 +59,7 @@ Partial Module CardGame
     Public Sub SCHIOCCrifr()
 
     End Sub
-    Public Sub HideSuns()
+    Public Sub ShowCurrentSun()
         For _counterK = 1 To 4
             My.Forms.MainForm.SunPictures(_counterK).Left = -999
         Next
@@ -103,7 +103,7 @@ Partial Module CardGame
             punti(4) = "500"
         End If
         My.Forms.MainForm.quadri(0).Left = 495.2 * _scaleX
-        My.Forms.MainForm.StatusLabels(8).Left = LargeLimit
+        My.Forms.MainForm.StatusLabels(8).Left = FarOffScreen
         ' basso is placed only while it sits off screen.
         If My.Forms.MainForm.basso.Left < 0 Then
             My.Forms.MainForm.basso.Left = 263.5 * _scaleX
@@ -249,13 +249,13 @@ esci:
 
     Public Function CheckExploreWarning%()
         Dim risposta%
-        If ((DealerIndex < 1) And CheckChallenge()) Then
+        If ((ExploreCount < 1) And CheckChallenge()) Then
             risposta = MsgBox("  ...oops!        Explore a couple", MsgBoxStyle.OkOnly, "Y O U    G E T    W E A K E R ...")
             CheckExploreWarning = 0
             Exit Function
         End If
         ' The counter is reset only when no warning is shown.
-        DealerIndex = 0
+        ExploreCount = 0
         CheckExploreWarning = -1
     End Function
     Public Function goNEXT(ByVal n$) As Boolean
@@ -278,11 +278,11 @@ esci:
         For _counterI = 2 To 20
             Dim y$
             y = UCase(My.Forms.MainForm.ActionButtons(Int(_counterI)).Text)
-            ' DealerIndex grows when another visible button besides the chosen one passes goNEXT.
+            ' ExploreCount grows when another visible button besides the chosen one passes goNEXT.
             If ((lettera <> _counterI) And My.Forms.MainForm.ActionButtons(_counterI).Visible And goNEXT(y) = True) Then _counterJ = 1
 
         Next
-        If _counterJ Then DealerIndex = DealerIndex + 1
+        If _counterJ Then ExploreCount = ExploreCount + 1
         Exit Sub
     End Sub
     Public Sub bisciaCORRE(ByVal ALTObasso$)
@@ -389,7 +389,7 @@ esci:
             My.Forms.MainForm.StatusLabels(5).Visible = True
 
         End If
-        HideSuns()
+        ShowCurrentSun()
         Dim qualePALLINO%
         qualePALLINO = soleN()
         giallo3(0)

@@ -73,8 +73,8 @@ Partial Module CardGame
         If GetWord(SCRIVOlegge, 1) = "SCRIVO" Then
             salva("L") 'get punti and the saved lines loaded up... to search...we'll write them back to disk...
             My.Forms.MainForm.StatusLabels(1).Text = "                  Save  under  which  name?"
-            If PlayerTurn <> 0 Then
-                lettera = PlayerTurn ' user is reusing
+            If SavedGameIndex <> 0 Then
+                lettera = SavedGameIndex ' user is reusing
                 _counterJ = 3
                 ' This writes over game lettera's lines starting just after its header. gioco is a
                 ' copy taken before this, so the games after it are copied back in order.
@@ -123,7 +123,7 @@ Partial Module CardGame
                     _savedLines(_counterJ) = punti(_counterK)
                     _counterK = _counterK + 1
                 Next
-                PlayerTurn = k
+                SavedGameIndex = k
                 My.Forms.MainForm.StatusLabels(7).Text = cname : My.Forms.MainForm.StatusLabels(7).Visible = True
             End If
             salva("SCRIVE")
@@ -161,11 +161,11 @@ Partial Module CardGame
             ' A zero or non-number in punti(4) becomes 12, and the value is kept to 6 characters.
             If Val(punti(4)) = 0 Then punti(4) = "12" ' to avoid division by zero
             punti(4) = Left(punti(4), 6)
-            PlayerTurn = lettera
+            SavedGameIndex = lettera
             If GetWord(title, 1) = "BlankGame" Then
-                ' Setting PlayerTurn back to 0 makes a later save ask for a new name rather than write
+                ' Setting SavedGameIndex back to 0 makes a later save ask for a new name rather than write
                 ' over BlankGame.
-                PlayerTurn = 0 ' we read it, but we are NEVER going to SAVE here
+                SavedGameIndex = 0 ' we read it, but we are NEVER going to SAVE here
             End If
 
             My.Forms.MainForm.StatusLabels(7).Text = title : My.Forms.MainForm.StatusLabels(7).Visible = True
@@ -240,10 +240,10 @@ F888:
                 My.Forms.MainForm.SunPictures(5).Left = (GetValueText(15) + 494.85) * _scaleX
         End Select
     End Sub
-    Public Sub RevealAllAnswers() 'just for starting
-        ShowAnswerItems("1")
-        ShowAnswerItems("2")
-        ShowAnswerItems("3")
+    Public Sub AskOwnQuestions() 'just for starting
+        AskOwnQuestion("1")
+        AskOwnQuestion("2")
+        AskOwnQuestion("3")
     End Sub
     Public Function FieldIndex(ByVal s As String, ByVal i As Integer, ByVal j As Integer) As Integer
         If s = "M" Then
@@ -254,7 +254,7 @@ F888:
             FieldIndex = 64 * (j - 1) + tCOMINC + (i - 1) * 2 * comi + comi ' question
         End If
     End Function
-    Public Sub ShowAnswerItems(ByVal qq As String)
+    Public Sub AskOwnQuestion(ByVal qq As String)
         Dim ppp, fld As Integer, o As String
         Dim nn, bb, k As Integer, st As String
         nn = Val(GetWord(qq, 1)) ' get level... but first, figure out position
@@ -306,7 +306,7 @@ F888:
                     ShowMessage(o)
                 End If
                 ' The same card is asked again until a RIGHT answer is chosen.
-                ShowAnswerItems(qq)
+                AskOwnQuestion(qq)
             End If
         End If
     End Sub
@@ -336,34 +336,34 @@ F888:
             msg1 = "Type in the question..."
             xxx = xxx & "QUESTION>> "
         Else
-            msg1 = "This will make an 'exploring' menu list.  All are right choices." & _entryText & _entryText & "Type in title..."
+            msg1 = "This will make an 'exploring' menu list.  All are right choices." & _lineBreak & _lineBreak & "Type in title..."
             xxx = xxx & "TITLE>> "
         End If
-        t = InputBox("NEXT MENU PAGE.." & _entryText & _entryText & msg1, Chr(164))
+        t = InputBox("NEXT MENU PAGE.." & _lineBreak & _lineBreak & msg1, Chr(164))
         If Len(t) > 178 Then t = Left(t, 178)
         ' The "(By name)" prefix goes on after the 178-character cut, so the line can end up
         ' longer than 178.
         If GetWord(My.Forms.MainForm.StatusLabels(7).Text, 1) <> "" Then t = "(By " & My.Forms.MainForm.StatusLabels(7).Text & ")   " & t
         carta1(1) = xxx & t
         My.Forms.MainForm.column1.Text = " " : For row = 1 To vedi
-            My.Forms.MainForm.column1.Text = My.Forms.MainForm.column1.Text & My.Forms.MainForm.CodeTextBoxes(0).Text & carta1(row)
+            My.Forms.MainForm.column1.Text = My.Forms.MainForm.column1.Text & My.Forms.MainForm.HelpPageBoxes(0).Text & carta1(row)
         Next row
     End Sub
     Public Sub giusto(ByVal q As Integer)
         Dim answer As String = ""
         Dim j As Integer
-        answer = InputBox(carta1(1) & _entryText & _entryText & "Type in right answer" & Str(q - 1), Chr(164))
+        answer = InputBox(carta1(1) & _lineBreak & _lineBreak & "Type in right answer" & Str(q - 1), Chr(164))
         If Len(answer) > 90 Then answer = Left(answer, 90)
         If Len(answer) < 1 Then answer = "This is a right answer."
         carta1(q) = "RIGHT>> " & answer
         My.Forms.MainForm.column1.Text = ""
         For j = 1 To 22
-            My.Forms.MainForm.column1.Text = My.Forms.MainForm.column1.Text & My.Forms.MainForm.CodeTextBoxes(0).Text & carta1(j)
+            My.Forms.MainForm.column1.Text = My.Forms.MainForm.column1.Text & My.Forms.MainForm.HelpPageBoxes(0).Text & carta1(j)
         Next j
     End Sub
     Public Sub sbaglio(ByVal q As Integer, ByVal esplora As String, ByVal dif As Integer)
         Dim answer, secondo, terzo As String, j As Integer
-        My.Forms.MainForm.InputTextBox.Text = ChrW(13) & _entryText : My.Forms.MainForm.aiutoD.Text = My.Forms.MainForm.InputTextBox.Text
+        My.Forms.MainForm.InputTextBox.Text = ChrW(13) & _lineBreak : My.Forms.MainForm.aiutoD.Text = My.Forms.MainForm.InputTextBox.Text
         If esplora = "RIGHT" Then
             My.Forms.MainForm.InputTextBox.Text = My.Forms.MainForm.InputTextBox.Text & "Type in 'explore' menu item"
             secondo = "EXPLORE>> "
@@ -377,7 +377,7 @@ F888:
         End If
         answer = ""
         My.Forms.MainForm.column1.Text = " " : For j = 1 To vedi
-            My.Forms.MainForm.column1.Text = My.Forms.MainForm.column1.Text & My.Forms.MainForm.CodeTextBoxes(0).Text & carta1(j)
+            My.Forms.MainForm.column1.Text = My.Forms.MainForm.column1.Text & My.Forms.MainForm.HelpPageBoxes(0).Text & carta1(j)
         Next j
         ' The card is cut so that the prompt plus the typed-in text stay within 222 characters,
         ' with the text always shown in full.
@@ -392,13 +392,13 @@ F888:
         If Len(answer) > 90 Then answer = Left(answer, 90)
         carta1(q) = secondo & answer
         My.Forms.MainForm.column1.Text = " " : For j = 1 To vedi
-            My.Forms.MainForm.column1.Text = My.Forms.MainForm.column1.Text & My.Forms.MainForm.CodeTextBoxes(0).Text & carta1(j)
+            My.Forms.MainForm.column1.Text = My.Forms.MainForm.column1.Text & My.Forms.MainForm.HelpPageBoxes(0).Text & carta1(j)
         Next j
         ' A second word exists only when something was typed in. The response or hint then takes
         ' line q + 1, so each entry uses two card lines.
         If GetWord(carta1(q), 2) <> "" Then
             answer = "" : My.Forms.MainForm.column1.Text = " " : For j = 1 To vedi
-                My.Forms.MainForm.column1.Text = My.Forms.MainForm.column1.Text & My.Forms.MainForm.CodeTextBoxes(0).Text & carta1(j)
+                My.Forms.MainForm.column1.Text = My.Forms.MainForm.column1.Text & My.Forms.MainForm.HelpPageBoxes(0).Text & carta1(j)
             Next j
             ' When dif is 0 there is no prompt and the hint is fixed.
             If dif <> 0 Then answer = InputBox(Left(My.Forms.MainForm.column1.Text, 222 - Len(My.Forms.MainForm.aiutoD.Text)) & My.Forms.MainForm.aiutoD.Text, Chr(164)) Else answer = "No, try again"
@@ -408,7 +408,7 @@ F888:
             End If
             carta1(q + 1) = terzo & answer
             My.Forms.MainForm.column1.Text = " " : For j = 1 To vedi
-                My.Forms.MainForm.column1.Text = My.Forms.MainForm.column1.Text & My.Forms.MainForm.CodeTextBoxes(0).Text & carta1(j)
+                My.Forms.MainForm.column1.Text = My.Forms.MainForm.column1.Text & My.Forms.MainForm.HelpPageBoxes(0).Text & carta1(j)
             Next j
         End If
     End Sub

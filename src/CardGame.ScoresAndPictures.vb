@@ -163,7 +163,7 @@ Partial Module CardGame
         My.Forms.bf.alberi(i).Width = My.Forms.bf.alberi(j).Width
         My.Forms.bf.alberi(i).Height = My.Forms.bf.alberi(j).Height
     End Sub
-    Public Sub ResetScreenSize(i As Integer, j As Integer)
+    Public Sub SCHsch(i As Integer, j As Integer)
         My.Forms.ScreenForm.schermo(i).Image = My.Forms.ScreenForm.schermo(j).Image
         ' A fixed 825 × 605 size, scaled to the screen, not copied from picture j.
         My.Forms.ScreenForm.schermo(i).Width = _scaleX * screenW
@@ -230,7 +230,7 @@ Partial Module CardGame
             Case 2
                 _pendingText = My.Forms.MainForm.wisdom.Text
                 If My.Forms.MainForm.wisdom.Visible = False Then _pendingText = "easy"
-                _textBuffer = "                               " & UCase(GetEventText(0)) & _entryText & _entryText & "(At right) Your reading level is set to >>>>   " & UCase(_pendingText) & _entryText & _entryText & "(Sun icon) Your level/season >>>>>>>>>   " & UCase(My.Forms.MainForm.StatusLabels(3).Text) & _entryText & "One of four levels." & _entryText & _entryText & "(Beating heart icon) Your strength >>>>>  " & My.Forms.MainForm.StatusLabels(6).Text & _entryText & "Goes up and adds onto the total each time you understand something new.  If not, strength goes " & _entryText & _entryText & "(Under heart icon) Your total points >>>>   " & My.Forms.MainForm.StatusLabels(4).Text & _entryText & "How many years you have been doing the game." & _entryText & _entryText & "(Words at bottom) Your last 6 scores." & _entryText & _entryText & "(Large picture)  Shows your level/season, and goes with the sun icon." & _entryText & _entryText & "                    ....Your own questions, click 'Make up your own'" & _entryText & _entryText & "                    ....If you like, click on pictures for information."
+                _textBuffer = "                               " & UCase(GetEventText(0)) & _lineBreak & _lineBreak & "(At right) Your reading level is set to >>>>   " & UCase(_pendingText) & _lineBreak & _lineBreak & "(Sun icon) Your level/season >>>>>>>>>   " & UCase(My.Forms.MainForm.StatusLabels(3).Text) & _lineBreak & "One of four levels." & _lineBreak & _lineBreak & "(Beating heart icon) Your strength >>>>>  " & My.Forms.MainForm.StatusLabels(6).Text & _lineBreak & "Goes up and adds onto the total each time you understand something new.  If not, strength goes " & _lineBreak & _lineBreak & "(Under heart icon) Your total points >>>>   " & My.Forms.MainForm.StatusLabels(4).Text & _lineBreak & "How many years you have been doing the game." & _lineBreak & _lineBreak & "(Words at bottom) Your last 6 scores." & _lineBreak & _lineBreak & "(Large picture)  Shows your level/season, and goes with the sun icon." & _lineBreak & _lineBreak & "                    ....Your own questions, click 'Make up your own'" & _lineBreak & _lineBreak & "                    ....If you like, click on pictures for information."
                 ShowMessage(_textBuffer)
             Case 3 : facile()
             Case 4 : TREcarte(0)
@@ -259,7 +259,7 @@ Partial Module CardGame
         ' The extra page buttons show only when the list reaches punti(30). Otherwise only button
         ' 2 is shown.
         If punti(30) = "" Then _counterJ = 2
-        For _counterI = _counterJ To 2 : My.Forms.MainForm.GoButtons2(_counterI).Visible = True
+        For _counterI = _counterJ To 2 : My.Forms.MainForm.ListPageButtons(_counterI).Visible = True
         Next _counterI
         My.Forms.MainForm.column1.Visible = True
         pageSize = 33
@@ -268,14 +268,14 @@ Partial Module CardGame
             ' Page 1 lists indexes 5–38 and page 2 lists 38–71. The boundary entry appears on both
             ' pages.
             last = 5 + pageSize * page
-            My.Forms.MainForm.column1.Text = "TOTAL:-     " & punti(4) & _entryText & "  Heart:-         " & My.Forms.MainForm.StatusLabels(6).Text & _entryText & "  All:-"
+            My.Forms.MainForm.column1.Text = "TOTAL:-     " & punti(4) & _lineBreak & "  Heart:-         " & My.Forms.MainForm.StatusLabels(6).Text & _lineBreak & "  All:-"
             For _counterI = last - pageSize To last
                 ' If a page starts empty, page becomes 0 and menu2 is skipped. The previous
                 ' lettera of 0 then sets page back to 1, so "next" past the end wraps to the first
                 ' page.
                 If punti(last - pageSize) = "" Then page = 0
                 If punti(_counterI) = "" Then Exit For
-                My.Forms.MainForm.column1.Text = My.Forms.MainForm.column1.Text & _entryText & punti(_counterI)
+                My.Forms.MainForm.column1.Text = My.Forms.MainForm.column1.Text & _lineBreak & punti(_counterI)
             Next _counterI
             If page > 0 Then menu2()
             If lettera = 0 Then page = page + 1
@@ -285,7 +285,7 @@ Partial Module CardGame
         My.Forms.MainForm.column1.Visible = False
         My.Forms.MainForm.basso.Visible = True
         My.Forms.MainForm.bass1.Visible = True
-        For _counterI = 0 To 2 : My.Forms.MainForm.GoButtons2(_counterI).Visible = False
+        For _counterI = 0 To 2 : My.Forms.MainForm.ListPageButtons(_counterI).Visible = False
         Next _counterI
         ' Each button comes back as the menu left it.
         For Each button In shown : My.Forms.MainForm.ActionButtons(button.Key).Visible = button.Value
@@ -335,7 +335,7 @@ Partial Module CardGame
                 If _counterI <> 0 Then _savedLines(0) = "NO_SAVE" : salva("SCRIVE") : ShowMessage("CHANGE DONE. No [Controls] [Save] option.")
             Case 5 : ShowMessage("If updating, download from the following site:-") : ShowMessage("Google  'SCHOOLGAMES.EXAMPLE' then OUR_STORY/RESOURCES/ scroll down,")
             Case 6
-                ShowMessage("Jesus game         Ava, Hillview,          10593" & _entryText & "Jagara game       Zoe, Hillview,       9510" & _entryText & _entryText & "Horse race          Nora,  Hillview,    21sec.")
+                ShowMessage("Jesus game         Ava, Hillview,          10593" & _lineBreak & "Jagara game       Zoe, Hillview,       9510" & _lineBreak & _lineBreak & "Horse race          Nora,  Hillview,    21sec.")
             ' Shows the main menu, then comes back to this one.
             Case Is = 1000 : mostraPUNTI() : ShowOptionsMenu()
         End Select
@@ -356,14 +356,14 @@ Partial Module CardGame
         ShowBoomMessage("This is the speed...")
         If _counterK = 4170 Then My.Forms.MainForm.PROVA.Visible = True : My.Forms.ScreenForm.prova.Visible = True
         If _counterK = 4171 Then
-            choice = Val(InputBox("1    velocita" & _entryText & "2    boraring" & _entryText & "3    boom2" & _entryText & "4    cavallo 0" & _entryText & "12       VAgame koala" & _entryText & "13       VAdanza" & _entryText & "14       VAragazzi" & _entryText & "15        VApasqua" & _entryText & "16         VApianta" & _entryText & _entryText & _entryText, Chr(164)))
+            choice = Val(InputBox("1    velocita" & _lineBreak & "2    boraring" & _lineBreak & "3    boom2" & _lineBreak & "4    cavallo 0" & _lineBreak & "12       VAgame koala" & _lineBreak & "13       VAdanza" & _lineBreak & "14       VAragazzi" & _lineBreak & "15        VApasqua" & _lineBreak & "16         VApianta" & _lineBreak & _lineBreak & _lineBreak, Chr(164)))
             Select Case choice
                 ' The new speed is the typed number plus 99.
-                Case 1 : ShowMessage(velocita) : velocita = Val(InputBox("Velocita nuovo?" & _entryText & _entryText, Chr(164))) : velocita = velocita + 99
+                Case 1 : ShowMessage(velocita) : velocita = Val(InputBox("Velocita nuovo?" & _lineBreak & _lineBreak, Chr(164))) : velocita = velocita + 99
                 Case 2 : boraring()
                 Case 3 : My.Forms.MainForm.PROVA.Visible = False : boom2(0)
                 Case 4 : cavallo(0)
-                Case Is > 9 : ValidateChoice(choice)
+                Case Is > 9 : JumpToScene(choice)
                 Case Else : ShowMessage("NIENTE SCIELTO...")
             End Select
         End If

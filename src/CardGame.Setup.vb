@@ -46,14 +46,14 @@ Partial Module CardGame
         ScreenForm.Width = MainForm.Width
         ScreenForm.Height = MainForm.Height
         For _counterI = 0 To 2
-            MainForm.GoButtons2(_counterI).Left = MainForm.GoButtons2(_counterI).Left * _scaleX
-            MainForm.GoButtons2(_counterI).Top = MainForm.GoButtons2(_counterI).Top * _scaleY
-            MainForm.GoButtons2(_counterI).Width = MainForm.GoButtons2(_counterI).Width * _scaleX
-            MainForm.GoButtons2(_counterI).Height = MainForm.GoButtons2(_counterI).Height * _scaleY
-            MainForm.GoButtons2(_counterI).Font = fontPPP
+            MainForm.ListPageButtons(_counterI).Left = MainForm.ListPageButtons(_counterI).Left * _scaleX
+            MainForm.ListPageButtons(_counterI).Top = MainForm.ListPageButtons(_counterI).Top * _scaleY
+            MainForm.ListPageButtons(_counterI).Width = MainForm.ListPageButtons(_counterI).Width * _scaleX
+            MainForm.ListPageButtons(_counterI).Height = MainForm.ListPageButtons(_counterI).Height * _scaleY
+            MainForm.ListPageButtons(_counterI).Font = fontPPP
         Next
         ' This must come after the loop for the same reason.
-        MainForm.GoButtons2(2).Font = fontM1
+        MainForm.ListPageButtons(2).Font = fontM1
         For _counterI = 0 To 4
             MainForm.cuore(_counterI).Left = MainForm.cuore(_counterI).Left * _scaleX
             MainForm.cuore(_counterI).Top = MainForm.cuore(_counterI).Top * _scaleY
@@ -62,7 +62,7 @@ Partial Module CardGame
             MainForm.fiumi(_counterI).Left = MainForm.fiumi(_counterI).Left * _scaleX
             MainForm.fiumi(_counterI).Top = MainForm.fiumi(_counterI).Top * _scaleY
         Next
-        ' fiumi(999) takes bn(1)'s Top rather than having its own scaled. Only its size is scaled
+        ' fiumi(999) takes ActionButtons(1)'s Top rather than having its own scaled. Only its size is scaled
         ' below.
         MainForm.fiumi(999).Top = MainForm.ActionButtons(1).Top
         For _counterI = 999 To (1000 + 5)
@@ -89,10 +89,10 @@ Partial Module CardGame
         Next
         MainForm.quadri(0).Left = MainForm.quadri(0).Left * _scaleX
         MainForm.quadri(0).Top = MainForm.quadri(0).Top * _scaleY
-        Duration = (_scaleX - 1) / 3.8
-        If _scaleX < 1 Then Duration = 0
+        WidthBoost = (_scaleX - 1) / 3.8
+        If _scaleX < 1 Then WidthBoost = 0
         MainForm.CONTRLS.Left = MainForm.CONTRLS.Left * _scaleX
-        MainForm.CONTRLS.Width = MainForm.CONTRLS.Width * (_scaleX + Duration)
+        MainForm.CONTRLS.Width = MainForm.CONTRLS.Width * (_scaleX + WidthBoost)
         MainForm.CONTRLS.Height = MainForm.CONTRLS.Height * _scaleY
         MainForm.CONTRLS.Font = fontPPP
         MainForm.wisdom.Left = MainForm.wisdom.Left * _scaleX
@@ -114,17 +114,17 @@ Partial Module CardGame
         MainForm.bass1.Height = MainForm.bass1.Height * _scaleY
         MainForm.bass1.Font = font8
         For _counterI = 1 To 4
-            MainForm.CodeTextBoxes(_counterI).Left = MainForm.CodeTextBoxes(_counterI).Left * _scaleX
-            MainForm.CodeTextBoxes(_counterI).Top = MainForm.CodeTextBoxes(_counterI).Top * _scaleY
-            MainForm.CodeTextBoxes(_counterI).Width = MainForm.CodeTextBoxes(_counterI).Width * _scaleX
-            MainForm.CodeTextBoxes(_counterI).Height = MainForm.CodeTextBoxes(_counterI).Height * _scaleY
-            MainForm.CodeTextBoxes(_counterI).Font = fontPPP
+            MainForm.HelpPageBoxes(_counterI).Left = MainForm.HelpPageBoxes(_counterI).Left * _scaleX
+            MainForm.HelpPageBoxes(_counterI).Top = MainForm.HelpPageBoxes(_counterI).Top * _scaleY
+            MainForm.HelpPageBoxes(_counterI).Width = MainForm.HelpPageBoxes(_counterI).Width * _scaleX
+            MainForm.HelpPageBoxes(_counterI).Height = MainForm.HelpPageBoxes(_counterI).Height * _scaleY
+            MainForm.HelpPageBoxes(_counterI).Font = fontPPP
         Next
         For _counterI = 9 To 12
-            MainForm.CodeTextBoxes(_counterI).Left = MainForm.CodeTextBoxes(_counterI).Left * _scaleX
-            MainForm.CodeTextBoxes(_counterI).Top = MainForm.CodeTextBoxes(_counterI).Top * _scaleY
-            MainForm.CodeTextBoxes(_counterI).Width = MainForm.CodeTextBoxes(_counterI).Width * _scaleX
-            MainForm.CodeTextBoxes(_counterI).Height = MainForm.CodeTextBoxes(_counterI).Height * _scaleY
+            MainForm.HelpPageBoxes(_counterI).Left = MainForm.HelpPageBoxes(_counterI).Left * _scaleX
+            MainForm.HelpPageBoxes(_counterI).Top = MainForm.HelpPageBoxes(_counterI).Top * _scaleY
+            MainForm.HelpPageBoxes(_counterI).Width = MainForm.HelpPageBoxes(_counterI).Width * _scaleX
+            MainForm.HelpPageBoxes(_counterI).Height = MainForm.HelpPageBoxes(_counterI).Height * _scaleY
         Next
         MainForm.column1.Left = MainForm.column1.Left * _scaleX
         MainForm.column1.Top = MainForm.column1.Top * _scaleY
@@ -132,14 +132,14 @@ Partial Module CardGame
         MainForm.column1.Height = MainForm.column1.Height * _scaleY
         MainForm.column1.Font = fontPPP
         For _counterI = 1 To 12
-            ' sole(5) is left unscaled here.
+            ' SunPictures(5) is left unscaled here.
             If _counterI <> 5 Then
                 MainForm.SunPictures(_counterI).Width = MainForm.SunPictures(_counterI).Width * _scaleX
                 MainForm.SunPictures(_counterI).Height = MainForm.SunPictures(_counterI).Height * _scaleY
                 MainForm.SunPictures(_counterI).Top = MainForm.SunPictures(_counterI).Top * _scaleY
             End If
         Next
-        ' This overrides the sizes just computed for sole 6..12, leaving only their scaled Top.
+        ' This overrides the sizes just computed for SunPictures 6..12, leaving only their scaled Top.
         ' Left -9999 keeps them off screen.
         For _counterI = 6 To 12
 
@@ -159,14 +159,14 @@ Partial Module CardGame
         For _counterI = 1 To 8
             ScreenForm.RideButtons(_counterI).Left = ScreenForm.RideButtons(_counterI).Left * _scaleX
             ScreenForm.RideButtons(_counterI).Top = ScreenForm.RideButtons(_counterI).Top * _scaleY
-            ScreenForm.RideButtons(_counterI).Width = ScreenForm.RideButtons(_counterI).Width * (_scaleX + Duration)
+            ScreenForm.RideButtons(_counterI).Width = ScreenForm.RideButtons(_counterI).Width * (_scaleX + WidthBoost)
             ScreenForm.RideButtons(_counterI).Height = ScreenForm.RideButtons(_counterI).Height * _scaleY
             ScreenForm.RideButtons(_counterI).Font = fontPPP
 
         Next
         For _counterI = 0 To 7
             ' Changing the loop variable inside the For makes each pass skip ahead, so only
-            ' va2(1), va2(3), va2(5) and va2(7) are scaled. The even entries keep their
+            ' DirectionButtons 1, 3, 5 and 7 are scaled. The even entries keep their
             ' design-time geometry and font.
             If IsEvenValue(_counterI) Then _counterI = _counterI + 1
             ScreenForm.DirectionButtons(_counterI).Left = ScreenForm.DirectionButtons(_counterI).Left * _scaleX
@@ -257,7 +257,7 @@ Partial Module CardGame
         Next
         ScreenForm.Tag = 33333
 
-        PlayerTurn = 0
+        SavedGameIndex = 0
         MainForm.ActionButtons(0).Left = 10.31 * _scaleX
         MainForm.Show()
 
@@ -292,7 +292,7 @@ Partial Module CardGame
         ' cuore(5) is outside the earlier 0..4 position loop, so it is placed here.
         MainForm.cuore(5).Left = MainForm.cuore(5).Left * _scaleX
         MainForm.cuore(5).Top = MainForm.cuore(5).Top * _scaleY
-        HideSuns()
+        ShowCurrentSun()
 
         Orologio()
         salva("L")
@@ -321,7 +321,7 @@ Partial Module CardGame
             MainForm.quadri(_counterI).Width = _quadriSizes(_counterI, 0) * _scaleX
             MainForm.quadri(_counterI).Height = _quadriSizes(_counterI, 1) * _scaleY
             ' A stored height under 6.88 after scaling is treated as no usable picture. The box
-            ' gets comp(0)'s image at a fixed 68.8 x 137.6 base size, which is 1:2.
+            ' gets CompPictures(0)'s image at a fixed 68.8 x 137.6 base size, which is 1:2.
             If MainForm.quadri(_counterI).Height < 6.88 Then
                 MainForm.quadri(_counterI).Image = ScreenForm.CompPictures(0).Image
                 MainForm.quadri(_counterI).Width = 68.8 * _scaleX
@@ -356,7 +356,7 @@ Partial Module CardGame
         ' The wait cursor set at the start covers the whole build and is cleared before chiude.
         Cursor.Current = Cursors.Arrow
         chiude()
-        DealerIndex = 0 : DIvita()
+        ExploreCount = 0 : DIvita()
 
 
 

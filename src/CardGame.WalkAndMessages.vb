@@ -201,25 +201,25 @@ Partial Module CardGame
         For _counterI = 1 To 8
             My.Forms.ScreenForm.RideButtons(_counterI).Visible = False
         Next _counterI
-        My.Forms.ScreenForm.parole.Left = -LargeLimit
+        My.Forms.ScreenForm.parole.Left = -FarOffScreen
         For _counterI = 0 To 23
-            My.Forms.ScreenForm.testa(_counterI).Left = -LargeLimit
+            My.Forms.ScreenForm.testa(_counterI).Left = -FarOffScreen
         Next _counterI
         For _counterI = 196 To 199
-            My.Forms.ScreenForm.testa(_counterI).Left = -LargeLimit
+            My.Forms.ScreenForm.testa(_counterI).Left = -FarOffScreen
         Next _counterI
         For _counterI = 98 To 99
-            My.Forms.ScreenForm.vetro(_counterI).Left = -LargeLimit
+            My.Forms.ScreenForm.vetro(_counterI).Left = -FarOffScreen
         Next _counterI
         For _counterJ = 0 To 12
-            My.Forms.ScreenForm.persona(_counterJ).Left = -LargeLimit
+            My.Forms.ScreenForm.persona(_counterJ).Left = -FarOffScreen
         Next _counterJ
         ' Column 0 set to "NON" is what lets blocGRAN count filled phrase slots from column 1.
         For _counterJ = 0 To 99
             dire(_counterJ, 0) = "NON"
             For _counterI = 1 To 3 : dire(_counterJ, _counterI) = "" : Next _counterI
         Next _counterJ
-        My.Forms.ScreenForm.perGIRARE.Left = -LargeLimit
+        My.Forms.ScreenForm.perGIRARE.Left = -FarOffScreen
     End Sub
     Public Sub blocGRAN()
         My.Forms.ScreenForm.parole.Left = -9999
@@ -302,7 +302,7 @@ Partial Module CardGame
 
     Sub ShowBoomMessage(ByVal s As String)
         Call boom0()
-        Call ShowQuitButtonText(s)
+        Call ShowRedMessage(s)
     End Sub
     Public Sub ShowBorderMessage(ByVal s As String)
         Dim L As Integer, W As Single, shift As Integer

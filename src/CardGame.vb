@@ -11,14 +11,14 @@ Partial Module CardGame
     Public Cnascosto(9, 99) As Integer
 
     Public Const tCOMINC As Integer = 20, comi As Integer = 10, vedi As Integer = 18
-    Public Const SatLimit As Long = 11967
-    Public Const SsuLimit As Long = 9000
+    Public Const ScreenWidthTwips As Long = 11967
+    Public Const ScreenHeightTwips As Long = 9000
     Public Const screenW As Integer = 825, screenH As Integer = 605
     Public carta1(999) As String, Pairings(7, 1, 3, 1) As Integer
     Public campoA As Integer
     Public bottA As Integer
     Public bottW As Integer
-    Public PlayerTurn As Integer
+    Public SavedGameIndex As Integer
     Public ExploreFinished As Integer
     Public pros As Integer
     Public strada As Integer

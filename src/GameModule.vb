@@ -1,10 +1,10 @@
 Module GameModule
-    Public _entryText As String = My.Forms.MainForm.EntryBox.Text
+    Public _lineBreak As String = My.Forms.MainForm.EntryBox.Text
     Public Const pCOMINC As Integer = 278
     Public Const MenuRunning As Integer = 999
     Public Const MaxLines As Integer = 9999
     Public Const FormSize As Integer = 33333
-    Public Const LargeLimit As Integer = 999999
+    Public Const FarOffScreen As Integer = 999999
     Public _savedLines(MaxLines) As String
     Public _quadriSizes(999, 1) As Single  'quad size array
     Public _schermSizes(999, 1) As Single  'screen size array
@@ -83,12 +83,12 @@ Module GameModule
         ' One underscore per character after the first, at most 96.
         For _counterI = 1 To Len(_outputText) - 1 : n5 += "_" : If _counterI > 95 Then Exit For
         Next : _outputText += " " : If frase > 20 Then _outputText = "  " + _outputText
-        ShowMessage(n5 & _entryText & _entryText & _outputText & _entryText & _entryText & n5)
+        ShowMessage(n5 & _lineBreak & _lineBreak & _outputText & _lineBreak & _lineBreak & n5)
     End Sub
     Sub ShowMessage(ByVal s As String)
         MsgBox(s, , Chr(164))
     End Sub
-    Sub ShowQuitButtonText(ByVal s As String) 'scrive nel giallo e toglie quello che c'era
+    Sub ShowRedMessage(ByVal s As String) 'scrive nel giallo e toglie quello che c'era
         Dim l As Single, le As Integer, S0 As Integer, livello As Integer
         ' le is taken before the leading number word is removed, so the "-1 " prefix counts toward
         ' the length.
@@ -154,12 +154,12 @@ Module GameModule
             Next
         End If
         GoTo 11
-        ' ShowQuitButtonText changes _counterI, so the line being read or written is kept in errAt.
+        ' ShowRedMessage changes _counterI, so the line being read or written is kept in errAt.
         ' A file that can't be opened, or an error past the second, goes to 11, which closes it.
 90:     errAt = _counterI
-        If Err.Number = 75 Or conta > 1 Then : ShowQuitButtonText("-1 " & er) : Resume 11 : End If
-        If conta < 1 And (Err.Number = 52 Or Err.Number = 53) Then : ShowQuitButtonText("-1 " & er) : Resume 11
-        Else : ShowQuitButtonText("-1 Done   " & Str(Err.Number)) : End If
+        If Err.Number = 75 Or conta > 1 Then : ShowRedMessage("-1 " & er) : Resume 11 : End If
+        If conta < 1 And (Err.Number = 52 Or Err.Number = 53) Then : ShowRedMessage("-1 " & er) : Resume 11
+        Else : ShowRedMessage("-1 Done   " & Str(Err.Number)) : End If
         conta += 1 : _counterI = errAt : Resume Next
 11:     FileClose() : If GetWord(_savedLines(3), 1) = "" Then _savedLines(3) = "7" 'default value
         ' Only the first two characters count as the number, and it is stored without Str's
@@ -182,12 +182,12 @@ Module GameModule
             _schermSizes(_counterI, 0) = My.Forms.ScreenForm.schermo(_counterI).Width : _schermSizes(_counterI, 1) = My.Forms.ScreenForm.schermo(_counterI).Height
         Next
         Exit Sub
-        ' ShowQuitButtonText changes _counterI, so the picture's number is kept in errAt.
+        ' ShowRedMessage changes _counterI, so the picture's number is kept in errAt.
 90:     errAt = _counterI
         If conta < 1 And (Err.Number = 52 Or Err.Number = 53 Or Err.Number = 76) Then
-            ShowQuitButtonText("-1 Picture lost-> " & S0 & Str(_counterI) & ".bmp")
-            ShowQuitButtonText("-1 in-->    \" & n5n)
-        ElseIf conta < 4 Then : ShowQuitButtonText("-1 Done   " & Str(Err.Number)) : End If : conta += 1 : _counterI = errAt : Resume Next
+            ShowRedMessage("-1 Picture lost-> " & S0 & Str(_counterI) & ".bmp")
+            ShowRedMessage("-1 in-->    \" & n5n)
+        ElseIf conta < 4 Then : ShowRedMessage("-1 Done   " & Str(Err.Number)) : End If : conta += 1 : _counterI = errAt : Resume Next
     End Sub
     Sub ShowMenu()
         If Val(_savedLines(3)) > 20 Then CardGame.boom2(4)

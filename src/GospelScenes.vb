@@ -56,7 +56,7 @@ Module GospelScenes
             Case 1
                 ' A wrong choice shows a correction and asks the same question again through the
                 ' recursive call.
-                ShowQuitButtonText("Not too much.")
+                ShowRedMessage("Not too much.")
                 predicare()
             Case 2
                 risultato("", "0preach better life")
@@ -80,10 +80,10 @@ Module GospelScenes
         ' as well.
         Select Case lettera
             Case 1
-                ShowQuitButtonText("Smaller places")
+                ShowRedMessage("Smaller places")
                 PlaceChoices()
             Case 2
-                ShowQuitButtonText("Small villages")
+                ShowRedMessage("Small villages")
                 PlaceChoices()
             Case 1000
                 mostraPUNTI()
@@ -173,10 +173,10 @@ Module GospelScenes
             Case 0
                 risultato("", "preach tax collectors")
             Case 1
-                ShowQuitButtonText("The Romans let them get all they could.")
+                ShowRedMessage("The Romans let them get all they could.")
                 peccato2()
             Case 2
-                ShowQuitButtonText("...but did a lot of stealing.")
+                ShowRedMessage("...but did a lot of stealing.")
                 peccato2()
             Case 3
                 risultato("", "preach tax collectors")
@@ -193,7 +193,7 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("Gave that up.")
+                ShowRedMessage("Gave that up.")
                 peccato3()
             Case 1
                 risultato("", "preach tax collectors Matthew")
@@ -210,7 +210,7 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("Didn't make that rule.")
+                ShowRedMessage("Didn't make that rule.")
                 poveri()
             Case 1
                 risultato("", "preach poor")
@@ -274,10 +274,10 @@ Module GospelScenes
                 ShowMenuMessage("Love grows like that.")
                 parabola()
             Case 5
-                ' DealerIndex = 9 runs after the inner parabola call returns too, so every exit
+                ' ExploreCount = 9 runs after the inner parabola call returns too, so every exit
                 ' through this case sets it.
                 If Not CheckExploreWarning() Then parabola()
-                DealerIndex = 9
+                ExploreCount = 9
             Case 1000
                 mostraPUNTI()
                 parabola()
@@ -292,10 +292,10 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("Only if you wanted it.")
+                ShowRedMessage("Only if you wanted it.")
                 miracoli()
             Case 1
-                ShowQuitButtonText("Many were not interested.")
+                ShowRedMessage("Many were not interested.")
                 miracoli()
             Case 2
                 miracoli2()
@@ -337,7 +337,7 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("With the leaders")
+                ShowRedMessage("With the leaders")
                 combattere()
             Case 1
                 combattere2()
@@ -358,10 +358,10 @@ Module GospelScenes
             Case 0, 2
                 risultato("", "preach leaders argue")
             Case 1
-                ShowQuitButtonText("They tried to get rid of him.")
+                ShowRedMessage("They tried to get rid of him.")
                 combattere2()
             Case 3
-                ShowQuitButtonText("They looked for laws to use.")
+                ShowRedMessage("They looked for laws to use.")
                 combattere2()
             Case 1000
                 mostraPUNTI()
@@ -419,7 +419,7 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("The temple was VERY, VERY large.")
+                ShowRedMessage("The temple was VERY, VERY large.")
                 synag()
             Case 1
                 synag2()
@@ -440,12 +440,12 @@ Module GospelScenes
             Case 0
                 risultato("", "pray temple")
             Case 1
-                ShowQuitButtonText("They would not fit in.")
+                ShowRedMessage("They would not fit in.")
                 synag2()
             Case 2
                 risultato("", "pray synagogue")
             Case 3
-                ShowQuitButtonText("The temple was too big for that.")
+                ShowRedMessage("The temple was too big for that.")
                 synag2()
             Case 1000
                 mostraPUNTI()
@@ -476,10 +476,10 @@ Module GospelScenes
                 ShowQuestion("We...@can be there; Jesus rising.@can just remember.           @ @It's being there.@0rose us there")
                 ShowQuestion("The mass is...@being there.@a memory.   @ @It's being there, powered by love!@rose ,the mass")
             Case 1
-                ShowQuitButtonText("That's before Jesus.")
+                ShowRedMessage("That's before Jesus.")
                 giornale2()
             Case 3
-                ShowQuitButtonText("Less of that")
+                ShowRedMessage("Less of that")
                 giornale2()
             Case 1000
                 mostraPUNTI()
@@ -545,13 +545,13 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("to the whole world.")
+                ShowRedMessage("to the whole world.")
                 greci()
             Case 1
                 risultato("", "rose witnesses to world")
                 morte()
             Case 2
-                ShowQuitButtonText("Israel first.")
+                ShowRedMessage("Israel first.")
                 greci()
             Case 1000
                 mostraPUNTI()
@@ -569,7 +569,7 @@ Module GospelScenes
                 risultato("", "rose witnesses martyred")
                 Giovanni()
             Case 1
-                ShowQuitButtonText("...and worse.")
+                ShowRedMessage("...and worse.")
                 morte()
             Case 1000
                 mostraPUNTI()
@@ -585,13 +585,13 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("He was beheaded.")
+                ShowRedMessage("He was beheaded.")
                 Giovanni()
             Case 1
                 risultato("", "rose witnesses John")
                 scrittori()
             Case 2
-                ShowQuitButtonText("Peter was crucified.")
+                ShowRedMessage("Peter was crucified.")
                 Giovanni()
             Case 1000
                 mostraPUNTI()
@@ -664,7 +664,7 @@ Module GospelScenes
             Case 0
                 greccia2()
             Case 1
-                ShowQuitButtonText("They did more...")
+                ShowRedMessage("They did more...")
                 greccia()
             Case 1000
                 mostraPUNTI()
@@ -681,16 +681,16 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("Many spoke greek.")
+                ShowRedMessage("Many spoke greek.")
                 greccia2()
             Case 1
-                ShowQuitButtonText("A lot spoke roman.")
+                ShowRedMessage("A lot spoke roman.")
                 greccia2()
             Case 2
                 risultato("", "writings greek")
                 greccia3()
             Case 3
-                ShowQuitButtonText("Greek was important.")
+                ShowRedMessage("Greek was important.")
                 greccia2()
             Case 1000
                 mostraPUNTI()
@@ -705,7 +705,7 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("Greece and Israel are near.")
+                ShowRedMessage("Greece and Israel are near.")
                 greccia3()
             Case 1
                 ' greccia6 runs whether or not the player takes the Greek words. greccia4 only
@@ -758,15 +758,15 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("Metre is a measure.")
+                ShowRedMessage("Metre is a measure.")
                 greccia5()
             Case 1
-                ShowQuitButtonText("Graph is a drawing.")
+                ShowRedMessage("Graph is a drawing.")
                 greccia5()
             Case 2
                 risultato("", "writings greek words")
             Case 3
-                ShowQuitButtonText("GEOlogy, GEOgraphy are about the earth.")
+                ShowRedMessage("GEOlogy, GEOgraphy are about the earth.")
                 greccia5()
             Case 1000
                 mostraPUNTI()
@@ -784,7 +784,7 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("Teachers can't fight!")
+                ShowRedMessage("Teachers can't fight!")
                 greccia6()
             Case 1
                 risultato("", "writings greek riches")
@@ -793,7 +793,7 @@ Module GospelScenes
                 risultato("", "writings greek learning")
                 ShowMenuMessage("... and so the gospels were written in Greek.")
             Case 3
-                ShowQuitButtonText("Wealth and studying.")
+                ShowRedMessage("Wealth and studying.")
                 greccia6()
             Case 4
                 ' nicol1 leads through nicol5 to nicol6, and nicol6 can call greccia6 again. The
@@ -821,7 +821,7 @@ Module GospelScenes
                 Roma()
             ' All four other leaders get the same correction.
             Case 1 To 4
-                ShowQuitButtonText("The romans had soldiers.")
+                ShowRedMessage("The romans had soldiers.")
                 romani()
             Case 1000
                 mostraPUNTI()
@@ -842,7 +842,7 @@ Module GospelScenes
                 risultato("", "romans empire")
                 costruire()
             Case 2 To 3
-                ShowQuitButtonText("Larger")
+                ShowRedMessage("Larger")
                 Roma()
             Case 1000
                 mostraPUNTI()
@@ -906,12 +906,12 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("He was only half Roman.")
+                ShowRedMessage("He was only half Roman.")
                 HerodChoices()
             Case 1
                 HerodBuildingChoices()
             Case 2
-                ShowQuitButtonText("He was too Roman to be that.")
+                ShowRedMessage("He was too Roman to be that.")
                 HerodChoices()
             Case 1000
                 mostraPUNTI()
@@ -944,7 +944,7 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("A Roman! He makes fun of our law!")
+                ShowRedMessage("A Roman! He makes fun of our law!")
                 HerodHatedChoices()
             Case 1
                 risultato("", "romans Herod hated")
@@ -963,7 +963,7 @@ Module GospelScenes
             Case 0
                 risultato("", "romans many gods")
             Case 1
-                ShowQuitButtonText("Always added more")
+                ShowRedMessage("Always added more")
                 RomanGodsChoices()
             Case 1000
                 mostraPUNTI()
@@ -994,7 +994,7 @@ Module GospelScenes
                 strade()
             Case 4
                 If Not CheckExploreWarning() Then strade()
-                DealerIndex = 9
+                ExploreCount = 9
             Case 1000
                 mostraPUNTI()
                 strade()
@@ -1031,7 +1031,7 @@ Module GospelScenes
                 cittA()
             Case 5
                 If Not CheckExploreWarning() Then cittA()
-                DealerIndex = 9
+                ExploreCount = 9
             Case 1000
                 mostraPUNTI()
                 cittA()
@@ -1049,7 +1049,7 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("Of small tiles")
+                ShowRedMessage("Of small tiles")
                 tegola()
             Case 1000
                 mostraPUNTI()
@@ -1068,12 +1068,12 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("'Acqua' is roman for WATER.")
+                ShowRedMessage("'Acqua' is roman for WATER.")
                 acqua()
             Case 1
                 risultato("", "romans cities water")
             Case 2
-                ShowQuitButtonText("'Acqua' means water.")
+                ShowRedMessage("'Acqua' means water.")
                 acqua()
             Case 1000
                 mostraPUNTI()
@@ -1100,7 +1100,7 @@ Module GospelScenes
                 esercito()
             Case 3
                 If Not CheckExploreWarning() Then esercito()
-                DealerIndex = 9
+                ExploreCount = 9
             Case 1000
                 mostraPUNTI()
                 esercito()
@@ -1115,12 +1115,12 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("V means 5.")
+                ShowRedMessage("V means 5.")
                 numeri()
             Case 1
                 risultato("", "romans I II III IV")
             Case 2
-                ShowQuitButtonText("IV is 4.")
+                ShowRedMessage("IV is 4.")
                 numeri()
             Case 1000
                 mostraPUNTI()
@@ -1176,18 +1176,18 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("A century is 100.")
+                ShowRedMessage("A century is 100.")
                 latino2()
             Case 1
                 risultato("", "romans language")
-                ' Reaching the correct answer sets DealerIndex to 9, as the "Go on" exits of
+                ' Reaching the correct answer sets ExploreCount to 9, as the "Go on" exits of
                 ' strade, cittA, esercito and parabola do.
-                DealerIndex = 9
+                ExploreCount = 9
             Case 2
-                ShowQuitButtonText("'Acqua' is water.")
+                ShowRedMessage("'Acqua' is water.")
                 latino2()
             Case 3
-                ShowQuitButtonText("A scribe writes.")
+                ShowRedMessage("A scribe writes.")
                 latino2()
             Case 1000
                 mostraPUNTI()
@@ -1209,7 +1209,7 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("No, they were scared of all the people.")
+                ShowRedMessage("No, they were scared of all the people.")
                 arrabiati()
             ' Cases 1 and 2 are both accepted. Both go on to the two questions and then to mezzo.
             Case 1, 2
@@ -1218,7 +1218,7 @@ Module GospelScenes
                 ShowQuestion("So Jesus decided to...@keep going.   @go elsewhere.@ @But this is what he was always going to do.")
                 mezzo()
             Case 3
-                ShowQuitButtonText("Argued as much as possible.")
+                ShowRedMessage("Argued as much as possible.")
                 arrabiati()
             Case 1000
                 mostraPUNTI()
@@ -1270,13 +1270,13 @@ Module GospelScenes
                 risultato("", "suffer do Father's will")
                 BetterWorldChoices()
             Case 1
-                ShowQuitButtonText("With God his Father.")
+                ShowRedMessage("With God his Father.")
                 chiede()
             Case 2
                 risultato("", "suffer do Father's will")
                 BetterWorldChoices()
             Case 3
-                ShowQuitButtonText("Only with his Father.")
+                ShowRedMessage("Only with his Father.")
                 chiede()
             Case 1000
                 mostraPUNTI()
@@ -1293,7 +1293,7 @@ Module GospelScenes
             Case 0
                 DoWithOthersChoices()
             Case 1
-                ShowQuitButtonText("That's not a small thing.")
+                ShowRedMessage("That's not a small thing.")
                 BetterWorldChoices()
             Case 1000
                 mostraPUNTI()
@@ -1313,10 +1313,10 @@ Module GospelScenes
             Case 0 To 1
                 risultato("", "doing WITH")
             Case 2
-                ShowQuitButtonText("You are never alone.")
+                ShowRedMessage("You are never alone.")
                 DoWithOthersChoices()
             Case 3
-                ShowQuitButtonText("That's not Jesus' way.")
+                ShowRedMessage("That's not Jesus' way.")
                 DoWithOthersChoices()
             Case 1000
                 mostraPUNTI()
@@ -1788,12 +1788,12 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("For passing out of slavery.")
+                ShowRedMessage("For passing out of slavery.")
                 passa()
             Case 1
                 risultato("", "feasts passover")
             Case 2
-                ShowQuitButtonText("Pass over to freedom...")
+                ShowRedMessage("Pass over to freedom...")
                 passa()
             Case 1000
                 mostraPUNTI()
@@ -1810,14 +1810,14 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("Sundays were after Jesus.")
+                ShowRedMessage("Sundays were after Jesus.")
                 sabato()
             Case 1
                 risultato("", "feasts sabbath Saturdays")
             Case 2
                 risultato("", "feasts sabbath weekly")
             Case 3
-                ShowQuitButtonText("Smaller, and once a week.")
+                ShowRedMessage("Smaller, and once a week.")
                 sabato()
             Case 1000
                 mostraPUNTI()
@@ -1832,7 +1832,7 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("To join the adults.")
+                ShowRedMessage("To join the adults.")
                 BaMizpahChoices()
             Case 1
                 risultato("", "feasts ba-mizpah grown-up")
@@ -1849,7 +1849,7 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("Fire does not show the 'cleaning'.")
+                ShowRedMessage("Fire does not show the 'cleaning'.")
                 perdona()
             Case 1
                 risultato("", " feasts God forgives")
@@ -1870,13 +1870,13 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("Not in a prayer place!")
+                ShowRedMessage("Not in a prayer place!")
                 piscine()
             Case 1
                 risultato("", "house holy pond")
                 piscine2()
             Case 2
-                ShowQuitButtonText("Prayers only.")
+                ShowRedMessage("Prayers only.")
                 piscine()
             Case 1000
                 mostraPUNTI()
@@ -1894,10 +1894,10 @@ Module GospelScenes
         Select Case lettera
             ' Choices 0 and 2 have no case and return to the caller.
             Case 1
-                ShowQuitButtonText("Baptism uses water.")
+                ShowRedMessage("Baptism uses water.")
                 piscine2()
             Case 3
-                ShowQuitButtonText("Water is in baptising.")
+                ShowRedMessage("Water is in baptising.")
                 piscine2()
             Case 1000
                 mostraPUNTI()
@@ -1914,12 +1914,12 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("Spring is all green and growing.")
+                ShowRedMessage("Spring is all green and growing.")
                 primavera()
             Case 1, 2
                 risultato("", "feasts spring harvest")
             Case 3
-                ShowQuitButtonText("Lots of farming and fishing.")
+                ShowRedMessage("Lots of farming and fishing.")
                 primavera()
             Case 1000
                 mostraPUNTI()
@@ -1934,7 +1934,7 @@ Module GospelScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("Not there.")
+                ShowRedMessage("Not there.")
                 VAbora()
             Case 1
                 boraring()
@@ -1944,21 +1944,22 @@ Module GospelScenes
         End Select
     End Sub
     ''' <summary>
-    ''' Runs in fixed order: the cross question, the answer reveal, the crowds chain, the optional
-    ''' feasts, then the temple question.
+    ''' Runs in fixed order: the cross question, the player's own questions, the crowds chain, the
+    ''' optional feasts, then the temple question.
     ''' </summary>
     Sub ShowCrossScene()
         ShowQuestion("At the cross were...  (PICTURE --->)@Mary@Peter@Herod@Look at picture ----->")
-        RevealAllAnswers()
+        AskOwnQuestions()
         folla()
         feste1()
         VAbora()
     End Sub
     ''' <summary>
-    ''' The points block and cuore are cleared first, the Romans chain runs, then the wiggle choice.
+    ''' The pictures jiggle and, with the heart shown, cuore takes 50 from both strengths first; the
+    ''' Romans chain runs, then the wiggle choice.
     ''' The game menu follows only when CheckChallenge returns True.
     ''' </summary>
-    Sub RomanSceneEnd()
+    Sub StartRomansScene()
         SplashRivers(0)
         If MainForm.cuore(1).Visible Then cuore(-50, -50)
         romani()
@@ -1966,7 +1967,7 @@ Module GospelScenes
         If CheckChallenge() Then ChooseGameMenu()
     End Sub
     Sub ShowResurrectionScene()
-        RevealAllAnswers()
+        AskOwnQuestions()
         risurr()
         vapasqua()
     End Sub

@@ -45,13 +45,13 @@ Partial Class MainForm
     Public WithEvents biscia As Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray
     Public WithEvents MarkLabels As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
     Public WithEvents ActionButtons As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
-    Public WithEvents CodeTextBoxes As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents HelpPageBoxes As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
     Public WithEvents cuor2 As Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray
     Public WithEvents cuore As Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray
     Public WithEvents HungerPictures As Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray
     Public WithEvents fiumi As Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray
     Public WithEvents StatusLabels As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
-    Public WithEvents GoButtons2 As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
+    Public WithEvents ListPageButtons As Microsoft.VisualBasic.Compatibility.VB6.ButtonArray
     Public WithEvents quadri As Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray
     Public WithEvents giallo As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
     Public WithEvents SunPictures As Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray

@@ -490,7 +490,7 @@ Partial Class MainForm
         Me.GoButton22.Cursor = System.Windows.Forms.Cursors.Default
         Me.GoButton22.Font = New System.Drawing.Font("Times New Roman", 60.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GoButton22.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.GoButtons2.SetIndex(Me.GoButton22, CType(2, Short))
+        Me.ListPageButtons.SetIndex(Me.GoButton22, CType(2, Short))
         Me.GoButton22.Location = New System.Drawing.Point(376, 0)
         Me.GoButton22.Name = "GoButton22"
         Me.GoButton22.RightToLeft = System.Windows.Forms.RightToLeft.No

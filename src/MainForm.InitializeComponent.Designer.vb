@@ -118,12 +118,12 @@ Partial Class MainForm
         Me._cuore_25 = New System.Windows.Forms.PictureBox
         Me._cuore_26 = New System.Windows.Forms.PictureBox
         Me._cuore_27 = New System.Windows.Forms.PictureBox
-        Me.FnLabel2 = New System.Windows.Forms.Label
+        Me.StatusLabel2 = New System.Windows.Forms.Label
         Me._giallo_0 = New System.Windows.Forms.Label
         Me._fiumi_1005 = New System.Windows.Forms.PictureBox
         Me._fiumi_1003 = New System.Windows.Forms.PictureBox
         Me._fiumi_1004 = New System.Windows.Forms.PictureBox
-        Me.FnLabel7 = New System.Windows.Forms.Label
+        Me.StatusLabel7 = New System.Windows.Forms.Label
         Me._quadri_100 = New System.Windows.Forms.PictureBox
         Me._quadri_99 = New System.Windows.Forms.PictureBox
         Me._quadri_98 = New System.Windows.Forms.PictureBox
@@ -325,13 +325,13 @@ Partial Class MainForm
         Me.biscia = New Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray(Me.components)
         Me.MarkLabels = New Microsoft.VisualBasic.Compatibility.VB6.LabelArray(Me.components)
         Me.ActionButtons = New Microsoft.VisualBasic.Compatibility.VB6.ButtonArray(Me.components)
-        Me.CodeTextBoxes = New Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray(Me.components)
+        Me.HelpPageBoxes = New Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray(Me.components)
         Me.cuor2 = New Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray(Me.components)
         Me.cuore = New Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray(Me.components)
         Me.HungerPictures = New Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray(Me.components)
         Me.fiumi = New Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray(Me.components)
         Me.StatusLabels = New Microsoft.VisualBasic.Compatibility.VB6.LabelArray(Me.components)
-        Me.GoButtons2 = New Microsoft.VisualBasic.Compatibility.VB6.ButtonArray(Me.components)
+        Me.ListPageButtons = New Microsoft.VisualBasic.Compatibility.VB6.ButtonArray(Me.components)
         Me.quadri = New Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray(Me.components)
         Me.giallo = New Microsoft.VisualBasic.Compatibility.VB6.LabelArray(Me.components)
         Me.SunPictures = New Microsoft.VisualBasic.Compatibility.VB6.PictureBoxArray(Me.components)
@@ -569,13 +569,13 @@ Partial Class MainForm
         CType(Me.biscia, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.MarkLabels, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ActionButtons, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.CodeTextBoxes, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.HelpPageBoxes, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cuor2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cuore, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.HungerPictures, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.fiumi, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.StatusLabels, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.GoButtons2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ListPageButtons, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.quadri, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.giallo, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.SunPictures, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -686,7 +686,7 @@ Partial Class MainForm
         Me.CodeTextBox12.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.CodeTextBox12.Font = New System.Drawing.Font("Microsoft Sans Serif", 1.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CodeTextBox12.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.CodeTextBoxes.SetIndex(Me.CodeTextBox12, CType(12, Short))
+        Me.HelpPageBoxes.SetIndex(Me.CodeTextBox12, CType(12, Short))
         Me.CodeTextBox12.Location = New System.Drawing.Point(0, 557)
         Me.CodeTextBox12.MaxLength = 0
         Me.CodeTextBox12.Multiline = True
@@ -704,7 +704,7 @@ Partial Class MainForm
         Me.CodeTextBox11.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.CodeTextBox11.Font = New System.Drawing.Font("Microsoft Sans Serif", 1.5!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CodeTextBox11.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.CodeTextBoxes.SetIndex(Me.CodeTextBox11, CType(11, Short))
+        Me.HelpPageBoxes.SetIndex(Me.CodeTextBox11, CType(11, Short))
         Me.CodeTextBox11.Location = New System.Drawing.Point(0, 0)
         Me.CodeTextBox11.MaxLength = 0
         Me.CodeTextBox11.Name = "CodeTextBox11"
@@ -719,7 +719,7 @@ Partial Class MainForm
         Me.CodeTextBox10.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CodeTextBox10.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.CodeTextBox10.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.CodeTextBoxes.SetIndex(Me.CodeTextBox10, CType(10, Short))
+        Me.HelpPageBoxes.SetIndex(Me.CodeTextBox10, CType(10, Short))
         Me.CodeTextBox10.Location = New System.Drawing.Point(821, 0)
         Me.CodeTextBox10.MaxLength = 0
         Me.CodeTextBox10.Multiline = True
@@ -735,7 +735,7 @@ Partial Class MainForm
         Me.CodeTextBox9.BorderStyle = System.Windows.Forms.BorderStyle.None
         Me.CodeTextBox9.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.CodeTextBox9.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.CodeTextBoxes.SetIndex(Me.CodeTextBox9, CType(9, Short))
+        Me.HelpPageBoxes.SetIndex(Me.CodeTextBox9, CType(9, Short))
         Me.CodeTextBox9.Location = New System.Drawing.Point(0, 0)
         Me.CodeTextBox9.MaxLength = 0
         Me.CodeTextBox9.Multiline = True
@@ -750,7 +750,7 @@ Partial Class MainForm
         Me.CodeTextBox8.BackColor = System.Drawing.SystemColors.Window
         Me.CodeTextBox8.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.CodeTextBox8.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.CodeTextBoxes.SetIndex(Me.CodeTextBox8, CType(8, Short))
+        Me.HelpPageBoxes.SetIndex(Me.CodeTextBox8, CType(8, Short))
         Me.CodeTextBox8.Location = New System.Drawing.Point(-2222, 0)
         Me.CodeTextBox8.MaxLength = 0
         Me.CodeTextBox8.Multiline = True
@@ -766,7 +766,7 @@ Partial Class MainForm
         Me.CodeTextBox7.BackColor = System.Drawing.SystemColors.Window
         Me.CodeTextBox7.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.CodeTextBox7.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.CodeTextBoxes.SetIndex(Me.CodeTextBox7, CType(7, Short))
+        Me.HelpPageBoxes.SetIndex(Me.CodeTextBox7, CType(7, Short))
         Me.CodeTextBox7.Location = New System.Drawing.Point(-2222, 0)
         Me.CodeTextBox7.MaxLength = 0
         Me.CodeTextBox7.Multiline = True
@@ -782,7 +782,7 @@ Partial Class MainForm
         Me.CodeTextBox6.BackColor = System.Drawing.SystemColors.Window
         Me.CodeTextBox6.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.CodeTextBox6.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.CodeTextBoxes.SetIndex(Me.CodeTextBox6, CType(6, Short))
+        Me.HelpPageBoxes.SetIndex(Me.CodeTextBox6, CType(6, Short))
         Me.CodeTextBox6.Location = New System.Drawing.Point(-2222, 0)
         Me.CodeTextBox6.MaxLength = 0
         Me.CodeTextBox6.Multiline = True
@@ -798,7 +798,7 @@ Partial Class MainForm
         Me.CodeTextBox5.BackColor = System.Drawing.SystemColors.Window
         Me.CodeTextBox5.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.CodeTextBox5.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.CodeTextBoxes.SetIndex(Me.CodeTextBox5, CType(5, Short))
+        Me.HelpPageBoxes.SetIndex(Me.CodeTextBox5, CType(5, Short))
         Me.CodeTextBox5.Location = New System.Drawing.Point(-2222, 0)
         Me.CodeTextBox5.MaxLength = 0
         Me.CodeTextBox5.Multiline = True
@@ -814,7 +814,7 @@ Partial Class MainForm
         Me.CodeTextBox4.BackColor = System.Drawing.SystemColors.Window
         Me.CodeTextBox4.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.CodeTextBox4.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.CodeTextBoxes.SetIndex(Me.CodeTextBox4, CType(4, Short))
+        Me.HelpPageBoxes.SetIndex(Me.CodeTextBox4, CType(4, Short))
         Me.CodeTextBox4.Location = New System.Drawing.Point(-2222, 0)
         Me.CodeTextBox4.MaxLength = 0
         Me.CodeTextBox4.Multiline = True
@@ -829,7 +829,7 @@ Partial Class MainForm
         Me.CodeTextBox3.BackColor = System.Drawing.SystemColors.Window
         Me.CodeTextBox3.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.CodeTextBox3.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.CodeTextBoxes.SetIndex(Me.CodeTextBox3, CType(3, Short))
+        Me.HelpPageBoxes.SetIndex(Me.CodeTextBox3, CType(3, Short))
         Me.CodeTextBox3.Location = New System.Drawing.Point(-2222, 0)
         Me.CodeTextBox3.MaxLength = 0
         Me.CodeTextBox3.Multiline = True
@@ -845,7 +845,7 @@ Partial Class MainForm
         Me.CodeTextBox2.BackColor = System.Drawing.SystemColors.Window
         Me.CodeTextBox2.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.CodeTextBox2.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.CodeTextBoxes.SetIndex(Me.CodeTextBox2, CType(2, Short))
+        Me.HelpPageBoxes.SetIndex(Me.CodeTextBox2, CType(2, Short))
         Me.CodeTextBox2.Location = New System.Drawing.Point(-2222, 0)
         Me.CodeTextBox2.MaxLength = 0
         Me.CodeTextBox2.Multiline = True
@@ -861,7 +861,7 @@ Partial Class MainForm
         Me.CodeTextBox1.BackColor = System.Drawing.SystemColors.Window
         Me.CodeTextBox1.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.CodeTextBox1.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.CodeTextBoxes.SetIndex(Me.CodeTextBox1, CType(1, Short))
+        Me.HelpPageBoxes.SetIndex(Me.CodeTextBox1, CType(1, Short))
         Me.CodeTextBox1.Location = New System.Drawing.Point(-2222, 0)
         Me.CodeTextBox1.MaxLength = 0
         Me.CodeTextBox1.Multiline = True
@@ -877,7 +877,7 @@ Partial Class MainForm
         Me.CodeTextBox0.BackColor = System.Drawing.SystemColors.Window
         Me.CodeTextBox0.Cursor = System.Windows.Forms.Cursors.IBeam
         Me.CodeTextBox0.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.CodeTextBoxes.SetIndex(Me.CodeTextBox0, CType(0, Short))
+        Me.HelpPageBoxes.SetIndex(Me.CodeTextBox0, CType(0, Short))
         Me.CodeTextBox0.Location = New System.Drawing.Point(-2222, 0)
         Me.CodeTextBox0.MaxLength = 0
         Me.CodeTextBox0.Multiline = True
@@ -893,7 +893,7 @@ Partial Class MainForm
         Me.GoButton02.BackColor = System.Drawing.SystemColors.Control
         Me.GoButton02.Cursor = System.Windows.Forms.Cursors.Default
         Me.GoButton02.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.GoButtons2.SetIndex(Me.GoButton02, CType(0, Short))
+        Me.ListPageButtons.SetIndex(Me.GoButton02, CType(0, Short))
         Me.GoButton02.Location = New System.Drawing.Point(376, 504)
         Me.GoButton02.Name = "GoButton02"
         Me.GoButton02.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -909,7 +909,7 @@ Partial Class MainForm
         Me.GoButton12.Cursor = System.Windows.Forms.Cursors.Default
         Me.GoButton12.Font = New System.Drawing.Font("Times New Roman", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GoButton12.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.GoButtons2.SetIndex(Me.GoButton12, CType(1, Short))
+        Me.ListPageButtons.SetIndex(Me.GoButton12, CType(1, Short))
         Me.GoButton12.Location = New System.Drawing.Point(376, 24)
         Me.GoButton12.Name = "GoButton12"
         Me.GoButton12.RightToLeft = System.Windows.Forms.RightToLeft.No

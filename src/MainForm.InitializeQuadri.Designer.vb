@@ -66,16 +66,16 @@ Partial Class MainForm
         Me._cuore_27.SizeMode = System.Windows.Forms.PictureBoxSizeMode.StretchImage
         Me._cuore_27.TabIndex = 105
         Me._cuore_27.TabStop = False
-        Me.FnLabel2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
-        Me.FnLabel2.Cursor = System.Windows.Forms.Cursors.Default
-        Me.FnLabel2.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FnLabel2.ForeColor = System.Drawing.Color.Black
-        Me.StatusLabels.SetIndex(Me.FnLabel2, CType(2, Short))
-        Me.FnLabel2.Location = New System.Drawing.Point(0, 560)
-        Me.FnLabel2.Name = "_fn_2"
-        Me.FnLabel2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.FnLabel2.Size = New System.Drawing.Size(2222, 222)
-        Me.FnLabel2.TabIndex = 9
+        Me.StatusLabel2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.StatusLabel2.Cursor = System.Windows.Forms.Cursors.Default
+        Me.StatusLabel2.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StatusLabel2.ForeColor = System.Drawing.Color.Black
+        Me.StatusLabels.SetIndex(Me.StatusLabel2, CType(2, Short))
+        Me.StatusLabel2.Location = New System.Drawing.Point(0, 560)
+        Me.StatusLabel2.Name = "_fn_2"
+        Me.StatusLabel2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.StatusLabel2.Size = New System.Drawing.Size(2222, 222)
+        Me.StatusLabel2.TabIndex = 9
         Me._giallo_0.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
         Me._giallo_0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me._giallo_0.Cursor = System.Windows.Forms.Cursors.Default
@@ -117,17 +117,17 @@ Partial Class MainForm
         Me._fiumi_1004.TabIndex = 108
         Me._fiumi_1004.TabStop = False
         Me._fiumi_1004.Visible = False
-        Me.FnLabel7.BackColor = System.Drawing.Color.Transparent
-        Me.FnLabel7.Cursor = System.Windows.Forms.Cursors.Default
-        Me.FnLabel7.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FnLabel7.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.StatusLabels.SetIndex(Me.FnLabel7, CType(7, Short))
-        Me.FnLabel7.Location = New System.Drawing.Point(477, 504)
-        Me.FnLabel7.Name = "_fn_7"
-        Me.FnLabel7.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.FnLabel7.Size = New System.Drawing.Size(153, 22)
-        Me.FnLabel7.TabIndex = 71
-        Me.FnLabel7.Visible = False
+        Me.StatusLabel7.BackColor = System.Drawing.Color.Transparent
+        Me.StatusLabel7.Cursor = System.Windows.Forms.Cursors.Default
+        Me.StatusLabel7.Font = New System.Drawing.Font("Times New Roman", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StatusLabel7.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.StatusLabels.SetIndex(Me.StatusLabel7, CType(7, Short))
+        Me.StatusLabel7.Location = New System.Drawing.Point(477, 504)
+        Me.StatusLabel7.Name = "_fn_7"
+        Me.StatusLabel7.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.StatusLabel7.Size = New System.Drawing.Size(153, 22)
+        Me.StatusLabel7.TabIndex = 71
+        Me.StatusLabel7.Visible = False
         Me._quadri_100.Cursor = System.Windows.Forms.Cursors.Default
         Me.quadri.SetIndex(Me._quadri_100, CType(100, Short))
         Me._quadri_100.Location = New System.Drawing.Point(-2222, 0)

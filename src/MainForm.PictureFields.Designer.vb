@@ -30,12 +30,11 @@ Partial Class MainForm
     Public WithEvents _cuore_27 As System.Windows.Forms.PictureBox
     ''' <summary>
     ''' Other forms and modules can read and replace this Public field directly, not only code
-    ''' inside GameForm.
+    ''' inside MainForm.
     ''' </summary>
-    Public WithEvents FnLabel2 As System.Windows.Forms.Label
+    Public WithEvents StatusLabel2 As System.Windows.Forms.Label
     ''' <summary>
-    ''' The 0 suffix does not make this the first item of any collection; it is a single standalone
-    ''' Label.
+    ''' This is giallo(0), the first item of the giallo array.
     ''' </summary>
     Public WithEvents _giallo_0 As System.Windows.Forms.Label
     ''' <summary>
@@ -45,10 +44,10 @@ Partial Class MainForm
     Public WithEvents _fiumi_1005 As System.Windows.Forms.PictureBox
     Public WithEvents _fiumi_1003 As System.Windows.Forms.PictureBox
     Public WithEvents _fiumi_1004 As System.Windows.Forms.PictureBox
-    Public WithEvents FnLabel7 As System.Windows.Forms.Label
+    Public WithEvents StatusLabel7 As System.Windows.Forms.Label
     ''' <summary>
-    ''' The board squares are declared from 100 down to 35. Declaration order has no effect at run
-    ''' time, so code that walks squares in board order cannot rely on it.
+    ''' The quadri pictures are declared from 100 down to 35. Declaration order has no effect at run
+    ''' time, so code that walks the pictures in order cannot rely on it.
     ''' </summary>
     Public WithEvents _quadri_100 As System.Windows.Forms.PictureBox
     Public WithEvents _quadri_99 As System.Windows.Forms.PictureBox

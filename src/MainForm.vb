@@ -37,8 +37,8 @@ Partial Friend Class MainForm
 		lettera = Index
 		bottoneSCIELTO()
 	End Sub
-    Private Sub go2_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles GoButtons2.Click
-		Dim Index As Short = GoButtons2.GetIndex(eventSender)
+    Private Sub go2_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles ListPageButtons.Click
+		Dim Index As Short = ListPageButtons.GetIndex(eventSender)
 		' The click only records the index in lettera; nothing else runs here.
 		lettera = Index
     End Sub

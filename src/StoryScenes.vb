@@ -55,7 +55,7 @@ Module StoryScenes
     End Function
 
     ''' <summary>
-    ''' Sets the two Quit tags, then makes one ResetScreenSize call followed by three loops, 16
+    ''' Sets the two Quit tags, then makes one SCHsch call followed by three loops, 16
     ''' calls in all (1 + 5 + 6 + 4).
     ''' </summary>
     Public Sub schermX2()
@@ -64,19 +64,19 @@ Module StoryScenes
         My.Forms.MainForm.Quit(1).Tag = "ON"
 
         ' GetValueText(12) is "32" and GetValueText(10) is "22", so this call is
-        ' ResetScreenSize(32, 22).
-        ResetScreenSize(GetValueText(12), GetValueText(10))
+        ' SCHsch(32, 22).
+        SCHsch(GetValueText(12), GetValueText(10))
         ' Passes the pairs (27, 17) through (31, 21).
         For _counterI = 27 To 31
-            ResetScreenSize(_counterI, _counterI - 10)
+            SCHsch(_counterI, _counterI - 10)
         Next
         ' Passes the pairs (21, 1) through (26, 6).
         For _counterI = 21 To 26
-            ResetScreenSize(_counterI, _counterI - 20)
+            SCHsch(_counterI, _counterI - 20)
         Next
         ' Passes the pairs (17, 7) through (20, 10).
         For _counterI = 17 To 20
-            ResetScreenSize(_counterI, _counterI - 10)
+            SCHsch(_counterI, _counterI - 10)
         Next
 
     End Sub
@@ -94,7 +94,7 @@ Module StoryScenes
     ''' 15 leads to vapasqua and 16 to VApianta. Every other value, zero and negatives included,
     ''' shows the message.
     ''' </summary>
-    Sub ValidateChoice(ByVal i As Integer)
+    Sub JumpToScene(ByVal i As Integer)
 
         If i = 15 Then
             vapasqua()
@@ -157,7 +157,7 @@ Module StoryScenes
         Select Case lettera
 
             Case 0, 2
-                ShowQuitButtonText("In middle ages...")
+                ShowRedMessage("In middle ages...")
                 ChristmasDecorationsQuiz()
             Case 1
                 fran2()
@@ -181,10 +181,10 @@ Module StoryScenes
         Select Case lettera
 
             Case 0
-                ShowQuitButtonText("In heaven by 1200...")
+                ShowRedMessage("In heaven by 1200...")
                 fran2()
             Case 1
-                ShowQuitButtonText("-1 By a saint.")
+                ShowRedMessage("-1 By a saint.")
                 fran2()
             Case 2
                 risultato("", "Christmas Francis crib")
@@ -210,7 +210,7 @@ Module StoryScenes
         Select Case lettera
 
             Case 0
-                ShowQuitButtonText("Helped the sick.")
+                ShowRedMessage("Helped the sick.")
                 fran5()
             Case 1
                 risultato("", "Christmas Francis help lepers")
@@ -322,16 +322,16 @@ Module StoryScenes
         Select Case lettera
 
             Case 0
-                ShowQuitButtonText("Not all children")
+                ShowRedMessage("Not all children")
                 scuolavecc()
             Case 1
-                ShowQuitButtonText("No girls were allowed!")
+                ShowRedMessage("No girls were allowed!")
                 scuolavecc()
             Case 2
                 risultato("", "school only boys")
                 SchoolHoursQuiz()
             Case 3
-                ShowQuitButtonText("For some children")
+                ShowRedMessage("For some children")
                 scuolavecc()
 
             Case 1000
@@ -349,7 +349,7 @@ Module StoryScenes
         ShowMenu()
         Select Case lettera
             Case 0, 1
-                ShowQuitButtonText("-1 Not long")
+                ShowRedMessage("-1 Not long")
                 SchoolHoursQuiz()
             Case 2
                 risultato("", "school short")
@@ -372,7 +372,7 @@ Module StoryScenes
         Select Case lettera
 
             Case 0
-                ShowQuitButtonText("-1 only a bit")
+                ShowRedMessage("-1 only a bit")
                 AfterSchoolQuiz()
             ' "Worked" and "not much free time" are both accepted, with the same label.
             Case 1
@@ -382,7 +382,7 @@ Module StoryScenes
                 risultato("", "0school ,work after")
                 ClassroomQuiz()
             Case 3
-                ShowQuitButtonText("Had no paper or paint.")
+                ShowRedMessage("Had no paper or paint.")
                 AfterSchoolQuiz()
 
             Case 1000
@@ -403,7 +403,7 @@ Module StoryScenes
                 risultato("", "school open air")
                 classe()
             Case 1
-                ShowQuitButtonText("It was a small town.")
+                ShowRedMessage("It was a small town.")
                 ClassroomQuiz()
             Case 3
             Case 1000
@@ -424,10 +424,10 @@ Module StoryScenes
         Select Case lettera
 
             Case 0
-                ShowQuitButtonText("The village is not that big.")
+                ShowRedMessage("The village is not that big.")
                 classe()
             Case 1
-                ShowQuitButtonText("-1 Fewer")
+                ShowRedMessage("-1 Fewer")
                 classe()
             ' Both small-class answers are accepted. Neither opens another screen, so the school
             ' chain returns from here.
@@ -454,7 +454,7 @@ Module StoryScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("Scrolls were VERY expensive.")
+                ShowRedMessage("Scrolls were VERY expensive.")
                 scrivere()
             ' Clay or wax goes through fango first, while "only read" goes straight to libri. Both
             ' score with the same label.
@@ -463,7 +463,7 @@ Module StoryScenes
                 fango()
 
             Case 2
-                ShowQuitButtonText("That would take all day!")
+                ShowRedMessage("That would take all day!")
                 scrivere()
             Case 3
                 risultato("", "school wrote on")
@@ -539,7 +539,7 @@ Module StoryScenes
                 ' branch ends after scoring.
                 If CheckChallenge() Then Amemoria0()
             Case 1
-                ShowQuitButtonText("Not invented yet")
+                ShowRedMessage("Not invented yet")
                 libri()
             Case 1000
                 mostraPUNTI()
@@ -630,7 +630,7 @@ Module StoryScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("-1 No maths")
+                ShowRedMessage("-1 No maths")
                 soggetti()
             ' Both bible answers use the same label and lead to bibbia.
             Case 1
@@ -640,7 +640,7 @@ Module StoryScenes
                 risultato("The old testament.", "school bible only")
                 bibbia()
             Case 3
-                ShowQuitButtonText("-1 No maps.")
+                ShowRedMessage("-1 No maps.")
                 soggetti()
             Case 1000
                 mostraPUNTI()
@@ -682,7 +682,7 @@ Module StoryScenes
                 risultato("", "school discussing")
 
             Case 3
-                ShowQuitButtonText("-1 Lots of it")
+                ShowRedMessage("-1 Lots of it")
                 Amemoria()
             Case 1000
                 mostraPUNTI()
@@ -710,7 +710,7 @@ Module StoryScenes
             ' A retry re-enters at the top, so the poem message is shown again before the
             ' question.
             Case 1 To 2
-                ShowQuitButtonText("The rhyme helps.")
+                ShowRedMessage("The rhyme helps.")
                 Amemoria4()
 
             Case 1000
@@ -730,10 +730,10 @@ Module StoryScenes
         Select Case lettera
 
             Case 0
-                ShowQuitButtonText("Like learning French.")
+                ShowRedMessage("Like learning French.")
                 bibbia()
             Case 1
-                ShowQuitButtonText("Harder than that.")
+                ShowRedMessage("Harder than that.")
                 bibbia()
             Case 2
                 risultato("", "school old language")
@@ -794,10 +794,10 @@ Module StoryScenes
         Select Case lettera
 
             Case 0
-                ShowQuitButtonText("Abba says dad.")
+                ShowRedMessage("Abba says dad.")
                 PeaceWordQuiz()
             Case 1
-                ShowQuitButtonText("Rabbi means teacher.")
+                ShowRedMessage("Rabbi means teacher.")
                 PeaceWordQuiz()
             ' After this right answer the chain returns through HebrewWordsQuiz to bibbia, which
             ' then calls Vtestamento.
@@ -823,10 +823,10 @@ Module StoryScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("The new part wasn't written yet.")
+                ShowRedMessage("The new part wasn't written yet.")
                 Vtestamento()
             Case 1
-                ShowQuitButtonText("They gave us a lot of our ideas.")
+                ShowRedMessage("They gave us a lot of our ideas.")
                 Vtestamento()
 
             ' Both right answers use the same label and lead to BibleContentsQuiz.
@@ -854,13 +854,13 @@ Module StoryScenes
         Select Case lettera
 
             Case 0
-                ShowQuitButtonText("That's just the beginning.")
+                ShowRedMessage("That's just the beginning.")
                 BibleContentsQuiz()
             Case 1
                 risultato("", "Bible hero Moses")
                 Moseo()
             Case 2
-                ShowQuitButtonText("Peter was not dead yet.")
+                ShowRedMessage("Peter was not dead yet.")
                 BibleContentsQuiz()
 
             Case 1000
@@ -889,10 +889,10 @@ Module StoryScenes
                 risultato("", "Bible Moses,   out of slavery")
 
             Case 1
-                ShowQuitButtonText("Moses had no money.")
+                ShowRedMessage("Moses had no money.")
                 Moseo()
             Case 2
-                ShowQuitButtonText("That's Adam and Eve.")
+                ShowRedMessage("That's Adam and Eve.")
                 Moseo()
             Case 3
                 risultato("", "Bible Moses,   out of slavery")
@@ -900,7 +900,7 @@ Module StoryScenes
 
 
             Case 4
-                ShowQuitButtonText("Moses was 1200 years before Jesus.")
+                ShowRedMessage("Moses was 1200 years before Jesus.")
                 Moseo()
             Case 1000
                 mostraPUNTI()
@@ -919,7 +919,7 @@ Module StoryScenes
         Select Case lettera
 
             Case 0, 2
-                ShowQuitButtonText("Books not invented yet!")
+                ShowRedMessage("Books not invented yet!")
                 Moseo2()
 
             Case 1
@@ -950,13 +950,13 @@ Module StoryScenes
                 Lecase2()
             Case 1
 
-                ShowQuitButtonText("Cement cost a lot.")
+                ShowRedMessage("Cement cost a lot.")
                 LEcase()
             Case 2
-                ShowQuitButtonText("Dry, not many trees.")
+                ShowRedMessage("Dry, not many trees.")
                 LEcase()
             Case 3
-                ShowQuitButtonText("Only for weaving.")
+                ShowRedMessage("Only for weaving.")
                 LEcase()
 
             Case 1000
@@ -976,7 +976,7 @@ Module StoryScenes
             ShowMenu()
             Select Case lettera
                 Case 0
-                    ShowQuitButtonText("-1 A bit..")
+                    ShowRedMessage("-1 A bit..")
                     Lecase2()
                 ' No risultato here; stanza scores its own answer.
                 Case 1
@@ -1001,17 +1001,17 @@ Module StoryScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("...with a corner screen.")
+                ShowRedMessage("...with a corner screen.")
                 stanza()
             Case 1
                 risultato("", "0houses one room")
                 tetto()
 
             Case 2
-                ShowQuitButtonText("That's for a top official.")
+                ShowRedMessage("That's for a top official.")
                 stanza()
             Case 3
-                ShowQuitButtonText("Only in the king's family and so on.")
+                ShowRedMessage("Only in the king's family and so on.")
                 stanza()
 
             Case 1000
@@ -1031,10 +1031,10 @@ Module StoryScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("That's for for palaces.")
+                ShowRedMessage("That's for for palaces.")
                 tetto()
             Case 1
-                ShowQuitButtonText("Not much snow or rain.")
+                ShowRedMessage("Not much snow or rain.")
                 tetto()
 
             Case 2
@@ -1061,10 +1061,10 @@ Module StoryScenes
                 risultato("", "houses roof ,walk on")
                 tetto2()
             Case 1, 2
-                ShowQuitButtonText("There's a ladder to the roof.")
+                ShowRedMessage("There's a ladder to the roof.")
                 fuori()
             Case 3
-                ShowQuitButtonText("-1 Try the roof.")
+                ShowRedMessage("-1 Try the roof.")
                 fuori()
             Case 1000
                 mostraPUNTI()
@@ -1089,13 +1089,13 @@ Module StoryScenes
                 risultato("", "roof cool at night")
                 finestre()
             Case 1
-                ShowQuitButtonText("It's too hot!")
+                ShowRedMessage("It's too hot!")
                 tetto2()
             Case 2
                 risultato("", "roof ladder")
                 finestre()
             Case 3
-                ShowQuitButtonText("Use the ladder")
+                ShowRedMessage("Use the ladder")
                 tetto2()
             Case 1000
                 mostraPUNTI()
@@ -1112,7 +1112,7 @@ Module StoryScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("Big windows make walls weaker.")
+                ShowRedMessage("Big windows make walls weaker.")
                 finestre()
             ' No risultato here; finestre2 follows directly.
             Case 1
@@ -1163,13 +1163,13 @@ Module StoryScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("It costs too much.")
+                ShowRedMessage("It costs too much.")
                 WindowSidesQuiz()
             ' Stone leads to stalla without a risultato call.
             Case 1
                 stalla()
             Case 2
-                ShowQuitButtonText("Wood's hard to get.")
+                ShowRedMessage("Wood's hard to get.")
                 WindowSidesQuiz()
             Case 1000
                 mostraPUNTI()
@@ -1190,7 +1190,7 @@ Module StoryScenes
                 risultato("", "house ,farm animals")
                 stalla2()
             Case 1
-                ShowQuitButtonText("-1 In the house.")
+                ShowRedMessage("-1 In the house.")
                 stalla()
 
             Case 1000
@@ -1212,7 +1212,7 @@ Module StoryScenes
             Case 0
                 calore()
             Case 1
-                ShowQuitButtonText("That's too messy.")
+                ShowRedMessage("That's too messy.")
                 stalla2()
 
             Case 1000
@@ -1232,7 +1232,7 @@ Module StoryScenes
         Select Case lettera
 
             Case 0
-                ShowQuitButtonText("They made it warmer.")
+                ShowRedMessage("They made it warmer.")
                 calore()
 
             Case 1
@@ -1240,7 +1240,7 @@ Module StoryScenes
                 mangiare()
 
             Case 2
-                ShowQuitButtonText("They got a bit of snow.")
+                ShowRedMessage("They got a bit of snow.")
                 calore()
 
             Case 1000
@@ -1262,11 +1262,11 @@ Module StoryScenes
         Select Case lettera
             Case 0
 
-                ShowQuitButtonText("They had no forks.")
+                ShowRedMessage("They had no forks.")
                 mangiare()
 
             Case 3
-                ShowQuitButtonText("You had no bowl of your own.")
+                ShowRedMessage("You had no bowl of your own.")
                 mangiare()
 
             Case 1000
@@ -1293,10 +1293,10 @@ Module StoryScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("That was for the rich.")
+                ShowRedMessage("That was for the rich.")
                 BirthplaceQuiz()
             Case 1
-                ShowQuitButtonText("No room there.")
+                ShowRedMessage("No room there.")
                 BirthplaceQuiz()
             Case 2
                 risultato("", "born in stable")
@@ -1310,17 +1310,17 @@ Module StoryScenes
         End Select
     End Sub
     ''' <summary>
-    ''' Each step waits for the whole chain of screens started by the previous one. The credits page
-    ''' comes only after the decorations chain has returned.
+    ''' Each step waits for the whole chain of screens started by the previous one. The download
+    ''' notice comes only after the decorations chain has returned.
     ''' </summary>
     Sub ShowSantaIntro()
         ShowMenuMessage("Here comes Santa!")
         nicol1()
         ShowMenuMessage("First Christmas diecorations...")
         ChristmasDecorationsQuiz()
-        ShowCreditsPage()
+        ShowDownloadNotice()
     End Sub
-    Sub ShowCreditsPage()
+    Sub ShowDownloadNotice()
         ' The pieces are joined with no line breaks; only their trailing spaces separate them.
         ShowMessage("Pictures missing...    " & _
           "Download full version is best.     " & _
@@ -1386,7 +1386,7 @@ Module StoryScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("Not from west.")
+                ShowRedMessage("Not from west.")
                 saggi()
 
             ' The east and Iraq are both accepted, with the same label.
@@ -1394,7 +1394,7 @@ Module StoryScenes
                 risultato("", "born wise men east")
                 saggi2()
             Case 2, 3
-                ShowQuitButtonText("Camels can't swim in the sea!")
+                ShowRedMessage("Camels can't swim in the sea!")
                 saggi()
             Case 4
                 risultato("", "born wise men east")
@@ -1422,10 +1422,10 @@ Module StoryScenes
         ShowMenu()
         Select Case lettera
             Case 0
-                ShowQuitButtonText("They invented maths.")
+                ShowRedMessage("They invented maths.")
                 universitA()
             Case 1
-                ShowQuitButtonText("They invented star study.")
+                ShowRedMessage("They invented star study.")
                 universitA()
 
             Case 2
@@ -1456,12 +1456,12 @@ Module StoryScenes
             Case 0
                 risultato("", "born wise men ,minute=60secs")
             Case 1
-                ShowQuitButtonText("Invented much later.")
+                ShowRedMessage("Invented much later.")
                 frazioni()
             Case 2
                 risultato("", "born wise men ,first maths")
             Case 3
-                ShowQuitButtonText("Not invented.")
+                ShowRedMessage("Not invented.")
                 frazioni()
 
             Case 1000
@@ -1484,7 +1484,7 @@ Module StoryScenes
         Select Case lettera
 
             Case 0, 2
-                ShowQuitButtonText("Families copy FATHER, SON and HOLY SPIRIT.")
+                ShowRedMessage("Families copy FATHER, SON and HOLY SPIRIT.")
                 trinita()
             Case 1000
                 mostraPUNTI()
@@ -1517,10 +1517,10 @@ Module StoryScenes
                 End If
                 cresce()
             Case 1
-                ShowQuitButtonText("-1 ...and Joseph.")
+                ShowRedMessage("-1 ...and Joseph.")
                 famiglia()
             Case 2
-                ShowQuitButtonText("Peter was a friend, not family.")
+                ShowRedMessage("Peter was a friend, not family.")
                 famiglia()
 
             Case 1000
@@ -1595,7 +1595,7 @@ Module StoryScenes
         ShowMenu()
         Select Case lettera
             Case 0, 3
-                ShowQuitButtonText("They were small and near,  but the temple was big and far away.")
+                ShowRedMessage("They were small and near,  but the temple was big and far away.")
                 chiesa()
             Case 1, 2
                 risultato("", "family ,learned synagogue")
@@ -1620,14 +1620,14 @@ Module StoryScenes
             ' Wrong answers and the points view here go on to chiesa rather than repeating this
             ' screen.
             Case 0
-                ShowQuitButtonText("Just in town.")
+                ShowRedMessage("Just in town.")
                 chiesa()
             Case 1
                 risultato("", "family ,learned synagogue")
             Case 2
                 risultato("", "family, learned synagogue")
             Case 3
-                ShowQuitButtonText("That was far away.")
+                ShowRedMessage("That was far away.")
                 chiesa()
 
             Case 1000
@@ -1657,11 +1657,11 @@ Module StoryScenes
                 boraring()
 
             Case 1
-                ShowQuitButtonText("ONE temple for the ONE God, but the romans had many gods.")
+                ShowRedMessage("ONE temple for the ONE God, but the romans had many gods.")
                 tempio()
 
             Case 2
-                ShowQuitButtonText("You got lost!")
+                ShowRedMessage("You got lost!")
                 tempio()
 
             Case 1000
@@ -1693,7 +1693,7 @@ Module StoryScenes
         Select Case lettera
 
             Case 0
-                ShowQuitButtonText("That's for a car.")
+                ShowRedMessage("That's for a car.")
                 BoatTurnQuiz()
             Case 1
                 ' This is the only way on from the boat question.
@@ -1738,7 +1738,7 @@ Module StoryScenes
         ' The steps run in this order, and each waits for the screens it opens. fame0 runs here
         ' and again at the top of BirthplaceQuiz.
         AskHelpQuestion()
-        RevealAllAnswers()
+        AskOwnQuestions()
         ShowQuestion("Jesus born in...@Bethlehem    << CLICK HERE@Jerusalem    << CLICK HERE@ @Bethlehem")
         risultato("", "born Bethlehem")
         ShowQuestion("His mother was...@Mary  .@God   .")
@@ -1754,7 +1754,7 @@ Module StoryScenes
     ''' </summary>
     Sub StartFishingScene()
 
-        RevealAllAnswers()
+        AskOwnQuestions()
         SAImontare()
         predicare()
         SplashRivers(0)

@@ -83,7 +83,7 @@ Public Class SavedGameTests
         Player.WaitFor(Function() form.column1.Visible AndAlso GameModule.lettera = GameModule.MenuRunning)
         ' While the list shows, List all.. can't open it a second time.
         Assert.False(Player.OnUi(Function() form.bass1.Visible))
-        Player.Click(Function() form.GoButtons2(2))
+        Player.Click(Function() form.ListPageButtons(2))
         Player.WaitFor(Function() Not form.column1.Visible)
         Threading.Thread.Sleep(1000)
         Assert.Equal(question, Choices.Question())

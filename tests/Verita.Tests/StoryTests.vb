@@ -92,7 +92,7 @@ Public Class StoryTests
         Dim list = Player.OnUi(Function() form.column1.Text)
         Assert.StartsWith("TOTAL:-     " & CardGame.punti(4), list)
         Assert.Contains("Family born in stable", list)
-        Player.Click(Function() form.GoButtons2(2))
+        Player.Click(Function() form.ListPageButtons(2))
         Assert.Equal("Mary and Joseph taught Jesus...", Question())
     End Sub
 

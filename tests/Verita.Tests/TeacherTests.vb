@@ -158,7 +158,7 @@ Public Class TeacherTests
         TeacherMenu("Handy classroom ideas")
         Player.Answer("Yes")
         For page = 1 To 3
-            Player.WaitFor(Function() form.CodeTextBoxes(page).Left = 0)
+            Player.WaitFor(Function() form.HelpPageBoxes(page).Left = 0)
             Assert.Equal("Click here to go on...", Player.Answer())
         Next
         Question()
